@@ -17,10 +17,10 @@ Partial Public Class FRMDKKONS
         Me.mm_magaz.FieldName = "mm_magaz"
         Me.mm_magaz.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.mm_magaz.Name = "mm_magaz"
-        Me.mm_magaz.SOLNONEXRepositoryComboBox = Nothing
-        Me.mm_magaz.SOLNONEXRepositoryItemCheck = Nothing
-        Me.mm_magaz.SOLNONEXRepositoryItemMemo = Nothing
-        Me.mm_magaz.SOLNONEXRepositoryItemText = Nothing
+        Me.mm_magaz.NTSRepositoryComboBox = Nothing
+        Me.mm_magaz.NTSRepositoryItemCheck = Nothing
+        Me.mm_magaz.NTSRepositoryItemMemo = Nothing
+        Me.mm_magaz.NTSRepositoryItemText = Nothing
         Me.mm_magaz.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.mm_magaz.OptionsFilter.AllowFilter = False
         Me.mm_magaz.Visible = True
@@ -36,10 +36,10 @@ Partial Public Class FRMDKKONS
         Me.xx_magmagaz.FieldName = "xx_magmagaz"
         Me.xx_magmagaz.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_magmagaz.Name = "xx_magmagaz"
-        Me.xx_magmagaz.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_magmagaz.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_magmagaz.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_magmagaz.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_magmagaz.NTSRepositoryComboBox = Nothing
+        Me.xx_magmagaz.NTSRepositoryItemCheck = Nothing
+        Me.xx_magmagaz.NTSRepositoryItemMemo = Nothing
+        Me.xx_magmagaz.NTSRepositoryItemText = Nothing
         Me.xx_magmagaz.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_magmagaz.OptionsFilter.AllowFilter = False
         Me.xx_magmagaz.Visible = True
@@ -55,10 +55,10 @@ Partial Public Class FRMDKKONS
         Me.mm_magaz2.FieldName = "mm_magaz2"
         Me.mm_magaz2.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.mm_magaz2.Name = "mm_magaz2"
-        Me.mm_magaz2.SOLNONEXRepositoryComboBox = Nothing
-        Me.mm_magaz2.SOLNONEXRepositoryItemCheck = Nothing
-        Me.mm_magaz2.SOLNONEXRepositoryItemMemo = Nothing
-        Me.mm_magaz2.SOLNONEXRepositoryItemText = Nothing
+        Me.mm_magaz2.NTSRepositoryComboBox = Nothing
+        Me.mm_magaz2.NTSRepositoryItemCheck = Nothing
+        Me.mm_magaz2.NTSRepositoryItemMemo = Nothing
+        Me.mm_magaz2.NTSRepositoryItemText = Nothing
         Me.mm_magaz2.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.mm_magaz2.OptionsFilter.AllowFilter = False
         Me.mm_magaz2.Visible = True
@@ -74,10 +74,10 @@ Partial Public Class FRMDKKONS
         Me.mm_causale.FieldName = "mm_causale"
         Me.mm_causale.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.mm_causale.Name = "mm_causale"
-        Me.mm_causale.SOLNONEXRepositoryComboBox = Nothing
-        Me.mm_causale.SOLNONEXRepositoryItemCheck = Nothing
-        Me.mm_causale.SOLNONEXRepositoryItemMemo = Nothing
-        Me.mm_causale.SOLNONEXRepositoryItemText = Nothing
+        Me.mm_causale.NTSRepositoryComboBox = Nothing
+        Me.mm_causale.NTSRepositoryItemCheck = Nothing
+        Me.mm_causale.NTSRepositoryItemMemo = Nothing
+        Me.mm_causale.NTSRepositoryItemText = Nothing
         Me.mm_causale.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.mm_causale.OptionsFilter.AllowFilter = False
         Me.mm_causale.Visible = True
@@ -93,10 +93,10 @@ Partial Public Class FRMDKKONS
         Me.xx_magcausale.FieldName = "xx_magcausale"
         Me.xx_magcausale.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_magcausale.Name = "xx_magcausale"
-        Me.xx_magcausale.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_magcausale.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_magcausale.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_magcausale.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_magcausale.NTSRepositoryComboBox = Nothing
+        Me.xx_magcausale.NTSRepositoryItemCheck = Nothing
+        Me.xx_magcausale.NTSRepositoryItemMemo = Nothing
+        Me.xx_magcausale.NTSRepositoryItemText = Nothing
         Me.xx_magcausale.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_magcausale.OptionsFilter.AllowFilter = False
         Me.xx_magcausale.Visible = True
@@ -112,10 +112,10 @@ Partial Public Class FRMDKKONS
         Me.mm_causale2.FieldName = "mm_causale2"
         Me.mm_causale2.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.mm_causale2.Name = "mm_causale2"
-        Me.mm_causale2.SOLNONEXRepositoryComboBox = Nothing
-        Me.mm_causale2.SOLNONEXRepositoryItemCheck = Nothing
-        Me.mm_causale2.SOLNONEXRepositoryItemMemo = Nothing
-        Me.mm_causale2.SOLNONEXRepositoryItemText = Nothing
+        Me.mm_causale2.NTSRepositoryComboBox = Nothing
+        Me.mm_causale2.NTSRepositoryItemCheck = Nothing
+        Me.mm_causale2.NTSRepositoryItemMemo = Nothing
+        Me.mm_causale2.NTSRepositoryItemText = Nothing
         Me.mm_causale2.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.mm_causale2.OptionsFilter.AllowFilter = False
         Me.mm_causale2.Visible = True
@@ -131,10 +131,10 @@ Partial Public Class FRMDKKONS
         Me.tm_vistato.FieldName = "tm_vistato"
         Me.tm_vistato.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tm_vistato.Name = "tm_vistato"
-        Me.tm_vistato.SOLNONEXRepositoryComboBox = Nothing
-        Me.tm_vistato.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tm_vistato.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tm_vistato.SOLNONEXRepositoryItemText = Nothing
+        Me.tm_vistato.NTSRepositoryComboBox = Nothing
+        Me.tm_vistato.NTSRepositoryItemCheck = Nothing
+        Me.tm_vistato.NTSRepositoryItemMemo = Nothing
+        Me.tm_vistato.NTSRepositoryItemText = Nothing
         Me.tm_vistato.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.tm_vistato.OptionsFilter.AllowFilter = False
         '
@@ -148,10 +148,10 @@ Partial Public Class FRMDKKONS
         Me.mm_nprflevas.FieldName = "mm_nprflevas"
         Me.mm_nprflevas.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.mm_nprflevas.Name = "mm_nprflevas"
-        Me.mm_nprflevas.SOLNONEXRepositoryComboBox = Nothing
-        Me.mm_nprflevas.SOLNONEXRepositoryItemCheck = Nothing
-        Me.mm_nprflevas.SOLNONEXRepositoryItemMemo = Nothing
-        Me.mm_nprflevas.SOLNONEXRepositoryItemText = Nothing
+        Me.mm_nprflevas.NTSRepositoryComboBox = Nothing
+        Me.mm_nprflevas.NTSRepositoryItemCheck = Nothing
+        Me.mm_nprflevas.NTSRepositoryItemMemo = Nothing
+        Me.mm_nprflevas.NTSRepositoryItemText = Nothing
         Me.mm_nprflevas.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.mm_nprflevas.OptionsFilter.AllowFilter = False
         '
@@ -165,10 +165,10 @@ Partial Public Class FRMDKKONS
         Me.tm_flfatt.FieldName = "tm_flfatt"
         Me.tm_flfatt.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tm_flfatt.Name = "tm_flfatt"
-        Me.tm_flfatt.SOLNONEXRepositoryComboBox = Nothing
-        Me.tm_flfatt.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tm_flfatt.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tm_flfatt.SOLNONEXRepositoryItemText = Nothing
+        Me.tm_flfatt.NTSRepositoryComboBox = Nothing
+        Me.tm_flfatt.NTSRepositoryItemCheck = Nothing
+        Me.tm_flfatt.NTSRepositoryItemMemo = Nothing
+        Me.tm_flfatt.NTSRepositoryItemText = Nothing
         Me.tm_flfatt.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.tm_flfatt.OptionsFilter.AllowFilter = False
         '
@@ -182,10 +182,10 @@ Partial Public Class FRMDKKONS
         Me.tm_scorpo.FieldName = "tm_scorpo"
         Me.tm_scorpo.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tm_scorpo.Name = "tm_scorpo"
-        Me.tm_scorpo.SOLNONEXRepositoryComboBox = Nothing
-        Me.tm_scorpo.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tm_scorpo.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tm_scorpo.SOLNONEXRepositoryItemText = Nothing
+        Me.tm_scorpo.NTSRepositoryComboBox = Nothing
+        Me.tm_scorpo.NTSRepositoryItemCheck = Nothing
+        Me.tm_scorpo.NTSRepositoryItemMemo = Nothing
+        Me.tm_scorpo.NTSRepositoryItemText = Nothing
         Me.tm_scorpo.OptionsColumn.AllowEdit = False
         Me.tm_scorpo.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.tm_scorpo.OptionsColumn.ReadOnly = True
@@ -201,10 +201,10 @@ Partial Public Class FRMDKKONS
         Me.tm_valuta.FieldName = "tm_valuta"
         Me.tm_valuta.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tm_valuta.Name = "tm_valuta"
-        Me.tm_valuta.SOLNONEXRepositoryComboBox = Nothing
-        Me.tm_valuta.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tm_valuta.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tm_valuta.SOLNONEXRepositoryItemText = Nothing
+        Me.tm_valuta.NTSRepositoryComboBox = Nothing
+        Me.tm_valuta.NTSRepositoryItemCheck = Nothing
+        Me.tm_valuta.NTSRepositoryItemMemo = Nothing
+        Me.tm_valuta.NTSRepositoryItemText = Nothing
         Me.tm_valuta.OptionsColumn.AllowEdit = False
         Me.tm_valuta.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.tm_valuta.OptionsColumn.ReadOnly = True
@@ -226,10 +226,10 @@ Partial Public Class FRMDKKONS
         Me.pnMagazTop.Dock = System.Windows.Forms.DockStyle.Top
         Me.pnMagazTop.Location = New System.Drawing.Point(0, 0)
         Me.pnMagazTop.Name = "pnMagazTop"
-        Me.pnMagazTop.SOLNONEXActiveTrasparency = True
+        Me.pnMagazTop.NTSActiveTrasparency = True
         Me.pnMagazTop.Size = New System.Drawing.Size(783, 35)
         Me.pnMagazTop.TabIndex = 0
-        Me.pnMagazTop.Text = "SolnonexPanel1"
+        Me.pnMagazTop.Text = "NtsPanel1"
         '
         'cmdMagFiltroCorr
         '
@@ -237,7 +237,7 @@ Partial Public Class FRMDKKONS
         Me.cmdMagFiltroCorr.ImageText = ""
         Me.cmdMagFiltroCorr.Location = New System.Drawing.Point(9, 6)
         Me.cmdMagFiltroCorr.Name = "cmdMagFiltroCorr"
-        Me.cmdMagFiltroCorr.SOLNONEXContextMenu = Nothing
+        Me.cmdMagFiltroCorr.NTSContextMenu = Nothing
         Me.cmdMagFiltroCorr.Size = New System.Drawing.Size(63, 23)
         Me.cmdMagFiltroCorr.TabIndex = 49
         Me.cmdMagFiltroCorr.Text = "Filtro corr."
@@ -247,7 +247,7 @@ Partial Public Class FRMDKKONS
         Me.lbMagPosiz.BackColor = System.Drawing.Color.Transparent
         Me.lbMagPosiz.Location = New System.Drawing.Point(148, 11)
         Me.lbMagPosiz.Name = "lbMagPosiz"
-        Me.lbMagPosiz.SOLNONEXDbField = ""
+        Me.lbMagPosiz.NTSDbField = ""
         Me.lbMagPosiz.Size = New System.Drawing.Size(37, 13)
         Me.lbMagPosiz.TabIndex = 47
         Me.lbMagPosiz.Text = "0/0"
@@ -261,7 +261,7 @@ Partial Public Class FRMDKKONS
         Me.cmdMagSucc.ImageText = ""
         Me.cmdMagSucc.Location = New System.Drawing.Point(184, 6)
         Me.cmdMagSucc.Name = "cmdMagSucc"
-        Me.cmdMagSucc.SOLNONEXContextMenu = Nothing
+        Me.cmdMagSucc.NTSContextMenu = Nothing
         Me.cmdMagSucc.Size = New System.Drawing.Size(69, 23)
         Me.cmdMagSucc.TabIndex = 37
         Me.cmdMagSucc.Text = "Successivo"
@@ -272,7 +272,7 @@ Partial Public Class FRMDKKONS
         Me.cmdMagPrec.ImageText = ""
         Me.cmdMagPrec.Location = New System.Drawing.Point(78, 6)
         Me.cmdMagPrec.Name = "cmdMagPrec"
-        Me.cmdMagPrec.SOLNONEXContextMenu = Nothing
+        Me.cmdMagPrec.NTSContextMenu = Nothing
         Me.cmdMagPrec.Size = New System.Drawing.Size(71, 23)
         Me.cmdMagPrec.TabIndex = 36
         Me.cmdMagPrec.Text = "Precedente"
@@ -283,7 +283,7 @@ Partial Public Class FRMDKKONS
         Me.cmdMagSelez.ImageText = ""
         Me.cmdMagSelez.Location = New System.Drawing.Point(259, 6)
         Me.cmdMagSelez.Name = "cmdMagSelez"
-        Me.cmdMagSelez.SOLNONEXContextMenu = Nothing
+        Me.cmdMagSelez.NTSContextMenu = Nothing
         Me.cmdMagSelez.Size = New System.Drawing.Size(113, 23)
         Me.cmdMagSelez.TabIndex = 35
         Me.cmdMagSelez.Text = "Seleziona"
@@ -295,7 +295,7 @@ Partial Public Class FRMDKKONS
         Me.lbMagaz.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbMagaz.Location = New System.Drawing.Point(9, 8)
         Me.lbMagaz.Name = "lbMagaz"
-        Me.lbMagaz.SOLNONEXDbField = ""
+        Me.lbMagaz.NTSDbField = ""
         Me.lbMagaz.Size = New System.Drawing.Size(177, 16)
         Me.lbMagaz.TabIndex = 48
         Me.lbMagaz.Text = "DOCUMENTI DI MAGAZZINO"
@@ -304,14 +304,14 @@ Partial Public Class FRMDKKONS
         Me.lbMagaz.UseMnemonic = False
         Me.lbMagaz.Visible = False
         '
-        'SolnonexTabPage7
+        'NtsTabPage7
         '
-        Me.SolnonexTabPage7.AllowDrop = True
-        Me.SolnonexTabPage7.Controls.Add(Me.pnDati7)
-        Me.SolnonexTabPage7.Enable = True
-        Me.SolnonexTabPage7.Name = "SolnonexTabPage7"
-        Me.SolnonexTabPage7.Size = New System.Drawing.Size(783, 233)
-        Me.SolnonexTabPage7.Text = "Dati - &7"
+        Me.NtsTabPage7.AllowDrop = True
+        Me.NtsTabPage7.Controls.Add(Me.pnDati7)
+        Me.NtsTabPage7.Enable = True
+        Me.NtsTabPage7.Name = "NtsTabPage7"
+        Me.NtsTabPage7.Size = New System.Drawing.Size(783, 233)
+        Me.NtsTabPage7.Text = "Dati - &7"
         '
         'pnDati7
         '
@@ -326,10 +326,10 @@ Partial Public Class FRMDKKONS
         Me.pnDati7.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnDati7.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnDati7.Name = "pnDati7"
-        Me.pnDati7.SOLNONEXActiveTrasparency = True
+        Me.pnDati7.NTSActiveTrasparency = True
         Me.pnDati7.Size = New System.Drawing.Size(783, 233)
         Me.pnDati7.TabIndex = 2
-        Me.pnDati7.Text = "SolnonexPanel2"
+        Me.pnDati7.Text = "NtsPanel2"
         '
         'pnScadenze
         '
@@ -345,7 +345,7 @@ Partial Public Class FRMDKKONS
         Me.pnScadenze.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnScadenze.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnScadenze.Name = "pnScadenze"
-        Me.pnScadenze.SOLNONEXActiveTrasparency = True
+        Me.pnScadenze.NTSActiveTrasparency = True
         Me.pnScadenze.Size = New System.Drawing.Size(783, 233)
         Me.pnScadenze.TabIndex = 5
         Me.pnScadenze.Text = "Scadenze"
@@ -363,10 +363,10 @@ Partial Public Class FRMDKKONS
         Me.pnScadBottom.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnScadBottom.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnScadBottom.Name = "pnScadBottom"
-        Me.pnScadBottom.SOLNONEXActiveTrasparency = True
+        Me.pnScadBottom.NTSActiveTrasparency = True
         Me.pnScadBottom.Size = New System.Drawing.Size(783, 198)
         Me.pnScadBottom.TabIndex = 1
-        Me.pnScadBottom.Text = "SolnonexPanel2"
+        Me.pnScadBottom.Text = "NtsPanel2"
         '
         'grScad
         '
@@ -388,10 +388,10 @@ Partial Public Class FRMDKKONS
         Me.grvScad.GroupFooterShowMode = DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode.Hidden
         Me.grvScad.MinRowHeight = 14
         Me.grvScad.Name = "grvScad"
-        Me.grvScad.SOLNONEXAllowDelete = True
-        Me.grvScad.SOLNONEXAllowInsert = True
-        Me.grvScad.SOLNONEXAllowUpdate = True
-        Me.grvScad.SOLNONEXMenuContext = Nothing
+        Me.grvScad.NTSAllowDelete = True
+        Me.grvScad.NTSAllowInsert = True
+        Me.grvScad.NTSAllowUpdate = True
+        Me.grvScad.NTSMenuContext = Nothing
         Me.grvScad.OptionsCustomization.AllowRowSizing = True
         Me.grvScad.OptionsFilter.AllowFilterEditor = False
         Me.grvScad.OptionsNavigation.EnterMoveNextColumn = True
@@ -413,10 +413,10 @@ Partial Public Class FRMDKKONS
         Me.sc_conto.FieldName = "sc_conto"
         Me.sc_conto.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.sc_conto.Name = "sc_conto"
-        Me.sc_conto.SOLNONEXRepositoryComboBox = Nothing
-        Me.sc_conto.SOLNONEXRepositoryItemCheck = Nothing
-        Me.sc_conto.SOLNONEXRepositoryItemMemo = Nothing
-        Me.sc_conto.SOLNONEXRepositoryItemText = Nothing
+        Me.sc_conto.NTSRepositoryComboBox = Nothing
+        Me.sc_conto.NTSRepositoryItemCheck = Nothing
+        Me.sc_conto.NTSRepositoryItemMemo = Nothing
+        Me.sc_conto.NTSRepositoryItemText = Nothing
         Me.sc_conto.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.sc_conto.OptionsFilter.AllowFilter = False
         Me.sc_conto.Visible = True
@@ -432,10 +432,10 @@ Partial Public Class FRMDKKONS
         Me.xx_scadconto.FieldName = "xx_scadconto"
         Me.xx_scadconto.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_scadconto.Name = "xx_scadconto"
-        Me.xx_scadconto.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_scadconto.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_scadconto.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_scadconto.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_scadconto.NTSRepositoryComboBox = Nothing
+        Me.xx_scadconto.NTSRepositoryItemCheck = Nothing
+        Me.xx_scadconto.NTSRepositoryItemMemo = Nothing
+        Me.xx_scadconto.NTSRepositoryItemText = Nothing
         Me.xx_scadconto.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_scadconto.OptionsFilter.AllowFilter = False
         Me.xx_scadconto.Visible = True
@@ -451,10 +451,10 @@ Partial Public Class FRMDKKONS
         Me.sc_datsca.FieldName = "sc_datsca"
         Me.sc_datsca.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.sc_datsca.Name = "sc_datsca"
-        Me.sc_datsca.SOLNONEXRepositoryComboBox = Nothing
-        Me.sc_datsca.SOLNONEXRepositoryItemCheck = Nothing
-        Me.sc_datsca.SOLNONEXRepositoryItemMemo = Nothing
-        Me.sc_datsca.SOLNONEXRepositoryItemText = Nothing
+        Me.sc_datsca.NTSRepositoryComboBox = Nothing
+        Me.sc_datsca.NTSRepositoryItemCheck = Nothing
+        Me.sc_datsca.NTSRepositoryItemMemo = Nothing
+        Me.sc_datsca.NTSRepositoryItemText = Nothing
         Me.sc_datsca.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.sc_datsca.OptionsFilter.AllowFilter = False
         Me.sc_datsca.Visible = True
@@ -470,10 +470,10 @@ Partial Public Class FRMDKKONS
         Me.sc_importo.FieldName = "sc_importo"
         Me.sc_importo.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.sc_importo.Name = "sc_importo"
-        Me.sc_importo.SOLNONEXRepositoryComboBox = Nothing
-        Me.sc_importo.SOLNONEXRepositoryItemCheck = Nothing
-        Me.sc_importo.SOLNONEXRepositoryItemMemo = Nothing
-        Me.sc_importo.SOLNONEXRepositoryItemText = Nothing
+        Me.sc_importo.NTSRepositoryComboBox = Nothing
+        Me.sc_importo.NTSRepositoryItemCheck = Nothing
+        Me.sc_importo.NTSRepositoryItemMemo = Nothing
+        Me.sc_importo.NTSRepositoryItemText = Nothing
         Me.sc_importo.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.sc_importo.OptionsFilter.AllowFilter = False
         Me.sc_importo.Visible = True
@@ -489,10 +489,10 @@ Partial Public Class FRMDKKONS
         Me.sc_tippaga.FieldName = "sc_tippaga"
         Me.sc_tippaga.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.sc_tippaga.Name = "sc_tippaga"
-        Me.sc_tippaga.SOLNONEXRepositoryComboBox = Nothing
-        Me.sc_tippaga.SOLNONEXRepositoryItemCheck = Nothing
-        Me.sc_tippaga.SOLNONEXRepositoryItemMemo = Nothing
-        Me.sc_tippaga.SOLNONEXRepositoryItemText = Nothing
+        Me.sc_tippaga.NTSRepositoryComboBox = Nothing
+        Me.sc_tippaga.NTSRepositoryItemCheck = Nothing
+        Me.sc_tippaga.NTSRepositoryItemMemo = Nothing
+        Me.sc_tippaga.NTSRepositoryItemText = Nothing
         Me.sc_tippaga.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.sc_tippaga.OptionsFilter.AllowFilter = False
         Me.sc_tippaga.Visible = True
@@ -508,10 +508,10 @@ Partial Public Class FRMDKKONS
         Me.sc_codpaga.FieldName = "sc_codpaga"
         Me.sc_codpaga.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.sc_codpaga.Name = "sc_codpaga"
-        Me.sc_codpaga.SOLNONEXRepositoryComboBox = Nothing
-        Me.sc_codpaga.SOLNONEXRepositoryItemCheck = Nothing
-        Me.sc_codpaga.SOLNONEXRepositoryItemMemo = Nothing
-        Me.sc_codpaga.SOLNONEXRepositoryItemText = Nothing
+        Me.sc_codpaga.NTSRepositoryComboBox = Nothing
+        Me.sc_codpaga.NTSRepositoryItemCheck = Nothing
+        Me.sc_codpaga.NTSRepositoryItemMemo = Nothing
+        Me.sc_codpaga.NTSRepositoryItemText = Nothing
         Me.sc_codpaga.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.sc_codpaga.OptionsFilter.AllowFilter = False
         Me.sc_codpaga.Visible = True
@@ -527,10 +527,10 @@ Partial Public Class FRMDKKONS
         Me.xx_codpaga.FieldName = "xx_codpaga"
         Me.xx_codpaga.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_codpaga.Name = "xx_codpaga"
-        Me.xx_codpaga.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_codpaga.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_codpaga.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_codpaga.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_codpaga.NTSRepositoryComboBox = Nothing
+        Me.xx_codpaga.NTSRepositoryItemCheck = Nothing
+        Me.xx_codpaga.NTSRepositoryItemMemo = Nothing
+        Me.xx_codpaga.NTSRepositoryItemText = Nothing
         Me.xx_codpaga.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_codpaga.OptionsFilter.AllowFilter = False
         Me.xx_codpaga.Visible = True
@@ -546,10 +546,10 @@ Partial Public Class FRMDKKONS
         Me.sc_annpar.FieldName = "sc_annpar"
         Me.sc_annpar.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.sc_annpar.Name = "sc_annpar"
-        Me.sc_annpar.SOLNONEXRepositoryComboBox = Nothing
-        Me.sc_annpar.SOLNONEXRepositoryItemCheck = Nothing
-        Me.sc_annpar.SOLNONEXRepositoryItemMemo = Nothing
-        Me.sc_annpar.SOLNONEXRepositoryItemText = Nothing
+        Me.sc_annpar.NTSRepositoryComboBox = Nothing
+        Me.sc_annpar.NTSRepositoryItemCheck = Nothing
+        Me.sc_annpar.NTSRepositoryItemMemo = Nothing
+        Me.sc_annpar.NTSRepositoryItemText = Nothing
         Me.sc_annpar.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.sc_annpar.OptionsFilter.AllowFilter = False
         Me.sc_annpar.Visible = True
@@ -565,10 +565,10 @@ Partial Public Class FRMDKKONS
         Me.sc_alfpar.FieldName = "sc_alfpar"
         Me.sc_alfpar.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.sc_alfpar.Name = "sc_alfpar"
-        Me.sc_alfpar.SOLNONEXRepositoryComboBox = Nothing
-        Me.sc_alfpar.SOLNONEXRepositoryItemCheck = Nothing
-        Me.sc_alfpar.SOLNONEXRepositoryItemMemo = Nothing
-        Me.sc_alfpar.SOLNONEXRepositoryItemText = Nothing
+        Me.sc_alfpar.NTSRepositoryComboBox = Nothing
+        Me.sc_alfpar.NTSRepositoryItemCheck = Nothing
+        Me.sc_alfpar.NTSRepositoryItemMemo = Nothing
+        Me.sc_alfpar.NTSRepositoryItemText = Nothing
         Me.sc_alfpar.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.sc_alfpar.OptionsFilter.AllowFilter = False
         Me.sc_alfpar.Visible = True
@@ -584,10 +584,10 @@ Partial Public Class FRMDKKONS
         Me.sc_numpar.FieldName = "sc_numpar"
         Me.sc_numpar.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.sc_numpar.Name = "sc_numpar"
-        Me.sc_numpar.SOLNONEXRepositoryComboBox = Nothing
-        Me.sc_numpar.SOLNONEXRepositoryItemCheck = Nothing
-        Me.sc_numpar.SOLNONEXRepositoryItemMemo = Nothing
-        Me.sc_numpar.SOLNONEXRepositoryItemText = Nothing
+        Me.sc_numpar.NTSRepositoryComboBox = Nothing
+        Me.sc_numpar.NTSRepositoryItemCheck = Nothing
+        Me.sc_numpar.NTSRepositoryItemMemo = Nothing
+        Me.sc_numpar.NTSRepositoryItemText = Nothing
         Me.sc_numpar.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.sc_numpar.OptionsFilter.AllowFilter = False
         Me.sc_numpar.Visible = True
@@ -603,10 +603,10 @@ Partial Public Class FRMDKKONS
         Me.sc_numrata.FieldName = "sc_numrata"
         Me.sc_numrata.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.sc_numrata.Name = "sc_numrata"
-        Me.sc_numrata.SOLNONEXRepositoryComboBox = Nothing
-        Me.sc_numrata.SOLNONEXRepositoryItemCheck = Nothing
-        Me.sc_numrata.SOLNONEXRepositoryItemMemo = Nothing
-        Me.sc_numrata.SOLNONEXRepositoryItemText = Nothing
+        Me.sc_numrata.NTSRepositoryComboBox = Nothing
+        Me.sc_numrata.NTSRepositoryItemCheck = Nothing
+        Me.sc_numrata.NTSRepositoryItemMemo = Nothing
+        Me.sc_numrata.NTSRepositoryItemText = Nothing
         Me.sc_numrata.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.sc_numrata.OptionsFilter.AllowFilter = False
         Me.sc_numrata.Visible = True
@@ -622,10 +622,10 @@ Partial Public Class FRMDKKONS
         Me.sc_insolu.FieldName = "sc_insolu"
         Me.sc_insolu.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.sc_insolu.Name = "sc_insolu"
-        Me.sc_insolu.SOLNONEXRepositoryComboBox = Nothing
-        Me.sc_insolu.SOLNONEXRepositoryItemCheck = Nothing
-        Me.sc_insolu.SOLNONEXRepositoryItemMemo = Nothing
-        Me.sc_insolu.SOLNONEXRepositoryItemText = Nothing
+        Me.sc_insolu.NTSRepositoryComboBox = Nothing
+        Me.sc_insolu.NTSRepositoryItemCheck = Nothing
+        Me.sc_insolu.NTSRepositoryItemMemo = Nothing
+        Me.sc_insolu.NTSRepositoryItemText = Nothing
         Me.sc_insolu.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.sc_insolu.OptionsFilter.AllowFilter = False
         Me.sc_insolu.Visible = True
@@ -641,10 +641,10 @@ Partial Public Class FRMDKKONS
         Me.sc_abi.FieldName = "sc_abi"
         Me.sc_abi.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.sc_abi.Name = "sc_abi"
-        Me.sc_abi.SOLNONEXRepositoryComboBox = Nothing
-        Me.sc_abi.SOLNONEXRepositoryItemCheck = Nothing
-        Me.sc_abi.SOLNONEXRepositoryItemMemo = Nothing
-        Me.sc_abi.SOLNONEXRepositoryItemText = Nothing
+        Me.sc_abi.NTSRepositoryComboBox = Nothing
+        Me.sc_abi.NTSRepositoryItemCheck = Nothing
+        Me.sc_abi.NTSRepositoryItemMemo = Nothing
+        Me.sc_abi.NTSRepositoryItemText = Nothing
         Me.sc_abi.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.sc_abi.OptionsFilter.AllowFilter = False
         Me.sc_abi.Visible = True
@@ -660,10 +660,10 @@ Partial Public Class FRMDKKONS
         Me.sc_cab.FieldName = "sc_cab"
         Me.sc_cab.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.sc_cab.Name = "sc_cab"
-        Me.sc_cab.SOLNONEXRepositoryComboBox = Nothing
-        Me.sc_cab.SOLNONEXRepositoryItemCheck = Nothing
-        Me.sc_cab.SOLNONEXRepositoryItemMemo = Nothing
-        Me.sc_cab.SOLNONEXRepositoryItemText = Nothing
+        Me.sc_cab.NTSRepositoryComboBox = Nothing
+        Me.sc_cab.NTSRepositoryItemCheck = Nothing
+        Me.sc_cab.NTSRepositoryItemMemo = Nothing
+        Me.sc_cab.NTSRepositoryItemText = Nothing
         Me.sc_cab.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.sc_cab.OptionsFilter.AllowFilter = False
         Me.sc_cab.Visible = True
@@ -679,10 +679,10 @@ Partial Public Class FRMDKKONS
         Me.sc_banc1.FieldName = "sc_banc1"
         Me.sc_banc1.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.sc_banc1.Name = "sc_banc1"
-        Me.sc_banc1.SOLNONEXRepositoryComboBox = Nothing
-        Me.sc_banc1.SOLNONEXRepositoryItemCheck = Nothing
-        Me.sc_banc1.SOLNONEXRepositoryItemMemo = Nothing
-        Me.sc_banc1.SOLNONEXRepositoryItemText = Nothing
+        Me.sc_banc1.NTSRepositoryComboBox = Nothing
+        Me.sc_banc1.NTSRepositoryItemCheck = Nothing
+        Me.sc_banc1.NTSRepositoryItemMemo = Nothing
+        Me.sc_banc1.NTSRepositoryItemText = Nothing
         Me.sc_banc1.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.sc_banc1.OptionsFilter.AllowFilter = False
         Me.sc_banc1.Visible = True

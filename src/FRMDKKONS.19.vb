@@ -46,9 +46,9 @@ Partial Public Class FRMDKKONS
                         Me.grvMag.NTSGetCurrentDataRow.Item("tm_tipork").ToString & ";" & _
                         Me.grvMag.NTSGetCurrentDataRow.Item("tm_anno").ToString & ";" & _
                         Me.grvMag.NTSGetCurrentDataRow.Item("tm_serie").ToString & ";" & _
-                        Right(NTSCInt(Me.grvMag.NTSGetCurrentDataRow.Item("tm_numdoc").ToString).ToString.PadLeft(9, "0"c), 9) & ";" & _
-                        Right(NTSCInt(Me.grvMag.NTSGetCurrentDataRow.Item("tm_conto")).ToString.PadLeft(9, "0"c), 9) & ";" & _
-                        Right("          " & NTSCDate(Me.grvMag.NTSGetCurrentDataRow.Item("tm_datdoc")).ToString("dd/MM/yyyy"), 10) & ";" & _
+                        Strings.Right(NTSCInt(Me.grvMag.NTSGetCurrentDataRow.Item("tm_numdoc").ToString).ToString.PadLeft(9, "0"c), 9) & ";" & _
+                        Strings.Right(NTSCInt(Me.grvMag.NTSGetCurrentDataRow.Item("tm_conto")).ToString.PadLeft(9, "0"c), 9) & ";" & _
+                        Strings.Right("          " & NTSCDate(Me.grvMag.NTSGetCurrentDataRow.Item("tm_datdoc")).ToString("dd/MM/yyyy"), 10) & ";" & _
                         "000000000;0000;0000; ;000000000;0000;1"
             oMenu.RunChild("BS__FLDO", "CLS__FLDO", oApp.Tr(Me, 129191807574542966, "Navigazione Documentale"), _
                            DittaCorrente, "", "", Nothing, STR_Query, Not CType(Me.tlbNoModal, BarCheckItem).Checked, Not CType(Me.tlbNoModal, BarCheckItem).Checked)
@@ -339,12 +339,12 @@ Partial Public Class FRMDKKONS
             ' last 4, so instalment 3 becomes "0003". The last field is 6 here and 1 in the
             ' warehouse version.
             STR_Query = "APRI; ;0000; ;999999999;" & _
-                         Right(NTSCInt(Me.grvScad.NTSGetCurrentDataRow.Item("sc_conto")).ToString.PadLeft(9, "0"c), 9) & _
+                         Strings.Right(NTSCInt(Me.grvScad.NTSGetCurrentDataRow.Item("sc_conto")).ToString.PadLeft(9, "0"c), 9) & _
                          ";          ;000000000;0000;" & _
                          NTSCInt(Me.grvScad.NTSGetCurrentDataRow.Item("sc_annpar")).ToString & ";" & _
                          NTSCStr(Me.grvScad.NTSGetCurrentDataRow.Item("sc_alfpar")) & ";" & _
-                         Right(NTSCInt(Me.grvScad.NTSGetCurrentDataRow.Item("sc_numpar")).ToString.PadLeft(9, "0"c), 9) & ";" & _
-                         Right(NTSCInt(Me.grvScad.NTSGetCurrentDataRow.Item("sc_numrata")).ToString.PadLeft(9, "0"c), 4) & ";6"
+                         Strings.Right(NTSCInt(Me.grvScad.NTSGetCurrentDataRow.Item("sc_numpar")).ToString.PadLeft(9, "0"c), 9) & ";" & _
+                         Strings.Right(NTSCInt(Me.grvScad.NTSGetCurrentDataRow.Item("sc_numrata")).ToString.PadLeft(9, "0"c), 4) & ";6"
             oMenu.RunChild("BS__FLDO", "CLS__FLDO", oApp.Tr(Me, 129192493907460937, "Navigazione Documentale"), _
                            DittaCorrente, "", "", Nothing, STR_Query, Not CType(Me.tlbNoModal, BarCheckItem).Checked, Not CType(Me.tlbNoModal, BarCheckItem).Checked)
         Catch ex As Exception

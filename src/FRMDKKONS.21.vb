@@ -50,7 +50,7 @@ Partial Public Class FRMDKKONS
             Call NTSZOOM.ZoomStrIn("ZOOMANAGRA", Me.DittaCorrente, oRichPat)
             If NTSZOOM.strIn = "" Then Exit Sub
 
-            Call Me.ContoCaricaGriglia(NTSZOOM.strIn)
+            Call Me.ContoCaricaGriglia(NTSZOOM.strIn, False)
 
         Catch ex As Exception
             Dim Stack As String = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
@@ -99,9 +99,9 @@ Partial Public Class FRMDKKONS
         Dim chiave As Integer = 0
 
         Try
-            If Me.grvConto.SOLNONEXGetCurrentDataRow Is Nothing Then Exit Sub
+            If Me.grvConto.NTSGetCurrentDataRow Is Nothing Then Exit Sub
 
-            chiave = NTSCInt(Me.grvConto.SOLNONEXGetCurrentDataRow("an_conto"))
+            chiave = NTSCInt(Me.grvConto.NTSGetCurrentDataRow("an_conto"))
             ' A key of 0 means the row has no usable account, so nothing is opened.
             If chiave = 0 Then Exit Sub
 

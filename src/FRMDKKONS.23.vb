@@ -46,7 +46,7 @@ Partial Public Class FRMDKKONS
         Dim oClP As CLE__CLDP = Nothing
         Try
             '---Filtro magazzino
-            oFrmR = SOLNONEXNewFormModal("FRMDKSEDO")
+            oFrmR = NTSNewFormModal("FRMDKSEDO")
             oClP = New CLE__CLDP
             oFrmR.Init(oMenu, oClP, DittaCorrente, Nothing)
             oFrmR.ShowDialog()
@@ -104,26 +104,26 @@ Partial Public Class FRMDKKONS
     ''' Checks run in this order: editing switched on, a current row exists, the row really changed.
     ''' Only then does anything reach ModificaRigaVeboll.
     ''' </summary>
-    Public Overridable Sub grvMag_SOLNONEXBeforeRowUpdate(sender As Object, e As RowAllowEventArgs) Handles grvMag.SOLNONEXBeforeRowUpdate
+    Public Overridable Sub grvMag_NTSBeforeRowUpdate(sender As Object, e As RowAllowEventArgs) Handles grvMag.NTSBeforeRowUpdate
         Try
             If tlbMagAbilitaModificheDoc.Checked = False Then Exit Sub
-            If grvMag.SOLNONEXGetCurrentDataRow Is Nothing Then Exit Sub
-            If grvMag.SOLNONEXGetCurrentDataRow.RowState = DataRowState.Unchanged Then Exit Sub
+            If grvMag.NTSGetCurrentDataRow Is Nothing Then Exit Sub
+            If grvMag.NTSGetCurrentDataRow.RowState = DataRowState.Unchanged Then Exit Sub
             'Impedisco di cambiare il prezzo se il documento è in Valuta diversa da 0 o se 
             'è con scorporo dell'IVA=S
-            If NTSCStr(grvMag.SOLNONEXGetCurrentDataRow.Item("tm_scorpo")) = "S" Or NTSCInt(grvMag.SOLNONEXGetCurrentDataRow.Item("tm_valuta")) <> 0 Then
+            If NTSCStr(grvMag.NTSGetCurrentDataRow.Item("tm_scorpo")) = "S" Or NTSCInt(grvMag.NTSGetCurrentDataRow.Item("tm_valuta")) <> 0 Then
                 ' The price is compared with the row's Original version, so the message appears
                 ' only when mm_prezzo itself was edited. Other columns of such documents can still
                 ' be saved.
-                If NTSCDec(grvMag.SOLNONEXGetCurrentDataRow.Item("mm_prezzo")) <> NTSCDec(grvMag.SOLNONEXGetCurrentDataRow.Item("mm_prezzo", DataRowVersion.Original)) Then
+                If NTSCDec(grvMag.NTSGetCurrentDataRow.Item("mm_prezzo")) <> NTSCDec(grvMag.NTSGetCurrentDataRow.Item("mm_prezzo", DataRowVersion.Original)) Then
                     oApp.MsgBoxErr(oApp.Tr(Me, 129684400222844350, "Nei documenti IVA compresa e/o in valuta diversa da 0 il prezzo non può essere modificato"))
-                    grvMag.SOLNONEXGetCurrentDataRow.RejectChanges()
+                    grvMag.NTSGetCurrentDataRow.RejectChanges()
                     Exit Sub
                 End If
             End If
 
             ' These document types are never passed to ModificaRigaVeboll.
-            If NTSCStr(grvMag.SOLNONEXGetCurrentDataRow.Item("tm_tipork")) = "U" Or NTSCStr(grvMag.SOLNONEXGetCurrentDataRow.Item("tm_tipork")) = "D" Or NTSCStr(grvMag.SOLNONEXGetCurrentDataRow.Item("tm_tipork")) = "K" Or NTSCStr(grvMag.SOLNONEXGetCurrentDataRow.Item("tm_tipork")) = "(" Or NTSCStr(grvMag.SOLNONEXGetCurrentDataRow.Item("tm_tipork")) = "£" Or NTSCStr(grvMag.SOLNONEXGetCurrentDataRow.Item("tm_tipork")) = "I" Or NTSCStr(grvMag.SOLNONEXGetCurrentDataRow.Item("tm_tipork")) = "P" Then
+            If NTSCStr(grvMag.NTSGetCurrentDataRow.Item("tm_tipork")) = "U" Or NTSCStr(grvMag.NTSGetCurrentDataRow.Item("tm_tipork")) = "D" Or NTSCStr(grvMag.NTSGetCurrentDataRow.Item("tm_tipork")) = "K" Or NTSCStr(grvMag.NTSGetCurrentDataRow.Item("tm_tipork")) = "(" Or NTSCStr(grvMag.NTSGetCurrentDataRow.Item("tm_tipork")) = "£" Or NTSCStr(grvMag.NTSGetCurrentDataRow.Item("tm_tipork")) = "I" Or NTSCStr(grvMag.NTSGetCurrentDataRow.Item("tm_tipork")) = "P" Then
                 oApp.MsgBoxErr(oApp.Tr(Me, 129684401280622214, "Non è possibile modificare dati in documenti di tipo 'Scarico a produzione' e documenti differiti"))
                 Exit Sub
             End If
@@ -131,10 +131,10 @@ Partial Public Class FRMDKKONS
             Me.Cursor = Cursors.WaitCursor
             ' AcceptChanges returns the row to Unchanged, so it is skipped by the check above
             ' until it is edited again.
-            If oCleKons.ModificaRigaVeboll(grvMag.SOLNONEXGetCurrentDataRow) = False Then
-                grvMag.SOLNONEXGetCurrentDataRow.RejectChanges()
+            If oCleKons.ModificaRigaVeboll(grvMag.NTSGetCurrentDataRow) = False Then
+                grvMag.NTSGetCurrentDataRow.RejectChanges()
             Else
-                grvMag.SOLNONEXGetCurrentDataRow.AcceptChanges()
+                grvMag.NTSGetCurrentDataRow.AcceptChanges()
             End If
 
         Catch ex As Exception
@@ -151,7 +151,7 @@ Partial Public Class FRMDKKONS
     ''' </summary>
     Public Overridable Sub grvMag_Enter(sender As Object, e As EventArgs) Handles grMag.Enter
         Try
-            grvMag_SOLNONEXFocusedColumnChanged(sender, Nothing)
+            grvMag_NTSFocusedColumnChanged(sender, Nothing)
 
         Catch ex As Exception
             Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
@@ -163,7 +163,7 @@ Partial Public Class FRMDKKONS
     ''' With document edits off, the grid is enabled only while the selection column xx_sel has
     ''' focus.
     ''' </summary>
-    Public Overridable Sub grvMag_SOLNONEXFocusedColumnChanged(sender As Object, e As FocusedColumnChangedEventArgs) Handles grvMag.SOLNONEXFocusedColumnChanged
+    Public Overridable Sub grvMag_NTSFocusedColumnChanged(sender As Object, e As FocusedColumnChangedEventArgs) Handles grvMag.NTSFocusedColumnChanged
         Try
             If tlbMagAbilitaModificheDoc.Checked Then
                 grvMag.Enabled = True
@@ -392,7 +392,7 @@ Partial Public Class FRMDKKONS
         Dim oClP As CLE__CLDP = Nothing
         Try
             '---Filtro proposte
-            oFrmR = SOLNONEXNewFormModal("FRMDKSEOR")
+            oFrmR = NTSNewFormModal("FRMDKSEOR")
             oClP = New CLE__CLDP
             oFrmR.Init(oMenu, oClP, DittaCorrente, Nothing)
             oFrmR.bPropOrdini = True
@@ -450,7 +450,7 @@ Partial Public Class FRMDKKONS
     ''' <summary>
     ''' Unlike the magazzino handler, this one reads e, so a Nothing argument disables the grid.
     ''' </summary>
-    Public Overridable Sub grvProp_SOLNONEXFocusedColumnChanged(sender As Object, e As FocusedColumnChangedEventArgs) Handles grvProp.SOLNONEXFocusedColumnChanged
+    Public Overridable Sub grvProp_NTSFocusedColumnChanged(sender As Object, e As FocusedColumnChangedEventArgs) Handles grvProp.NTSFocusedColumnChanged
         Try
             If e Is Nothing OrElse e.FocusedColumn Is Nothing Then
                 grvProp.Enabled = False

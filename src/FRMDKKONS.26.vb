@@ -1,7 +1,7 @@
 Imports SytaVan.CLN__STD
 Imports SytaVan.CLN__SQL
 Imports SytaVan.CLE__CLDP
-Imports SytaVan.CLE__CLDP.SOLNONEXLetteraPar
+Imports SytaVan.CLE__CLDP.NTSLetteraPar
 Imports SytaVan.CLI__POECL
 
 Partial Public Class FRMDKKONS
@@ -11,7 +11,7 @@ Partial Public Class FRMDKKONS
         Dim oControlCorrente As Control
 
         ' Returns False without changes when no control is found.
-        oControlCorrente = SOLNONEXFindControlForZoom()
+        oControlCorrente = NTSFindControlForZoom()
         If oControlCorrente Is Nothing Then
           Return False
         End If
@@ -91,13 +91,13 @@ Partial Public Class FRMDKKONS
         Try
 
             If oCleKons.bceCrusSxUp Then
-                ceCrusSxUp.SOLNONEXPrint(nDestin)
+                ceCrusSxUp.NTSPrint(nDestin)
             ElseIf oCleKons.bceCrusDxUp Then
-                ceCrusDxUp.SOLNONEXPrint(nDestin)
+                ceCrusDxUp.NTSPrint(nDestin)
             ElseIf oCleKons.bceCrusSxDw Then
-                ceCrusSxDw.SOLNONEXPrint(nDestin)
+                ceCrusSxDw.NTSPrint(nDestin)
             ElseIf oCleKons.bceCrusDxDw Then
-                ceCrusDxDw.SOLNONEXPrint(nDestin)
+                ceCrusDxDw.NTSPrint(nDestin)
             End If
 
         Catch ex As System.Exception
@@ -219,7 +219,7 @@ Partial Public Class FRMDKKONS
         End Try
     End Sub
 
-    Public Overridable Sub cePlan_SOLNONEXEditAppointmentFormShow(ByVal sender As Object, ByRef e As SOLNONEXEventArgs) Handles cePlan.SOLNONEXEditAppointmentFormShow
+    Public Overridable Sub cePlan_NTSEditAppointmentFormShow(ByVal sender As Object, ByRef e As NTSEventArgs) Handles cePlan.NTSEditAppointmentFormShow
         Dim dtData As DateTime
         Dim strCcont As String = ""
         Dim intrifprat As Integer = 0
@@ -234,7 +234,7 @@ Partial Public Class FRMDKKONS
                 VisCract(0, 0, 0, DittaCorrente, dtData)
             Else
                 ' Expected as ccont;rifprat;riferim, the same field order as the KEY column built
-                ' in SOLNONEXRequestData. A riferim of 0 opens the activity, anything else opens the
+                ' in NTSRequestData. A riferim of 0 opens the activity, anything else opens the
                 ' call.
                 arrParams = e.Message.Split(New Char() {";"c})
 
@@ -255,7 +255,7 @@ Partial Public Class FRMDKKONS
         End Try
     End Sub
 
-    Public Overridable Sub cePlan_SOLNONEXRequestData(ByVal sender As Object, ByRef e As SOLNONEXEventArgs) Handles cePlan.SOLNONEXRequestData
+    Public Overridable Sub cePlan_NTSRequestData(ByVal sender As Object, ByRef e As NTSEventArgs) Handles cePlan.NTSRequestData
         Dim dtStartDate As DateTime, dtEndDate As DateTime, pDecOraC100 As Decimal
         Dim oDtbPlanSource As DataTable
         Dim oDrwPlanSource As DataRow

@@ -10,10 +10,10 @@ Partial Class FRMDKKONS
         Me.xx_magaz.FieldName = "xx_magaz"
         Me.xx_magaz.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_magaz.Name = "xx_magaz"
-        Me.xx_magaz.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_magaz.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_magaz.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_magaz.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_magaz.NTSRepositoryComboBox = Nothing
+        Me.xx_magaz.NTSRepositoryItemCheck = Nothing
+        Me.xx_magaz.NTSRepositoryItemMemo = Nothing
+        Me.xx_magaz.NTSRepositoryItemText = Nothing
         Me.xx_magaz.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_magaz.OptionsFilter.AllowFilter = False
         Me.xx_magaz.Visible = True
@@ -26,10 +26,10 @@ Partial Class FRMDKKONS
         Me.xx_desmaga.FieldName = "xx_desmaga"
         Me.xx_desmaga.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_desmaga.Name = "xx_desmaga"
-        Me.xx_desmaga.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_desmaga.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_desmaga.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_desmaga.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_desmaga.NTSRepositoryComboBox = Nothing
+        Me.xx_desmaga.NTSRepositoryItemCheck = Nothing
+        Me.xx_desmaga.NTSRepositoryItemMemo = Nothing
+        Me.xx_desmaga.NTSRepositoryItemText = Nothing
         Me.xx_desmaga.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_desmaga.OptionsFilter.AllowFilter = False
         Me.xx_desmaga.Visible = True
@@ -42,10 +42,10 @@ Partial Class FRMDKKONS
         Me.xx_esist.FieldName = "xx_esist"
         Me.xx_esist.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_esist.Name = "xx_esist"
-        Me.xx_esist.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_esist.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_esist.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_esist.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_esist.NTSRepositoryComboBox = Nothing
+        Me.xx_esist.NTSRepositoryItemCheck = Nothing
+        Me.xx_esist.NTSRepositoryItemMemo = Nothing
+        Me.xx_esist.NTSRepositoryItemText = Nothing
         Me.xx_esist.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_esist.OptionsFilter.AllowFilter = False
         Me.xx_esist.Visible = True
@@ -58,10 +58,10 @@ Partial Class FRMDKKONS
         Me.xx_ordin.FieldName = "xx_ordin"
         Me.xx_ordin.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_ordin.Name = "xx_ordin"
-        Me.xx_ordin.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_ordin.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_ordin.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_ordin.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_ordin.NTSRepositoryComboBox = Nothing
+        Me.xx_ordin.NTSRepositoryItemCheck = Nothing
+        Me.xx_ordin.NTSRepositoryItemMemo = Nothing
+        Me.xx_ordin.NTSRepositoryItemText = Nothing
         Me.xx_ordin.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_ordin.OptionsFilter.AllowFilter = False
         Me.xx_ordin.Visible = True
@@ -74,10 +74,10 @@ Partial Class FRMDKKONS
         Me.xx_impeg.FieldName = "xx_impeg"
         Me.xx_impeg.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_impeg.Name = "xx_impeg"
-        Me.xx_impeg.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_impeg.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_impeg.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_impeg.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_impeg.NTSRepositoryComboBox = Nothing
+        Me.xx_impeg.NTSRepositoryItemCheck = Nothing
+        Me.xx_impeg.NTSRepositoryItemMemo = Nothing
+        Me.xx_impeg.NTSRepositoryItemText = Nothing
         Me.xx_impeg.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_impeg.OptionsFilter.AllowFilter = False
         Me.xx_impeg.Visible = True
@@ -90,10 +90,10 @@ Partial Class FRMDKKONS
         Me.xx_prenot.FieldName = "xx_prenot"
         Me.xx_prenot.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_prenot.Name = "xx_prenot"
-        Me.xx_prenot.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_prenot.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_prenot.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_prenot.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_prenot.NTSRepositoryComboBox = Nothing
+        Me.xx_prenot.NTSRepositoryItemCheck = Nothing
+        Me.xx_prenot.NTSRepositoryItemMemo = Nothing
+        Me.xx_prenot.NTSRepositoryItemText = Nothing
         Me.xx_prenot.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_prenot.OptionsFilter.AllowFilter = False
         Me.xx_prenot.Visible = True
@@ -106,10 +106,10 @@ Partial Class FRMDKKONS
         Me.xx_dispon.FieldName = "xx_dispon"
         Me.xx_dispon.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_dispon.Name = "xx_dispon"
-        Me.xx_dispon.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_dispon.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_dispon.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_dispon.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_dispon.NTSRepositoryComboBox = Nothing
+        Me.xx_dispon.NTSRepositoryItemCheck = Nothing
+        Me.xx_dispon.NTSRepositoryItemMemo = Nothing
+        Me.xx_dispon.NTSRepositoryItemText = Nothing
         Me.xx_dispon.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_dispon.OptionsFilter.AllowFilter = False
         Me.xx_dispon.Visible = True
@@ -122,10 +122,10 @@ Partial Class FRMDKKONS
         Me.xx_disponnet.FieldName = "xx_disponnet"
         Me.xx_disponnet.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_disponnet.Name = "xx_disponnet"
-        Me.xx_disponnet.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_disponnet.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_disponnet.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_disponnet.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_disponnet.NTSRepositoryComboBox = Nothing
+        Me.xx_disponnet.NTSRepositoryItemCheck = Nothing
+        Me.xx_disponnet.NTSRepositoryItemMemo = Nothing
+        Me.xx_disponnet.NTSRepositoryItemText = Nothing
         Me.xx_disponnet.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_disponnet.OptionsFilter.AllowFilter = False
         Me.xx_disponnet.Visible = True
@@ -138,10 +138,10 @@ Partial Class FRMDKKONS
         Me.xx_scomin.FieldName = "xx_scomin"
         Me.xx_scomin.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_scomin.Name = "xx_scomin"
-        Me.xx_scomin.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_scomin.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_scomin.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_scomin.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_scomin.NTSRepositoryComboBox = Nothing
+        Me.xx_scomin.NTSRepositoryItemCheck = Nothing
+        Me.xx_scomin.NTSRepositoryItemMemo = Nothing
+        Me.xx_scomin.NTSRepositoryItemText = Nothing
         Me.xx_scomin.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_scomin.OptionsFilter.AllowFilter = False
         Me.xx_scomin.Visible = True
@@ -154,10 +154,10 @@ Partial Class FRMDKKONS
         Me.xx_scomax.FieldName = "xx_scomax"
         Me.xx_scomax.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_scomax.Name = "xx_scomax"
-        Me.xx_scomax.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_scomax.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_scomax.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_scomax.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_scomax.NTSRepositoryComboBox = Nothing
+        Me.xx_scomax.NTSRepositoryItemCheck = Nothing
+        Me.xx_scomax.NTSRepositoryItemMemo = Nothing
+        Me.xx_scomax.NTSRepositoryItemText = Nothing
         Me.xx_scomax.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_scomax.OptionsFilter.AllowFilter = False
         Me.xx_scomax.Visible = True
@@ -170,10 +170,10 @@ Partial Class FRMDKKONS
         Me.xx_lotto.FieldName = "xx_lotto"
         Me.xx_lotto.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_lotto.Name = "xx_lotto"
-        Me.xx_lotto.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_lotto.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_lotto.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_lotto.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_lotto.NTSRepositoryComboBox = Nothing
+        Me.xx_lotto.NTSRepositoryItemCheck = Nothing
+        Me.xx_lotto.NTSRepositoryItemMemo = Nothing
+        Me.xx_lotto.NTSRepositoryItemText = Nothing
         Me.xx_lotto.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_lotto.OptionsFilter.AllowFilter = False
         Me.xx_lotto.Visible = True
@@ -186,10 +186,10 @@ Partial Class FRMDKKONS
         Me.ar_forn.FieldName = "ar_forn"
         Me.ar_forn.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.ar_forn.Name = "ar_forn"
-        Me.ar_forn.SOLNONEXRepositoryComboBox = Nothing
-        Me.ar_forn.SOLNONEXRepositoryItemCheck = Nothing
-        Me.ar_forn.SOLNONEXRepositoryItemMemo = Nothing
-        Me.ar_forn.SOLNONEXRepositoryItemText = Nothing
+        Me.ar_forn.NTSRepositoryComboBox = Nothing
+        Me.ar_forn.NTSRepositoryItemCheck = Nothing
+        Me.ar_forn.NTSRepositoryItemMemo = Nothing
+        Me.ar_forn.NTSRepositoryItemText = Nothing
         Me.ar_forn.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.ar_forn.OptionsFilter.AllowFilter = False
         Me.ar_forn.Visible = True
@@ -202,10 +202,10 @@ Partial Class FRMDKKONS
         Me.xx_forn.FieldName = "xx_forn"
         Me.xx_forn.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_forn.Name = "xx_forn"
-        Me.xx_forn.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_forn.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_forn.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_forn.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_forn.NTSRepositoryComboBox = Nothing
+        Me.xx_forn.NTSRepositoryItemCheck = Nothing
+        Me.xx_forn.NTSRepositoryItemMemo = Nothing
+        Me.xx_forn.NTSRepositoryItemText = Nothing
         Me.xx_forn.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_forn.OptionsFilter.AllowFilter = False
         Me.xx_forn.Visible = True
@@ -218,10 +218,10 @@ Partial Class FRMDKKONS
         Me.ar_rrfence.FieldName = "ar_rrfence"
         Me.ar_rrfence.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.ar_rrfence.Name = "ar_rrfence"
-        Me.ar_rrfence.SOLNONEXRepositoryComboBox = Nothing
-        Me.ar_rrfence.SOLNONEXRepositoryItemCheck = Nothing
-        Me.ar_rrfence.SOLNONEXRepositoryItemMemo = Nothing
-        Me.ar_rrfence.SOLNONEXRepositoryItemText = Nothing
+        Me.ar_rrfence.NTSRepositoryComboBox = Nothing
+        Me.ar_rrfence.NTSRepositoryItemCheck = Nothing
+        Me.ar_rrfence.NTSRepositoryItemMemo = Nothing
+        Me.ar_rrfence.NTSRepositoryItemText = Nothing
         Me.ar_rrfence.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.ar_rrfence.OptionsFilter.AllowFilter = False
         Me.ar_rrfence.Visible = True
@@ -234,10 +234,10 @@ Partial Class FRMDKKONS
         Me.xx_polriord.FieldName = "xx_polriord"
         Me.xx_polriord.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_polriord.Name = "xx_polriord"
-        Me.xx_polriord.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_polriord.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_polriord.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_polriord.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_polriord.NTSRepositoryComboBox = Nothing
+        Me.xx_polriord.NTSRepositoryItemCheck = Nothing
+        Me.xx_polriord.NTSRepositoryItemMemo = Nothing
+        Me.xx_polriord.NTSRepositoryItemText = Nothing
         Me.xx_polriord.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_polriord.OptionsFilter.AllowFilter = False
         Me.xx_polriord.Visible = True
@@ -264,16 +264,16 @@ Partial Class FRMDKKONS
         Me.pnArticoliTop.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnArticoliTop.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnArticoliTop.Name = "pnArticoliTop"
-        Me.pnArticoliTop.SOLNONEXActiveTrasparency = True
+        Me.pnArticoliTop.NTSActiveTrasparency = True
         Me.pnArticoliTop.Size = New System.Drawing.Size(783, 66)
         Me.pnArticoliTop.TabIndex = 0
-        Me.pnArticoliTop.Text = "SolnonexPanel1"
+        Me.pnArticoliTop.Text = "NtsPanel1"
         'cmdArtiFiltroCorr
         Me.cmdArtiFiltroCorr.ImagePath = ""
         Me.cmdArtiFiltroCorr.ImageText = ""
         Me.cmdArtiFiltroCorr.Location = New System.Drawing.Point(306, 5)
         Me.cmdArtiFiltroCorr.Name = "cmdArtiFiltroCorr"
-        Me.cmdArtiFiltroCorr.SOLNONEXContextMenu = Nothing
+        Me.cmdArtiFiltroCorr.NTSContextMenu = Nothing
         Me.cmdArtiFiltroCorr.Size = New System.Drawing.Size(63, 23)
         Me.cmdArtiFiltroCorr.TabIndex = 55
         Me.cmdArtiFiltroCorr.Text = "Filtro corr."
@@ -282,7 +282,7 @@ Partial Class FRMDKKONS
         Me.lbArtiVisualizza.BackColor = System.Drawing.Color.Transparent
         Me.lbArtiVisualizza.Location = New System.Drawing.Point(274, 26)
         Me.lbArtiVisualizza.Name = "lbArtiVisualizza"
-        Me.lbArtiVisualizza.SOLNONEXDbField = ""
+        Me.lbArtiVisualizza.NTSDbField = ""
         Me.lbArtiVisualizza.Size = New System.Drawing.Size(56, 13)
         Me.lbArtiVisualizza.TabIndex = 54
         Me.lbArtiVisualizza.Text = "Visualizza:"
@@ -294,7 +294,7 @@ Partial Class FRMDKKONS
         Me.cbTestEsist.DisplayMember = ""
         Me.cbTestEsist.Location = New System.Drawing.Point(274, 41)
         Me.cbTestEsist.Name = "cbTestEsist"
-        Me.cbTestEsist.SOLNONEXDbField = ""
+        Me.cbTestEsist.NTSDbField = ""
         Me.cbTestEsist.Properties.AutoHeight = False
         Me.cbTestEsist.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.cbTestEsist.Properties.DropDownRows = 30
@@ -308,7 +308,7 @@ Partial Class FRMDKKONS
         Me.cmdArticoAggiorna.ImageText = ""
         Me.cmdArticoAggiorna.Location = New System.Drawing.Point(556, 34)
         Me.cmdArticoAggiorna.Name = "cmdArticoAggiorna"
-        Me.cmdArticoAggiorna.SOLNONEXContextMenu = Nothing
+        Me.cmdArticoAggiorna.NTSContextMenu = Nothing
         Me.cmdArticoAggiorna.Size = New System.Drawing.Size(113, 23)
         Me.cmdArticoAggiorna.TabIndex = 52
         Me.cmdArticoAggiorna.Text = "Ricarica griglia"
@@ -326,18 +326,18 @@ Partial Class FRMDKKONS
         Me.pnArtiMagaz.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnArtiMagaz.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnArtiMagaz.Name = "pnArtiMagaz"
-        Me.pnArtiMagaz.SOLNONEXActiveTrasparency = True
+        Me.pnArtiMagaz.NTSActiveTrasparency = True
         Me.pnArtiMagaz.Size = New System.Drawing.Size(196, 60)
         Me.pnArtiMagaz.TabIndex = 51
-        Me.pnArtiMagaz.Text = "SolnonexPanel1"
+        Me.pnArtiMagaz.Text = "NtsPanel1"
         'edMagazSolo
         Me.edMagazSolo.Cursor = System.Windows.Forms.Cursors.Default
         Me.edMagazSolo.EditValue = ""
         Me.edMagazSolo.Location = New System.Drawing.Point(55, 38)
         Me.edMagazSolo.Name = "edMagazSolo"
-        Me.edMagazSolo.SOLNONEXDbField = ""
-        Me.edMagazSolo.SOLNONEXForzaVisZoom = False
-        Me.edMagazSolo.SOLNONEXOldValue = ""
+        Me.edMagazSolo.NTSDbField = ""
+        Me.edMagazSolo.NTSForzaVisZoom = False
+        Me.edMagazSolo.NTSOldValue = ""
         Me.edMagazSolo.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
         Me.edMagazSolo.Properties.AppearanceDisabled.Options.UseForeColor = True
         Me.edMagazSolo.Properties.AutoHeight = False
@@ -350,7 +350,7 @@ Partial Class FRMDKKONS
         Me.opMagazSolo.Cursor = System.Windows.Forms.Cursors.Hand
         Me.opMagazSolo.Location = New System.Drawing.Point(5, 38)
         Me.opMagazSolo.Name = "opMagazSolo"
-        Me.opMagazSolo.SOLNONEXCheckValue = "S"
+        Me.opMagazSolo.NTSCheckValue = "S"
         Me.opMagazSolo.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.opMagazSolo.Properties.Appearance.Options.UseBackColor = True
         Me.opMagazSolo.Properties.AutoHeight = False
@@ -362,7 +362,7 @@ Partial Class FRMDKKONS
         Me.opMagazTutti.Cursor = System.Windows.Forms.Cursors.Hand
         Me.opMagazTutti.Location = New System.Drawing.Point(5, 21)
         Me.opMagazTutti.Name = "opMagazTutti"
-        Me.opMagazTutti.SOLNONEXCheckValue = "S"
+        Me.opMagazTutti.NTSCheckValue = "S"
         Me.opMagazTutti.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.opMagazTutti.Properties.Appearance.Options.UseBackColor = True
         Me.opMagazTutti.Properties.AutoHeight = False
@@ -375,7 +375,7 @@ Partial Class FRMDKKONS
         Me.opMagazIgnora.EditValue = True
         Me.opMagazIgnora.Location = New System.Drawing.Point(5, 4)
         Me.opMagazIgnora.Name = "opMagazIgnora"
-        Me.opMagazIgnora.SOLNONEXCheckValue = "S"
+        Me.opMagazIgnora.NTSCheckValue = "S"
         Me.opMagazIgnora.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.opMagazIgnora.Properties.Appearance.Options.UseBackColor = True
         Me.opMagazIgnora.Properties.AutoHeight = False
@@ -388,7 +388,7 @@ Partial Class FRMDKKONS
         Me.lbArtiSoloMagaz.BackColor = System.Drawing.Color.Transparent
         Me.lbArtiSoloMagaz.Location = New System.Drawing.Point(5, 11)
         Me.lbArtiSoloMagaz.Name = "lbArtiSoloMagaz"
-        Me.lbArtiSoloMagaz.SOLNONEXDbField = ""
+        Me.lbArtiSoloMagaz.NTSDbField = ""
         Me.lbArtiSoloMagaz.Size = New System.Drawing.Size(61, 13)
         Me.lbArtiSoloMagaz.TabIndex = 50
         Me.lbArtiSoloMagaz.Text = "Magazzino:"
@@ -400,7 +400,7 @@ Partial Class FRMDKKONS
         Me.lbArticoli.Font = New System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbArticoli.Location = New System.Drawing.Point(9, 8)
         Me.lbArticoli.Name = "lbArticoli"
-        Me.lbArticoli.SOLNONEXDbField = ""
+        Me.lbArticoli.NTSDbField = ""
         Me.lbArticoli.Size = New System.Drawing.Size(68, 16)
         Me.lbArticoli.TabIndex = 49
         Me.lbArticoli.Text = "ARTICOLI"
@@ -412,7 +412,7 @@ Partial Class FRMDKKONS
         Me.lbArtiPosiz.BackColor = System.Drawing.Color.Transparent
         Me.lbArtiPosiz.Location = New System.Drawing.Point(445, 10)
         Me.lbArtiPosiz.Name = "lbArtiPosiz"
-        Me.lbArtiPosiz.SOLNONEXDbField = ""
+        Me.lbArtiPosiz.NTSDbField = ""
         Me.lbArtiPosiz.Size = New System.Drawing.Size(37, 13)
         Me.lbArtiPosiz.TabIndex = 47
         Me.lbArtiPosiz.Text = "0/0"
@@ -424,7 +424,7 @@ Partial Class FRMDKKONS
         Me.cmdArtiSucc.ImageText = ""
         Me.cmdArtiSucc.Location = New System.Drawing.Point(481, 5)
         Me.cmdArtiSucc.Name = "cmdArtiSucc"
-        Me.cmdArtiSucc.SOLNONEXContextMenu = Nothing
+        Me.cmdArtiSucc.NTSContextMenu = Nothing
         Me.cmdArtiSucc.Size = New System.Drawing.Size(69, 23)
         Me.cmdArtiSucc.TabIndex = 37
         Me.cmdArtiSucc.Text = "Successivo"
@@ -433,7 +433,7 @@ Partial Class FRMDKKONS
         Me.cmdArtiPrec.ImageText = ""
         Me.cmdArtiPrec.Location = New System.Drawing.Point(375, 5)
         Me.cmdArtiPrec.Name = "cmdArtiPrec"
-        Me.cmdArtiPrec.SOLNONEXContextMenu = Nothing
+        Me.cmdArtiPrec.NTSContextMenu = Nothing
         Me.cmdArtiPrec.Size = New System.Drawing.Size(71, 23)
         Me.cmdArtiPrec.TabIndex = 36
         Me.cmdArtiPrec.Text = "Precedente"
@@ -442,17 +442,17 @@ Partial Class FRMDKKONS
         Me.cmdArtiSelez.ImageText = ""
         Me.cmdArtiSelez.Location = New System.Drawing.Point(556, 5)
         Me.cmdArtiSelez.Name = "cmdArtiSelez"
-        Me.cmdArtiSelez.SOLNONEXContextMenu = Nothing
+        Me.cmdArtiSelez.NTSContextMenu = Nothing
         Me.cmdArtiSelez.Size = New System.Drawing.Size(113, 23)
         Me.cmdArtiSelez.TabIndex = 35
         Me.cmdArtiSelez.Text = "Seleziona"
-        'SOLNONEXTabpageA
-        Me.SOLNONEXTabpageA.AllowDrop = True
-        Me.SOLNONEXTabpageA.Controls.Add(Me.pnDatiA)
-        Me.SOLNONEXTabpageA.Enable = True
-        Me.SOLNONEXTabpageA.Name = "SOLNONEXTabpageA"
-        Me.SOLNONEXTabpageA.Size = New System.Drawing.Size(783, 220)
-        Me.SOLNONEXTabpageA.Text = "Dati - &A"
+        'NTSTabpageA
+        Me.NTSTabpageA.AllowDrop = True
+        Me.NTSTabpageA.Controls.Add(Me.pnDatiA)
+        Me.NTSTabpageA.Enable = True
+        Me.NTSTabpageA.Name = "NTSTabpageA"
+        Me.NTSTabpageA.Size = New System.Drawing.Size(783, 220)
+        Me.NTSTabpageA.Text = "Dati - &A"
         'pnDatiA
         Me.pnDatiA.AllowDrop = True
         Me.pnDatiA.Appearance.BackColor = System.Drawing.Color.Transparent
@@ -465,10 +465,10 @@ Partial Class FRMDKKONS
         Me.pnDatiA.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnDatiA.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnDatiA.Name = "pnDatiA"
-        Me.pnDatiA.SOLNONEXActiveTrasparency = True
+        Me.pnDatiA.NTSActiveTrasparency = True
         Me.pnDatiA.Size = New System.Drawing.Size(783, 220)
         Me.pnDatiA.TabIndex = 1
-        Me.pnDatiA.Text = "SolnonexPanel1"
+        Me.pnDatiA.Text = "NtsPanel1"
         'pnAgenda
         Me.pnAgenda.AllowDrop = True
         Me.pnAgenda.Appearance.BackColor = System.Drawing.Color.Transparent
@@ -481,17 +481,17 @@ Partial Class FRMDKKONS
         Me.pnAgenda.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnAgenda.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnAgenda.Name = "pnAgenda"
-        Me.pnAgenda.SOLNONEXActiveTrasparency = True
+        Me.pnAgenda.NTSActiveTrasparency = True
         Me.pnAgenda.Size = New System.Drawing.Size(783, 220)
         Me.pnAgenda.TabIndex = 1
         Me.pnAgenda.Text = "Agenda"
-        'SOLNONEXTabpageB
-        Me.SOLNONEXTabpageB.AllowDrop = True
-        Me.SOLNONEXTabpageB.Controls.Add(Me.pnDatiB)
-        Me.SOLNONEXTabpageB.Enable = True
-        Me.SOLNONEXTabpageB.Name = "SOLNONEXTabpageB"
-        Me.SOLNONEXTabpageB.Size = New System.Drawing.Size(783, 220)
-        Me.SOLNONEXTabpageB.Text = "Dati - &B"
+        'NTSTabpageB
+        Me.NTSTabpageB.AllowDrop = True
+        Me.NTSTabpageB.Controls.Add(Me.pnDatiB)
+        Me.NTSTabpageB.Enable = True
+        Me.NTSTabpageB.Name = "NTSTabpageB"
+        Me.NTSTabpageB.Size = New System.Drawing.Size(783, 220)
+        Me.NTSTabpageB.Text = "Dati - &B"
         'pnDatiB
         Me.pnDatiB.AllowDrop = True
         Me.pnDatiB.Appearance.BackColor = System.Drawing.Color.Transparent
@@ -504,7 +504,7 @@ Partial Class FRMDKKONS
         Me.pnDatiB.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnDatiB.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnDatiB.Name = "pnDatiB"
-        Me.pnDatiB.SOLNONEXActiveTrasparency = True
+        Me.pnDatiB.NTSActiveTrasparency = True
         Me.pnDatiB.Size = New System.Drawing.Size(783, 220)
         Me.pnDatiB.TabIndex = 0
         Me.pnDatiB.Text = "Mail"
@@ -520,7 +520,7 @@ Partial Class FRMDKKONS
         Me.pnPosta.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnPosta.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnPosta.Name = "pnPosta"
-        Me.pnPosta.SOLNONEXActiveTrasparency = True
+        Me.pnPosta.NTSActiveTrasparency = True
         Me.pnPosta.Size = New System.Drawing.Size(783, 220)
         Me.pnPosta.TabIndex = 2
         Me.pnPosta.Text = "Posta"
@@ -529,21 +529,21 @@ Partial Class FRMDKKONS
         Me.ceXxcmai.Location = New System.Drawing.Point(0, 0)
         Me.ceXxcmai.MinimumSize = New System.Drawing.Size(770, 483)
         Me.ceXxcmai.Name = "ceXxcmai"
-        Me.ceXxcmai.SOLNONEXMenuContextCartella = Nothing
-        Me.ceXxcmai.SOLNONEXMenuContextEmail = Nothing
+        Me.ceXxcmai.NTSMenuContextCartella = Nothing
+        Me.ceXxcmai.NTSMenuContextEmail = Nothing
         Me.ceXxcmai.Size = New System.Drawing.Size(783, 483)
         Me.ceXxcmai.strDittaInUso = ""
         Me.ceXxcmai.strNomeCampo = ""
         Me.ceXxcmai.TabIndex = 0
         Me.ceXxcmai.ttController = Nothing
         Me.ceXxcmai.xxi_testo = Nothing
-        'SOLNONEXTabPageC
-        Me.SOLNONEXTabPageC.AllowDrop = True
-        Me.SOLNONEXTabPageC.Controls.Add(Me.pnDatiC)
-        Me.SOLNONEXTabPageC.Enable = True
-        Me.SOLNONEXTabPageC.Name = "SOLNONEXTabPageC"
-        Me.SOLNONEXTabPageC.Size = New System.Drawing.Size(783, 220)
-        Me.SOLNONEXTabPageC.Text = "Dati - &C"
+        'NTSTabPageC
+        Me.NTSTabPageC.AllowDrop = True
+        Me.NTSTabPageC.Controls.Add(Me.pnDatiC)
+        Me.NTSTabPageC.Enable = True
+        Me.NTSTabPageC.Name = "NTSTabPageC"
+        Me.NTSTabPageC.Size = New System.Drawing.Size(783, 220)
+        Me.NTSTabPageC.Text = "Dati - &C"
         'pnDatiC
         Me.pnDatiC.AllowDrop = True
         Me.pnDatiC.Appearance.BackColor = System.Drawing.Color.Transparent
@@ -556,10 +556,10 @@ Partial Class FRMDKKONS
         Me.pnDatiC.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnDatiC.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnDatiC.Name = "pnDatiC"
-        Me.pnDatiC.SOLNONEXActiveTrasparency = True
+        Me.pnDatiC.NTSActiveTrasparency = True
         Me.pnDatiC.Size = New System.Drawing.Size(783, 220)
         Me.pnDatiC.TabIndex = 2
-        Me.pnDatiC.Text = "SolnonexPanel2"
+        Me.pnDatiC.Text = "NtsPanel2"
         'pnOfferte
         Me.pnOfferte.AllowDrop = True
         Me.pnOfferte.Appearance.BackColor = System.Drawing.Color.Transparent
@@ -573,7 +573,7 @@ Partial Class FRMDKKONS
         Me.pnOfferte.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnOfferte.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnOfferte.Name = "pnOfferte"
-        Me.pnOfferte.SOLNONEXActiveTrasparency = True
+        Me.pnOfferte.NTSActiveTrasparency = True
         Me.pnOfferte.Size = New System.Drawing.Size(783, 220)
         Me.pnOfferte.TabIndex = 2
         Me.pnOfferte.Text = "Offerte"
@@ -589,10 +589,10 @@ Partial Class FRMDKKONS
         Me.pnOfferteBottom.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnOfferteBottom.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnOfferteBottom.Name = "pnOfferteBottom"
-        Me.pnOfferteBottom.SOLNONEXActiveTrasparency = True
+        Me.pnOfferteBottom.NTSActiveTrasparency = True
         Me.pnOfferteBottom.Size = New System.Drawing.Size(783, 185)
         Me.pnOfferteBottom.TabIndex = 1
-        Me.pnOfferteBottom.Text = "SolnonexPanel2"
+        Me.pnOfferteBottom.Text = "NtsPanel2"
         'grOff
         Me.grOff.Dock = System.Windows.Forms.DockStyle.Fill
         Me.grOff.EmbeddedNavigator.Name = ""

@@ -14,10 +14,10 @@ Partial Public Class FRMDKKONS_F
         Me.lc_daquant.FieldName = "lc_daquant"
         Me.lc_daquant.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.lc_daquant.Name = "lc_daquant"
-        Me.lc_daquant.SOLNONEXRepositoryComboBox = Nothing
-        Me.lc_daquant.SOLNONEXRepositoryItemCheck = Nothing
-        Me.lc_daquant.SOLNONEXRepositoryItemMemo = Nothing
-        Me.lc_daquant.SOLNONEXRepositoryItemText = Nothing
+        Me.lc_daquant.NTSRepositoryComboBox = Nothing
+        Me.lc_daquant.NTSRepositoryItemCheck = Nothing
+        Me.lc_daquant.NTSRepositoryItemMemo = Nothing
+        Me.lc_daquant.NTSRepositoryItemText = Nothing
         Me.lc_daquant.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.lc_daquant.OptionsFilter.AllowFilter = False
         Me.lc_daquant.Visible = True
@@ -33,10 +33,10 @@ Partial Public Class FRMDKKONS_F
         Me.lc_aquant.FieldName = "lc_aquant"
         Me.lc_aquant.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.lc_aquant.Name = "lc_aquant"
-        Me.lc_aquant.SOLNONEXRepositoryComboBox = Nothing
-        Me.lc_aquant.SOLNONEXRepositoryItemCheck = Nothing
-        Me.lc_aquant.SOLNONEXRepositoryItemMemo = Nothing
-        Me.lc_aquant.SOLNONEXRepositoryItemText = Nothing
+        Me.lc_aquant.NTSRepositoryComboBox = Nothing
+        Me.lc_aquant.NTSRepositoryItemCheck = Nothing
+        Me.lc_aquant.NTSRepositoryItemMemo = Nothing
+        Me.lc_aquant.NTSRepositoryItemText = Nothing
         Me.lc_aquant.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.lc_aquant.OptionsFilter.AllowFilter = False
         Me.lc_aquant.Visible = True
@@ -52,10 +52,10 @@ Partial Public Class FRMDKKONS_F
         Me.lc_datagg.FieldName = "lc_datagg"
         Me.lc_datagg.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.lc_datagg.Name = "lc_datagg"
-        Me.lc_datagg.SOLNONEXRepositoryComboBox = Nothing
-        Me.lc_datagg.SOLNONEXRepositoryItemCheck = Nothing
-        Me.lc_datagg.SOLNONEXRepositoryItemMemo = Nothing
-        Me.lc_datagg.SOLNONEXRepositoryItemText = Nothing
+        Me.lc_datagg.NTSRepositoryComboBox = Nothing
+        Me.lc_datagg.NTSRepositoryItemCheck = Nothing
+        Me.lc_datagg.NTSRepositoryItemMemo = Nothing
+        Me.lc_datagg.NTSRepositoryItemText = Nothing
         Me.lc_datagg.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.lc_datagg.OptionsFilter.AllowFilter = False
         Me.lc_datagg.Visible = True
@@ -71,10 +71,10 @@ Partial Public Class FRMDKKONS_F
         Me.lc_datscad.FieldName = "lc_datscad"
         Me.lc_datscad.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.lc_datscad.Name = "lc_datscad"
-        Me.lc_datscad.SOLNONEXRepositoryComboBox = Nothing
-        Me.lc_datscad.SOLNONEXRepositoryItemCheck = Nothing
-        Me.lc_datscad.SOLNONEXRepositoryItemMemo = Nothing
-        Me.lc_datscad.SOLNONEXRepositoryItemText = Nothing
+        Me.lc_datscad.NTSRepositoryComboBox = Nothing
+        Me.lc_datscad.NTSRepositoryItemCheck = Nothing
+        Me.lc_datscad.NTSRepositoryItemMemo = Nothing
+        Me.lc_datscad.NTSRepositoryItemText = Nothing
         Me.lc_datscad.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.lc_datscad.OptionsFilter.AllowFilter = False
         Me.lc_datscad.Visible = True
@@ -90,10 +90,10 @@ Partial Public Class FRMDKKONS_F
         Me.lc_codtpro.FieldName = "lc_codtpro"
         Me.lc_codtpro.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.lc_codtpro.Name = "lc_codtpro"
-        Me.lc_codtpro.SOLNONEXRepositoryComboBox = Nothing
-        Me.lc_codtpro.SOLNONEXRepositoryItemCheck = Nothing
-        Me.lc_codtpro.SOLNONEXRepositoryItemMemo = Nothing
-        Me.lc_codtpro.SOLNONEXRepositoryItemText = Nothing
+        Me.lc_codtpro.NTSRepositoryComboBox = Nothing
+        Me.lc_codtpro.NTSRepositoryItemCheck = Nothing
+        Me.lc_codtpro.NTSRepositoryItemMemo = Nothing
+        Me.lc_codtpro.NTSRepositoryItemText = Nothing
         Me.lc_codtpro.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.lc_codtpro.OptionsFilter.AllowFilter = False
         Me.lc_codtpro.Visible = True
@@ -109,10 +109,10 @@ Partial Public Class FRMDKKONS_F
         Me.xx_listtpro.FieldName = "xx_listtpro"
         Me.xx_listtpro.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_listtpro.Name = "xx_listtpro"
-        Me.xx_listtpro.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_listtpro.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_listtpro.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_listtpro.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_listtpro.NTSRepositoryComboBox = Nothing
+        Me.xx_listtpro.NTSRepositoryItemCheck = Nothing
+        Me.xx_listtpro.NTSRepositoryItemMemo = Nothing
+        Me.xx_listtpro.NTSRepositoryItemText = Nothing
         Me.xx_listtpro.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_listtpro.OptionsFilter.AllowFilter = False
         Me.xx_listtpro.Visible = True
@@ -128,10 +128,10 @@ Partial Public Class FRMDKKONS_F
         Me.lc_netto.FieldName = "lc_netto"
         Me.lc_netto.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.lc_netto.Name = "lc_netto"
-        Me.lc_netto.SOLNONEXRepositoryComboBox = Nothing
-        Me.lc_netto.SOLNONEXRepositoryItemCheck = Nothing
-        Me.lc_netto.SOLNONEXRepositoryItemMemo = Nothing
-        Me.lc_netto.SOLNONEXRepositoryItemText = Nothing
+        Me.lc_netto.NTSRepositoryComboBox = Nothing
+        Me.lc_netto.NTSRepositoryItemCheck = Nothing
+        Me.lc_netto.NTSRepositoryItemMemo = Nothing
+        Me.lc_netto.NTSRepositoryItemText = Nothing
         Me.lc_netto.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.lc_netto.OptionsFilter.AllowFilter = False
         Me.lc_netto.Visible = True
@@ -155,10 +155,10 @@ Partial Public Class FRMDKKONS_F
         Me.pnListTop.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnListTop.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnListTop.Name = "pnListTop"
-        Me.pnListTop.SOLNONEXActiveTrasparency = True
+        Me.pnListTop.NTSActiveTrasparency = True
         Me.pnListTop.Size = New System.Drawing.Size(783, 35)
         Me.pnListTop.TabIndex = 0
-        Me.pnListTop.Text = "SolnonexPanel1"
+        Me.pnListTop.Text = "NtsPanel1"
         '
         'cmdRicarica6
         '
@@ -184,7 +184,7 @@ Partial Public Class FRMDKKONS_F
         Me.lbListPosiz.BackColor = System.Drawing.Color.Transparent
         Me.lbListPosiz.Location = New System.Drawing.Point(147, 11)
         Me.lbListPosiz.Name = "lbListPosiz"
-        Me.lbListPosiz.SOLNONEXDbField = ""
+        Me.lbListPosiz.NTSDbField = ""
         Me.lbListPosiz.Size = New System.Drawing.Size(37, 13)
         Me.lbListPosiz.TabIndex = 47
         Me.lbListPosiz.Text = "0/0"
@@ -219,14 +219,14 @@ Partial Public Class FRMDKKONS_F
         Me.cmdListSelez.TabIndex = 35
         Me.cmdListSelez.Text = "Seleziona"
         '
-        'SolnonexTabPage7
+        'NtsTabPage7
         '
-        Me.SolnonexTabPage7.AllowDrop = True
-        Me.SolnonexTabPage7.Controls.Add(Me.pnDati9)
-        Me.SolnonexTabPage7.Enable = True
-        Me.SolnonexTabPage7.Name = "SolnonexTabPage7"
-        Me.SolnonexTabPage7.Size = New System.Drawing.Size(783, 340)
-        Me.SolnonexTabPage7.Text = "Dati - &7"
+        Me.NtsTabPage7.AllowDrop = True
+        Me.NtsTabPage7.Controls.Add(Me.pnDati9)
+        Me.NtsTabPage7.Enable = True
+        Me.NtsTabPage7.Name = "NtsTabPage7"
+        Me.NtsTabPage7.Size = New System.Drawing.Size(783, 340)
+        Me.NtsTabPage7.Text = "Dati - &7"
         '
         'pnDati9
         '
@@ -241,10 +241,10 @@ Partial Public Class FRMDKKONS_F
         Me.pnDati9.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnDati9.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnDati9.Name = "pnDati9"
-        Me.pnDati9.SOLNONEXActiveTrasparency = True
+        Me.pnDati9.NTSActiveTrasparency = True
         Me.pnDati9.Size = New System.Drawing.Size(783, 340)
         Me.pnDati9.TabIndex = 0
-        Me.pnDati9.Text = "SolnonexPanel4"
+        Me.pnDati9.Text = "NtsPanel4"
         '
         'pnSconti
         '
@@ -260,7 +260,7 @@ Partial Public Class FRMDKKONS_F
         Me.pnSconti.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnSconti.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnSconti.Name = "pnSconti"
-        Me.pnSconti.SOLNONEXActiveTrasparency = True
+        Me.pnSconti.NTSActiveTrasparency = True
         Me.pnSconti.Size = New System.Drawing.Size(783, 340)
         Me.pnSconti.TabIndex = 7
         Me.pnSconti.Text = "Sconti"
@@ -278,10 +278,10 @@ Partial Public Class FRMDKKONS_F
         Me.pnScoBottom.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnScoBottom.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnScoBottom.Name = "pnScoBottom"
-        Me.pnScoBottom.SOLNONEXActiveTrasparency = True
+        Me.pnScoBottom.NTSActiveTrasparency = True
         Me.pnScoBottom.Size = New System.Drawing.Size(783, 305)
         Me.pnScoBottom.TabIndex = 1
-        Me.pnScoBottom.Text = "SolnonexPanel2"
+        Me.pnScoBottom.Text = "NtsPanel2"
         '
         'grSco
         '
@@ -303,10 +303,10 @@ Partial Public Class FRMDKKONS_F
         Me.grvSco.GroupFooterShowMode = DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode.Hidden
         Me.grvSco.MinRowHeight = 14
         Me.grvSco.Name = "grvSco"
-        Me.grvSco.SOLNONEXAllowDelete = True
-        Me.grvSco.SOLNONEXAllowInsert = True
-        Me.grvSco.SOLNONEXAllowUpdate = True
-        Me.grvSco.SOLNONEXMenuContext = Nothing
+        Me.grvSco.NTSAllowDelete = True
+        Me.grvSco.NTSAllowInsert = True
+        Me.grvSco.NTSAllowUpdate = True
+        Me.grvSco.NTSMenuContext = Nothing
         Me.grvSco.OptionsCustomization.AllowRowSizing = True
         Me.grvSco.OptionsFilter.AllowFilterEditor = False
         Me.grvSco.OptionsNavigation.EnterMoveNextColumn = True
@@ -328,10 +328,10 @@ Partial Public Class FRMDKKONS_F
         Me.so_conto.FieldName = "so_conto"
         Me.so_conto.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.so_conto.Name = "so_conto"
-        Me.so_conto.SOLNONEXRepositoryComboBox = Nothing
-        Me.so_conto.SOLNONEXRepositoryItemCheck = Nothing
-        Me.so_conto.SOLNONEXRepositoryItemMemo = Nothing
-        Me.so_conto.SOLNONEXRepositoryItemText = Nothing
+        Me.so_conto.NTSRepositoryComboBox = Nothing
+        Me.so_conto.NTSRepositoryItemCheck = Nothing
+        Me.so_conto.NTSRepositoryItemMemo = Nothing
+        Me.so_conto.NTSRepositoryItemText = Nothing
         Me.so_conto.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.so_conto.OptionsFilter.AllowFilter = False
         Me.so_conto.Visible = True
@@ -347,10 +347,10 @@ Partial Public Class FRMDKKONS_F
         Me.xx_sconconto.FieldName = "xx_sconconto"
         Me.xx_sconconto.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_sconconto.Name = "xx_sconconto"
-        Me.xx_sconconto.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_sconconto.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_sconconto.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_sconconto.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_sconconto.NTSRepositoryComboBox = Nothing
+        Me.xx_sconconto.NTSRepositoryItemCheck = Nothing
+        Me.xx_sconconto.NTSRepositoryItemMemo = Nothing
+        Me.xx_sconconto.NTSRepositoryItemText = Nothing
         Me.xx_sconconto.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_sconconto.OptionsFilter.AllowFilter = False
         Me.xx_sconconto.Visible = True
@@ -366,10 +366,10 @@ Partial Public Class FRMDKKONS_F
         Me.so_clscan.FieldName = "so_clscan"
         Me.so_clscan.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.so_clscan.Name = "so_clscan"
-        Me.so_clscan.SOLNONEXRepositoryComboBox = Nothing
-        Me.so_clscan.SOLNONEXRepositoryItemCheck = Nothing
-        Me.so_clscan.SOLNONEXRepositoryItemMemo = Nothing
-        Me.so_clscan.SOLNONEXRepositoryItemText = Nothing
+        Me.so_clscan.NTSRepositoryComboBox = Nothing
+        Me.so_clscan.NTSRepositoryItemCheck = Nothing
+        Me.so_clscan.NTSRepositoryItemMemo = Nothing
+        Me.so_clscan.NTSRepositoryItemText = Nothing
         Me.so_clscan.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.so_clscan.OptionsFilter.AllowFilter = False
         Me.so_clscan.Visible = True
@@ -385,10 +385,10 @@ Partial Public Class FRMDKKONS_F
         Me.xx_sconcscl.FieldName = "xx_sconcscl"
         Me.xx_sconcscl.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_sconcscl.Name = "xx_sconcscl"
-        Me.xx_sconcscl.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_sconcscl.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_sconcscl.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_sconcscl.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_sconcscl.NTSRepositoryComboBox = Nothing
+        Me.xx_sconcscl.NTSRepositoryItemCheck = Nothing
+        Me.xx_sconcscl.NTSRepositoryItemMemo = Nothing
+        Me.xx_sconcscl.NTSRepositoryItemText = Nothing
         Me.xx_sconcscl.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_sconcscl.OptionsFilter.AllowFilter = False
         Me.xx_sconcscl.Visible = True
@@ -404,10 +404,10 @@ Partial Public Class FRMDKKONS_F
         Me.so_clscar.FieldName = "so_clscar"
         Me.so_clscar.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.so_clscar.Name = "so_clscar"
-        Me.so_clscar.SOLNONEXRepositoryComboBox = Nothing
-        Me.so_clscar.SOLNONEXRepositoryItemCheck = Nothing
-        Me.so_clscar.SOLNONEXRepositoryItemMemo = Nothing
-        Me.so_clscar.SOLNONEXRepositoryItemText = Nothing
+        Me.so_clscar.NTSRepositoryComboBox = Nothing
+        Me.so_clscar.NTSRepositoryItemCheck = Nothing
+        Me.so_clscar.NTSRepositoryItemMemo = Nothing
+        Me.so_clscar.NTSRepositoryItemText = Nothing
         Me.so_clscar.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.so_clscar.OptionsFilter.AllowFilter = False
         Me.so_clscar.Visible = True
@@ -423,10 +423,10 @@ Partial Public Class FRMDKKONS_F
         Me.xx_sconcsar.FieldName = "xx_sconcsar"
         Me.xx_sconcsar.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_sconcsar.Name = "xx_sconcsar"
-        Me.xx_sconcsar.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_sconcsar.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_sconcsar.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_sconcsar.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_sconcsar.NTSRepositoryComboBox = Nothing
+        Me.xx_sconcsar.NTSRepositoryItemCheck = Nothing
+        Me.xx_sconcsar.NTSRepositoryItemMemo = Nothing
+        Me.xx_sconcsar.NTSRepositoryItemText = Nothing
         Me.xx_sconcsar.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_sconcsar.OptionsFilter.AllowFilter = False
         Me.xx_sconcsar.Visible = True
@@ -442,10 +442,10 @@ Partial Public Class FRMDKKONS_F
         Me.so_codart.FieldName = "so_codart"
         Me.so_codart.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.so_codart.Name = "so_codart"
-        Me.so_codart.SOLNONEXRepositoryComboBox = Nothing
-        Me.so_codart.SOLNONEXRepositoryItemCheck = Nothing
-        Me.so_codart.SOLNONEXRepositoryItemMemo = Nothing
-        Me.so_codart.SOLNONEXRepositoryItemText = Nothing
+        Me.so_codart.NTSRepositoryComboBox = Nothing
+        Me.so_codart.NTSRepositoryItemCheck = Nothing
+        Me.so_codart.NTSRepositoryItemMemo = Nothing
+        Me.so_codart.NTSRepositoryItemText = Nothing
         Me.so_codart.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.so_codart.OptionsFilter.AllowFilter = False
         Me.so_codart.Visible = True
@@ -461,10 +461,10 @@ Partial Public Class FRMDKKONS_F
         Me.so_fase.FieldName = "so_fase"
         Me.so_fase.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.so_fase.Name = "so_fase"
-        Me.so_fase.SOLNONEXRepositoryComboBox = Nothing
-        Me.so_fase.SOLNONEXRepositoryItemCheck = Nothing
-        Me.so_fase.SOLNONEXRepositoryItemMemo = Nothing
-        Me.so_fase.SOLNONEXRepositoryItemText = Nothing
+        Me.so_fase.NTSRepositoryComboBox = Nothing
+        Me.so_fase.NTSRepositoryItemCheck = Nothing
+        Me.so_fase.NTSRepositoryItemMemo = Nothing
+        Me.so_fase.NTSRepositoryItemText = Nothing
         Me.so_fase.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.so_fase.OptionsFilter.AllowFilter = False
         Me.so_fase.Visible = True
@@ -480,10 +480,10 @@ Partial Public Class FRMDKKONS_F
         Me.xx_sconcodart.FieldName = "xx_sconcodart"
         Me.xx_sconcodart.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_sconcodart.Name = "xx_sconcodart"
-        Me.xx_sconcodart.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_sconcodart.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_sconcodart.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_sconcodart.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_sconcodart.NTSRepositoryComboBox = Nothing
+        Me.xx_sconcodart.NTSRepositoryItemCheck = Nothing
+        Me.xx_sconcodart.NTSRepositoryItemMemo = Nothing
+        Me.xx_sconcodart.NTSRepositoryItemText = Nothing
         Me.xx_sconcodart.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_sconcodart.OptionsFilter.AllowFilter = False
         Me.xx_sconcodart.Visible = True
@@ -499,10 +499,10 @@ Partial Public Class FRMDKKONS_F
         Me.xx_scondesfase.FieldName = "xx_scondesfase"
         Me.xx_scondesfase.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_scondesfase.Name = "xx_scondesfase"
-        Me.xx_scondesfase.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_scondesfase.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_scondesfase.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_scondesfase.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_scondesfase.NTSRepositoryComboBox = Nothing
+        Me.xx_scondesfase.NTSRepositoryItemCheck = Nothing
+        Me.xx_scondesfase.NTSRepositoryItemMemo = Nothing
+        Me.xx_scondesfase.NTSRepositoryItemText = Nothing
         Me.xx_scondesfase.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.xx_scondesfase.OptionsFilter.AllowFilter = False
         Me.xx_scondesfase.Visible = True
@@ -518,10 +518,10 @@ Partial Public Class FRMDKKONS_F
         Me.so_scont1.FieldName = "so_scont1"
         Me.so_scont1.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.so_scont1.Name = "so_scont1"
-        Me.so_scont1.SOLNONEXRepositoryComboBox = Nothing
-        Me.so_scont1.SOLNONEXRepositoryItemCheck = Nothing
-        Me.so_scont1.SOLNONEXRepositoryItemMemo = Nothing
-        Me.so_scont1.SOLNONEXRepositoryItemText = Nothing
+        Me.so_scont1.NTSRepositoryComboBox = Nothing
+        Me.so_scont1.NTSRepositoryItemCheck = Nothing
+        Me.so_scont1.NTSRepositoryItemMemo = Nothing
+        Me.so_scont1.NTSRepositoryItemText = Nothing
         Me.so_scont1.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.so_scont1.OptionsFilter.AllowFilter = False
         Me.so_scont1.Visible = True
@@ -537,10 +537,10 @@ Partial Public Class FRMDKKONS_F
         Me.so_scont2.FieldName = "so_scont2"
         Me.so_scont2.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.so_scont2.Name = "so_scont2"
-        Me.so_scont2.SOLNONEXRepositoryComboBox = Nothing
-        Me.so_scont2.SOLNONEXRepositoryItemCheck = Nothing
-        Me.so_scont2.SOLNONEXRepositoryItemMemo = Nothing
-        Me.so_scont2.SOLNONEXRepositoryItemText = Nothing
+        Me.so_scont2.NTSRepositoryComboBox = Nothing
+        Me.so_scont2.NTSRepositoryItemCheck = Nothing
+        Me.so_scont2.NTSRepositoryItemMemo = Nothing
+        Me.so_scont2.NTSRepositoryItemText = Nothing
         Me.so_scont2.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.so_scont2.OptionsFilter.AllowFilter = False
         Me.so_scont2.Visible = True
@@ -556,10 +556,10 @@ Partial Public Class FRMDKKONS_F
         Me.so_daquant.FieldName = "so_daquant"
         Me.so_daquant.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.so_daquant.Name = "so_daquant"
-        Me.so_daquant.SOLNONEXRepositoryComboBox = Nothing
-        Me.so_daquant.SOLNONEXRepositoryItemCheck = Nothing
-        Me.so_daquant.SOLNONEXRepositoryItemMemo = Nothing
-        Me.so_daquant.SOLNONEXRepositoryItemText = Nothing
+        Me.so_daquant.NTSRepositoryComboBox = Nothing
+        Me.so_daquant.NTSRepositoryItemCheck = Nothing
+        Me.so_daquant.NTSRepositoryItemMemo = Nothing
+        Me.so_daquant.NTSRepositoryItemText = Nothing
         Me.so_daquant.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.so_daquant.OptionsFilter.AllowFilter = False
         Me.so_daquant.Visible = True
@@ -575,10 +575,10 @@ Partial Public Class FRMDKKONS_F
         Me.so_aquant.FieldName = "so_aquant"
         Me.so_aquant.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.so_aquant.Name = "so_aquant"
-        Me.so_aquant.SOLNONEXRepositoryComboBox = Nothing
-        Me.so_aquant.SOLNONEXRepositoryItemCheck = Nothing
-        Me.so_aquant.SOLNONEXRepositoryItemMemo = Nothing
-        Me.so_aquant.SOLNONEXRepositoryItemText = Nothing
+        Me.so_aquant.NTSRepositoryComboBox = Nothing
+        Me.so_aquant.NTSRepositoryItemCheck = Nothing
+        Me.so_aquant.NTSRepositoryItemMemo = Nothing
+        Me.so_aquant.NTSRepositoryItemText = Nothing
         Me.so_aquant.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.so_aquant.OptionsFilter.AllowFilter = False
         Me.so_aquant.Visible = True
@@ -594,10 +594,10 @@ Partial Public Class FRMDKKONS_F
         Me.so_datagg.FieldName = "so_datagg"
         Me.so_datagg.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.so_datagg.Name = "so_datagg"
-        Me.so_datagg.SOLNONEXRepositoryComboBox = Nothing
-        Me.so_datagg.SOLNONEXRepositoryItemCheck = Nothing
-        Me.so_datagg.SOLNONEXRepositoryItemMemo = Nothing
-        Me.so_datagg.SOLNONEXRepositoryItemText = Nothing
+        Me.so_datagg.NTSRepositoryComboBox = Nothing
+        Me.so_datagg.NTSRepositoryItemCheck = Nothing
+        Me.so_datagg.NTSRepositoryItemMemo = Nothing
+        Me.so_datagg.NTSRepositoryItemText = Nothing
         Me.so_datagg.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.so_datagg.OptionsFilter.AllowFilter = False
         Me.so_datagg.Visible = True
@@ -613,10 +613,10 @@ Partial Public Class FRMDKKONS_F
         Me.so_datscad.FieldName = "so_datscad"
         Me.so_datscad.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.so_datscad.Name = "so_datscad"
-        Me.so_datscad.SOLNONEXRepositoryComboBox = Nothing
-        Me.so_datscad.SOLNONEXRepositoryItemCheck = Nothing
-        Me.so_datscad.SOLNONEXRepositoryItemMemo = Nothing
-        Me.so_datscad.SOLNONEXRepositoryItemText = Nothing
+        Me.so_datscad.NTSRepositoryComboBox = Nothing
+        Me.so_datscad.NTSRepositoryItemCheck = Nothing
+        Me.so_datscad.NTSRepositoryItemMemo = Nothing
+        Me.so_datscad.NTSRepositoryItemText = Nothing
         Me.so_datscad.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.so_datscad.OptionsFilter.AllowFilter = False
         Me.so_datscad.Visible = True
@@ -632,10 +632,10 @@ Partial Public Class FRMDKKONS_F
         Me.so_codtpro.FieldName = "so_codtpro"
         Me.so_codtpro.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.so_codtpro.Name = "so_codtpro"
-        Me.so_codtpro.SOLNONEXRepositoryComboBox = Nothing
-        Me.so_codtpro.SOLNONEXRepositoryItemCheck = Nothing
-        Me.so_codtpro.SOLNONEXRepositoryItemMemo = Nothing
-        Me.so_codtpro.SOLNONEXRepositoryItemText = Nothing
+        Me.so_codtpro.NTSRepositoryComboBox = Nothing
+        Me.so_codtpro.NTSRepositoryItemCheck = Nothing
+        Me.so_codtpro.NTSRepositoryItemMemo = Nothing
+        Me.so_codtpro.NTSRepositoryItemText = Nothing
         Me.so_codtpro.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
         Me.so_codtpro.OptionsFilter.AllowFilter = False
         Me.so_codtpro.Visible = True
@@ -651,9 +651,9 @@ Partial Public Class FRMDKKONS_F
         Me.xx_scontpro.FieldName = "xx_scontpro"
         Me.xx_scontpro.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_scontpro.Name = "xx_scontpro"
-        Me.xx_scontpro.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_scontpro.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_scontpro.SOLNONEXRepositoryItemMemo = Nothing
+        Me.xx_scontpro.NTSRepositoryComboBox = Nothing
+        Me.xx_scontpro.NTSRepositoryItemCheck = Nothing
+        Me.xx_scontpro.NTSRepositoryItemMemo = Nothing
     End Sub
 
 #End Region
