@@ -89,16 +89,5 @@ Partial Public Class FRMDKKONS
     ''' </summary>
     Private components As System.ComponentModel.IContainer
 
-  Friend WithEvents NtsTabPage1 As SytaVan.NTSTabPage
-  Friend WithEvents NtsTabPage2 As SytaVan.NTSTabPage
-  Friend WithEvents NtsTabPage3 As SytaVan.NTSTabPage
-  Friend WithEvents NtsTabPage4 As SytaVan.NTSTabPage
-  Friend WithEvents NtsTabPage5 As SytaVan.NTSTabPage
-  Friend WithEvents NtsTabPage6 As SytaVan.NTSTabPage
-  Friend WithEvents NtsTabPage8 As SytaVan.NTSTabPage
-  Friend WithEvents NtsTabPage7 As SytaVan.NTSTabPage
-  Friend WithEvents NtsTabPage9 As SytaVan.NTSTabPage
-  Friend WithEvents NtsTabPage10 As SytaVan.NTSTabPage
-  Friend WithEvents NtsTabPage11 As SytaVan.NTSTabPage
 
 End Class

@@ -1,2 +1,0 @@
-Namespace DevExpress.XtraGrid
-End Namespace
