@@ -47,7 +47,7 @@ Partial Class FRMDKNEDO
         'cmdOk
         '
         Me.cmdOk.ImageText = ""
-        Me.cmdOk.Location = New System.Drawing.Point(273, 12)
+        Me.cmdOk.Location = New System.Drawing.Point(281, 12)
         Me.cmdOk.Name = "cmdOk"
         Me.cmdOk.Size = New System.Drawing.Size(79, 22)
         Me.cmdOk.TabIndex = 2
@@ -57,7 +57,7 @@ Partial Class FRMDKNEDO
         '
         Me.cmdAnnulla.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.cmdAnnulla.ImageText = ""
-        Me.cmdAnnulla.Location = New System.Drawing.Point(273, 40)
+        Me.cmdAnnulla.Location = New System.Drawing.Point(281, 40)
         Me.cmdAnnulla.Name = "cmdAnnulla"
         Me.cmdAnnulla.Size = New System.Drawing.Size(79, 22)
         Me.cmdAnnulla.TabIndex = 3
@@ -78,7 +78,7 @@ Partial Class FRMDKNEDO
         Me.pnfiltri.Cursor = System.Windows.Forms.Cursors.Default
         Me.pnfiltri.Location = New System.Drawing.Point(3, 0)
         Me.pnfiltri.Name = "pnfiltri"
-        Me.pnfiltri.Size = New System.Drawing.Size(256, 96)
+        Me.pnfiltri.Size = New System.Drawing.Size(264, 96)
         Me.pnfiltri.TabIndex = 4
         '
         'lbTipork
@@ -99,7 +99,7 @@ Partial Class FRMDKNEDO
         Me.cbTipork.Cursor = System.Windows.Forms.Cursors.Default
         Me.cbTipork.DataSource = Nothing
         Me.cbTipork.DisplayMember = ""
-        Me.cbTipork.Location = New System.Drawing.Point(91, 12)
+        Me.cbTipork.Location = New System.Drawing.Point(100, 12)
         Me.cbTipork.Name = "cbTipork"
         Me.cbTipork.NTSDbField = ""
         Me.cbTipork.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
@@ -127,7 +127,7 @@ Partial Class FRMDKNEDO
         '
         Me.edAnno.Cursor = System.Windows.Forms.Cursors.Default
         Me.edAnno.EditValue = "0"
-        Me.edAnno.Location = New System.Drawing.Point(91, 37)
+        Me.edAnno.Location = New System.Drawing.Point(100, 37)
         Me.edAnno.Name = "edAnno"
         Me.edAnno.NTSDbField = ""
         Me.edAnno.NTSFormat = "0"
@@ -162,7 +162,7 @@ Partial Class FRMDKNEDO
         '
         Me.edSerie.Cursor = System.Windows.Forms.Cursors.Default
         Me.edSerie.EditValue = ""
-        Me.edSerie.Location = New System.Drawing.Point(91, 62)
+        Me.edSerie.Location = New System.Drawing.Point(100, 62)
         Me.edSerie.Name = "edSerie"
         Me.edSerie.NTSDbField = ""
         Me.edSerie.NTSForzaVisZoom = False
@@ -190,14 +190,14 @@ Partial Class FRMDKNEDO
         Me.pnTop.Dock = System.Windows.Forms.DockStyle.Fill
         Me.pnTop.Location = New System.Drawing.Point(0, 0)
         Me.pnTop.Name = "pnTop"
-        Me.pnTop.Size = New System.Drawing.Size(364, 96)
+        Me.pnTop.Size = New System.Drawing.Size(372, 96)
         Me.pnTop.TabIndex = 50
         '
         'FRMDKNEDO
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.CancelButton = Me.cmdAnnulla
-        Me.ClientSize = New System.Drawing.Size(364, 96)
+        Me.ClientSize = New System.Drawing.Size(372, 96)
         Me.Controls.Add(Me.pnTop)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False

@@ -55,7 +55,7 @@ Partial Class FRMDKNEFA
         'cmdOk
         '
         Me.cmdOk.ImageText = ""
-        Me.cmdOk.Location = New System.Drawing.Point(273, 12)
+        Me.cmdOk.Location = New System.Drawing.Point(281, 12)
         Me.cmdOk.Name = "cmdOk"
         Me.cmdOk.Size = New System.Drawing.Size(79, 22)
         Me.cmdOk.TabIndex = 2
@@ -65,7 +65,7 @@ Partial Class FRMDKNEFA
         '
         Me.cmdAnnulla.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.cmdAnnulla.ImageText = ""
-        Me.cmdAnnulla.Location = New System.Drawing.Point(273, 40)
+        Me.cmdAnnulla.Location = New System.Drawing.Point(281, 40)
         Me.cmdAnnulla.Name = "cmdAnnulla"
         Me.cmdAnnulla.Size = New System.Drawing.Size(79, 22)
         Me.cmdAnnulla.TabIndex = 3
@@ -89,7 +89,7 @@ Partial Class FRMDKNEFA
         Me.pnfiltri.Cursor = System.Windows.Forms.Cursors.Default
         Me.pnfiltri.Location = New System.Drawing.Point(3, 0)
         Me.pnfiltri.Name = "pnfiltri"
-        Me.pnfiltri.Size = New System.Drawing.Size(256, 140)
+        Me.pnfiltri.Size = New System.Drawing.Size(264, 140)
         Me.pnfiltri.TabIndex = 4
         '
         'lbTipork
@@ -110,7 +110,7 @@ Partial Class FRMDKNEFA
         Me.cbTipork.Cursor = System.Windows.Forms.Cursors.Default
         Me.cbTipork.DataSource = Nothing
         Me.cbTipork.DisplayMember = ""
-        Me.cbTipork.Location = New System.Drawing.Point(91, 12)
+        Me.cbTipork.Location = New System.Drawing.Point(100, 12)
         Me.cbTipork.Name = "cbTipork"
         Me.cbTipork.NTSDbField = ""
         Me.cbTipork.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
@@ -138,7 +138,7 @@ Partial Class FRMDKNEFA
         '
         Me.edAnno.Cursor = System.Windows.Forms.Cursors.Default
         Me.edAnno.EditValue = "0"
-        Me.edAnno.Location = New System.Drawing.Point(91, 37)
+        Me.edAnno.Location = New System.Drawing.Point(100, 37)
         Me.edAnno.Name = "edAnno"
         Me.edAnno.NTSDbField = ""
         Me.edAnno.NTSFormat = "0"
@@ -173,7 +173,7 @@ Partial Class FRMDKNEFA
         '
         Me.edSerie.Cursor = System.Windows.Forms.Cursors.Default
         Me.edSerie.EditValue = ""
-        Me.edSerie.Location = New System.Drawing.Point(91, 62)
+        Me.edSerie.Location = New System.Drawing.Point(100, 62)
         Me.edSerie.Name = "edSerie"
         Me.edSerie.NTSDbField = ""
         Me.edSerie.NTSForzaVisZoom = False
@@ -204,7 +204,7 @@ Partial Class FRMDKNEFA
         'edData
         '
         Me.edData.Cursor = System.Windows.Forms.Cursors.Default
-        Me.edData.Location = New System.Drawing.Point(91, 87)
+        Me.edData.Location = New System.Drawing.Point(100, 87)
         Me.edData.Name = "edData"
         Me.edData.NTSDbField = ""
         Me.edData.NTSForzaVisZoom = False
@@ -246,14 +246,14 @@ Partial Class FRMDKNEFA
         Me.pnTop.Dock = System.Windows.Forms.DockStyle.Fill
         Me.pnTop.Location = New System.Drawing.Point(0, 0)
         Me.pnTop.Name = "pnTop"
-        Me.pnTop.Size = New System.Drawing.Size(364, 140)
+        Me.pnTop.Size = New System.Drawing.Size(372, 140)
         Me.pnTop.TabIndex = 50
         '
         'FRMDKNEFA
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.CancelButton = Me.cmdAnnulla
-        Me.ClientSize = New System.Drawing.Size(364, 140)
+        Me.ClientSize = New System.Drawing.Size(372, 140)
         Me.Controls.Add(Me.pnTop)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False

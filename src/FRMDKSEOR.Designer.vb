@@ -107,7 +107,7 @@ Partial Class FRMDKSEOR
         'cmdSeleziona
         '
         Me.cmdSeleziona.ImageText = ""
-        Me.cmdSeleziona.Location = New System.Drawing.Point(373, 12)
+        Me.cmdSeleziona.Location = New System.Drawing.Point(381, 12)
         Me.cmdSeleziona.Name = "cmdSeleziona"
         Me.cmdSeleziona.Size = New System.Drawing.Size(79, 22)
         Me.cmdSeleziona.TabIndex = 2
@@ -117,7 +117,7 @@ Partial Class FRMDKSEOR
         '
         Me.cmdAnnulla.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.cmdAnnulla.ImageText = ""
-        Me.cmdAnnulla.Location = New System.Drawing.Point(373, 40)
+        Me.cmdAnnulla.Location = New System.Drawing.Point(381, 40)
         Me.cmdAnnulla.Name = "cmdAnnulla"
         Me.cmdAnnulla.Size = New System.Drawing.Size(79, 22)
         Me.cmdAnnulla.TabIndex = 3
@@ -162,7 +162,7 @@ Partial Class FRMDKSEOR
         Me.pnfiltri.Cursor = System.Windows.Forms.Cursors.Default
         Me.pnfiltri.Location = New System.Drawing.Point(3, 0)
         Me.pnfiltri.Name = "pnfiltri"
-        Me.pnfiltri.Size = New System.Drawing.Size(356, 194)
+        Me.pnfiltri.Size = New System.Drawing.Size(364, 194)
         Me.pnfiltri.TabIndex = 4
         '
         'lbTipork
@@ -183,7 +183,7 @@ Partial Class FRMDKSEOR
         Me.cbTipork.Cursor = System.Windows.Forms.Cursors.Default
         Me.cbTipork.DataSource = Nothing
         Me.cbTipork.DisplayMember = ""
-        Me.cbTipork.Location = New System.Drawing.Point(91, 12)
+        Me.cbTipork.Location = New System.Drawing.Point(100, 12)
         Me.cbTipork.Name = "cbTipork"
         Me.cbTipork.NTSDbField = ""
         Me.cbTipork.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
@@ -198,7 +198,7 @@ Partial Class FRMDKSEOR
         '
         Me.lbEvaso.AutoSize = True
         Me.lbEvaso.BackColor = System.Drawing.Color.Transparent
-        Me.lbEvaso.Location = New System.Drawing.Point(181, 15)
+        Me.lbEvaso.Location = New System.Drawing.Point(192, 15)
         Me.lbEvaso.Name = "lbEvaso"
         Me.lbEvaso.NTSDbField = ""
         Me.lbEvaso.Size = New System.Drawing.Size(36, 13)
@@ -212,7 +212,7 @@ Partial Class FRMDKSEOR
         Me.cbEvaso.Cursor = System.Windows.Forms.Cursors.Default
         Me.cbEvaso.DataSource = Nothing
         Me.cbEvaso.DisplayMember = ""
-        Me.cbEvaso.Location = New System.Drawing.Point(249, 12)
+        Me.cbEvaso.Location = New System.Drawing.Point(272, 12)
         Me.cbEvaso.Name = "cbEvaso"
         Me.cbEvaso.NTSDbField = ""
         Me.cbEvaso.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
@@ -227,7 +227,7 @@ Partial Class FRMDKSEOR
         '
         Me.lbStato.AutoSize = True
         Me.lbStato.BackColor = System.Drawing.Color.Transparent
-        Me.lbStato.Location = New System.Drawing.Point(181, 15)
+        Me.lbStato.Location = New System.Drawing.Point(192, 15)
         Me.lbStato.Name = "lbStato"
         Me.lbStato.NTSDbField = ""
         Me.lbStato.Size = New System.Drawing.Size(32, 13)
@@ -241,7 +241,7 @@ Partial Class FRMDKSEOR
         Me.cbStato.Cursor = System.Windows.Forms.Cursors.Default
         Me.cbStato.DataSource = Nothing
         Me.cbStato.DisplayMember = ""
-        Me.cbStato.Location = New System.Drawing.Point(249, 12)
+        Me.cbStato.Location = New System.Drawing.Point(272, 12)
         Me.cbStato.Name = "cbStato"
         Me.cbStato.NTSDbField = ""
         Me.cbStato.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
@@ -269,7 +269,7 @@ Partial Class FRMDKSEOR
         '
         Me.edContoDa.Cursor = System.Windows.Forms.Cursors.Default
         Me.edContoDa.EditValue = "0"
-        Me.edContoDa.Location = New System.Drawing.Point(91, 37)
+        Me.edContoDa.Location = New System.Drawing.Point(100, 37)
         Me.edContoDa.Name = "edContoDa"
         Me.edContoDa.NTSDbField = ""
         Me.edContoDa.NTSFormat = "0"
@@ -291,7 +291,7 @@ Partial Class FRMDKSEOR
         '
         Me.lbContoA.AutoSize = True
         Me.lbContoA.BackColor = System.Drawing.Color.Transparent
-        Me.lbContoA.Location = New System.Drawing.Point(181, 40)
+        Me.lbContoA.Location = New System.Drawing.Point(192, 40)
         Me.lbContoA.Name = "lbContoA"
         Me.lbContoA.NTSDbField = ""
         Me.lbContoA.Size = New System.Drawing.Size(68, 13)
@@ -304,7 +304,7 @@ Partial Class FRMDKSEOR
         '
         Me.edContoA.Cursor = System.Windows.Forms.Cursors.Default
         Me.edContoA.EditValue = "999999999"
-        Me.edContoA.Location = New System.Drawing.Point(249, 37)
+        Me.edContoA.Location = New System.Drawing.Point(272, 37)
         Me.edContoA.Name = "edContoA"
         Me.edContoA.NTSDbField = ""
         Me.edContoA.NTSFormat = "0"
@@ -339,7 +339,7 @@ Partial Class FRMDKSEOR
         '
         Me.edArtDa.Cursor = System.Windows.Forms.Cursors.Default
         Me.edArtDa.EditValue = ""
-        Me.edArtDa.Location = New System.Drawing.Point(91, 62)
+        Me.edArtDa.Location = New System.Drawing.Point(100, 62)
         Me.edArtDa.Name = "edArtDa"
         Me.edArtDa.NTSDbField = ""
         Me.edArtDa.NTSForzaVisZoom = False
@@ -358,7 +358,7 @@ Partial Class FRMDKSEOR
         '
         Me.lbArtA.AutoSize = True
         Me.lbArtA.BackColor = System.Drawing.Color.Transparent
-        Me.lbArtA.Location = New System.Drawing.Point(181, 65)
+        Me.lbArtA.Location = New System.Drawing.Point(192, 65)
         Me.lbArtA.Name = "lbArtA"
         Me.lbArtA.NTSDbField = ""
         Me.lbArtA.Size = New System.Drawing.Size(68, 13)
@@ -370,7 +370,7 @@ Partial Class FRMDKSEOR
         'edArtA
         '
         Me.edArtA.Cursor = System.Windows.Forms.Cursors.Default
-        Me.edArtA.Location = New System.Drawing.Point(249, 62)
+        Me.edArtA.Location = New System.Drawing.Point(272, 62)
         Me.edArtA.Name = "edArtA"
         Me.edArtA.NTSDbField = ""
         Me.edArtA.NTSForzaVisZoom = False
@@ -402,7 +402,7 @@ Partial Class FRMDKSEOR
         '
         Me.edNumDa.Cursor = System.Windows.Forms.Cursors.Default
         Me.edNumDa.EditValue = "0"
-        Me.edNumDa.Location = New System.Drawing.Point(91, 87)
+        Me.edNumDa.Location = New System.Drawing.Point(100, 87)
         Me.edNumDa.Name = "edNumDa"
         Me.edNumDa.NTSDbField = ""
         Me.edNumDa.NTSFormat = "0"
@@ -424,7 +424,7 @@ Partial Class FRMDKSEOR
         '
         Me.lbNumA.AutoSize = True
         Me.lbNumA.BackColor = System.Drawing.Color.Transparent
-        Me.lbNumA.Location = New System.Drawing.Point(181, 90)
+        Me.lbNumA.Location = New System.Drawing.Point(192, 90)
         Me.lbNumA.Name = "lbNumA"
         Me.lbNumA.NTSDbField = ""
         Me.lbNumA.Size = New System.Drawing.Size(68, 13)
@@ -437,7 +437,7 @@ Partial Class FRMDKSEOR
         '
         Me.edNumA.Cursor = System.Windows.Forms.Cursors.Default
         Me.edNumA.EditValue = "999999999"
-        Me.edNumA.Location = New System.Drawing.Point(249, 87)
+        Me.edNumA.Location = New System.Drawing.Point(272, 87)
         Me.edNumA.Name = "edNumA"
         Me.edNumA.NTSDbField = ""
         Me.edNumA.NTSFormat = "0"
@@ -472,7 +472,7 @@ Partial Class FRMDKSEOR
         '
         Me.edMagazDa.Cursor = System.Windows.Forms.Cursors.Default
         Me.edMagazDa.EditValue = "0"
-        Me.edMagazDa.Location = New System.Drawing.Point(91, 112)
+        Me.edMagazDa.Location = New System.Drawing.Point(100, 112)
         Me.edMagazDa.Name = "edMagazDa"
         Me.edMagazDa.NTSDbField = ""
         Me.edMagazDa.NTSFormat = "0"
@@ -494,7 +494,7 @@ Partial Class FRMDKSEOR
         '
         Me.lbMagazA.AutoSize = True
         Me.lbMagazA.BackColor = System.Drawing.Color.Transparent
-        Me.lbMagazA.Location = New System.Drawing.Point(181, 115)
+        Me.lbMagazA.Location = New System.Drawing.Point(192, 115)
         Me.lbMagazA.Name = "lbMagazA"
         Me.lbMagazA.NTSDbField = ""
         Me.lbMagazA.Size = New System.Drawing.Size(68, 13)
@@ -507,7 +507,7 @@ Partial Class FRMDKSEOR
         '
         Me.edMagazA.Cursor = System.Windows.Forms.Cursors.Default
         Me.edMagazA.EditValue = "9999"
-        Me.edMagazA.Location = New System.Drawing.Point(249, 112)
+        Me.edMagazA.Location = New System.Drawing.Point(272, 112)
         Me.edMagazA.Name = "edMagazA"
         Me.edMagazA.NTSDbField = ""
         Me.edMagazA.NTSFormat = "0"
@@ -541,7 +541,7 @@ Partial Class FRMDKSEOR
         'edDataDa
         '
         Me.edDataDa.Cursor = System.Windows.Forms.Cursors.Default
-        Me.edDataDa.Location = New System.Drawing.Point(91, 137)
+        Me.edDataDa.Location = New System.Drawing.Point(100, 137)
         Me.edDataDa.Name = "edDataDa"
         Me.edDataDa.NTSDbField = ""
         Me.edDataDa.NTSForzaVisZoom = False
@@ -560,7 +560,7 @@ Partial Class FRMDKSEOR
         '
         Me.lbDataA.AutoSize = True
         Me.lbDataA.BackColor = System.Drawing.Color.Transparent
-        Me.lbDataA.Location = New System.Drawing.Point(181, 140)
+        Me.lbDataA.Location = New System.Drawing.Point(192, 140)
         Me.lbDataA.Name = "lbDataA"
         Me.lbDataA.NTSDbField = ""
         Me.lbDataA.Size = New System.Drawing.Size(68, 13)
@@ -572,7 +572,7 @@ Partial Class FRMDKSEOR
         'edDataA
         '
         Me.edDataA.Cursor = System.Windows.Forms.Cursors.Default
-        Me.edDataA.Location = New System.Drawing.Point(249, 137)
+        Me.edDataA.Location = New System.Drawing.Point(272, 137)
         Me.edDataA.Name = "edDataA"
         Me.edDataA.NTSDbField = ""
         Me.edDataA.NTSForzaVisZoom = False
@@ -603,7 +603,7 @@ Partial Class FRMDKSEOR
         'edDatConsDa
         '
         Me.edDatConsDa.Cursor = System.Windows.Forms.Cursors.Default
-        Me.edDatConsDa.Location = New System.Drawing.Point(91, 162)
+        Me.edDatConsDa.Location = New System.Drawing.Point(100, 162)
         Me.edDatConsDa.Name = "edDatConsDa"
         Me.edDatConsDa.NTSDbField = ""
         Me.edDatConsDa.NTSForzaVisZoom = False
@@ -622,7 +622,7 @@ Partial Class FRMDKSEOR
         '
         Me.lbDatConsA.AutoSize = True
         Me.lbDatConsA.BackColor = System.Drawing.Color.Transparent
-        Me.lbDatConsA.Location = New System.Drawing.Point(181, 165)
+        Me.lbDatConsA.Location = New System.Drawing.Point(192, 165)
         Me.lbDatConsA.Name = "lbDatConsA"
         Me.lbDatConsA.NTSDbField = ""
         Me.lbDatConsA.Size = New System.Drawing.Size(68, 13)
@@ -634,7 +634,7 @@ Partial Class FRMDKSEOR
         'edDatConsA
         '
         Me.edDatConsA.Cursor = System.Windows.Forms.Cursors.Default
-        Me.edDatConsA.Location = New System.Drawing.Point(249, 162)
+        Me.edDatConsA.Location = New System.Drawing.Point(272, 162)
         Me.edDatConsA.Name = "edDatConsA"
         Me.edDatConsA.NTSDbField = ""
         Me.edDatConsA.NTSForzaVisZoom = False
@@ -662,14 +662,14 @@ Partial Class FRMDKSEOR
         Me.pnTop.Dock = System.Windows.Forms.DockStyle.Fill
         Me.pnTop.Location = New System.Drawing.Point(0, 0)
         Me.pnTop.Name = "pnTop"
-        Me.pnTop.Size = New System.Drawing.Size(464, 194)
+        Me.pnTop.Size = New System.Drawing.Size(472, 194)
         Me.pnTop.TabIndex = 50
         '
         'FRMDKSEOR
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.CancelButton = Me.cmdAnnulla
-        Me.ClientSize = New System.Drawing.Size(464, 194)
+        Me.ClientSize = New System.Drawing.Size(472, 194)
         Me.Controls.Add(Me.pnTop)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False

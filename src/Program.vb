@@ -1,7 +1,7 @@
 ' The start: the host's part and no more. The application and menu stand-ins are made from the program's settings
 ' (App.config: Ditta, User, Database), the call parameter is the command line's argument (e.g. SITUAZ:1001), and the
 ' console is created, initialised and run. "FRMDKKONS_F" on the command line opens the second console instead.
-Module Program
+Public Module Program
 
     <STAThread>
     Sub Main(ByVal args As String())

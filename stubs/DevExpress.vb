@@ -1297,7 +1297,7 @@ Namespace DevExpress.XtraGrid
         Private mInit As Integer
         Private mSyncing As Boolean
         Private mMenuOwner As DevExpress.XtraBars.BarLinkContainerItem
-        Private mMenu As ToolStripDropDownItem
+        Private mMenu As ContextMenuStrip
 
         Public Sub New()
             mGrid.Dock = DockStyle.Fill
@@ -1348,6 +1348,7 @@ Namespace DevExpress.XtraGrid
             End Get
             Set(ByVal value As Object)
                 mDataSource = value
+                If mList IsNot Nothing Then RemoveHandler mList.DataSourceChanged, AddressOf ListSourceChanged
                 If value Is Nothing Then
                     mList = Nothing
                 ElseIf TypeOf value Is BindingSource Then
@@ -1355,10 +1356,16 @@ Namespace DevExpress.XtraGrid
                 Else
                     mList = New BindingSource(value, "")
                 End If
+                If mList IsNot Nothing Then AddHandler mList.DataSourceChanged, AddressOf ListSourceChanged
                 mGrid.DataSource = Nothing
                 SyncColumns()
             End Set
         End Property
+
+        ' The BindingSource now lists another table: its fields are bound anew.
+        Private Sub ListSourceChanged(ByVal sender As Object, ByVal e As EventArgs)
+            SyncColumns()
+        End Sub
 
         ''' <summary>The list of rows shown; its Position is the focused row.</summary>
         Friend ReadOnly Property List As BindingSource
@@ -1581,9 +1588,12 @@ Namespace DevExpress.XtraGrid
             If owner Is Nothing Then Return
             If owner IsNot mMenuOwner Then
                 mMenuOwner = owner
-                mMenu = CType(owner.CreateUi(False), ToolStripDropDownItem)
+                mMenu = New ContextMenuStrip With {.Font = Control.DefaultFont}
+                For Each l As DevExpress.XtraBars.LinkPersistInfo In owner.LinksPersistInfo
+                    DevExpress.XtraBars.BarLinkContainerItem.AddLink(mMenu.Items, l, False)
+                Next
             End If
-            mMenu.DropDown.Show(mGrid, e.Location)
+            mMenu.Show(mGrid, e.Location)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
