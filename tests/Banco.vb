@@ -48,6 +48,22 @@ Public Module Banco
         Return CType(Avvia(args), FRMDKKONS)
     End Function
 
+    ' Answers the next modal dialog the console opens (ShowDialog): a timer of the test finds it among the open forms
+    ' once its modal loop runs and hands it to the action, which fills its fields and presses one of its buttons.
+    Public Sub AlDialogo(ByVal azione As Action(Of Object))
+        Dim t As New Timer With {.Interval = 30}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.Modal Then
+                                       t.Dispose()
+                                       azione(f)
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
     ' The programs the console asked the menu for, newest last.
     Public Function Richieste(ByVal frm As FRM__CHIL) As List(Of NTSRichiestaProgramma)
         Return frm.oMenu.ProgrammiRichiesti
