@@ -3,8 +3,8 @@ Imports System.Windows.Forms
 
 ' The selection and input dialogs, driven as the console drives them: made by NTSNewFormModal,
 ' Init(menu, par, company), shown (here: the Load event raised instead of ShowDialog), fields
-' given values, then the "Seleziona"/"Conferma" or "Annulla" handler. No window is shown and no
-' message box can open (CLE__APP.bInterattivo stays False).
+' given values, then the "Seleziona"/"Conferma" or "Annulla" handler. No modal window: no
+' ShowDialog, and no message box can open (CLE__APP.bInterattivo stays False).
 Public Class DialogTests
 
     Private Shared ReadOnly Y As String = Date.Now.Year.ToString
