@@ -136,3 +136,8 @@ CREATE TABLE crmatt (codditt testo, ca_codcrac codice, ca_codlead codice, ca_tip
   ca_temppr numero, ca_opnomeinc testo, ca_conferm flag, ca_datafissa flag, PRIMARY KEY (codditt, ca_codcrac));
 CREATE TABLE crmchia (codditt testo, op_codchia codice, op_codcrac codice, op_operat testo, cap_status flag DEFAULT 'D',
   cap_dataes date, cap_oraes numero, cap_tempes numero, PRIMARY KEY (codditt, op_codchia));
+
+-- company data (tb_escomp: current accounting year) and the people of an account's organisation
+CREATE TABLE tabanaz (codditt testo PRIMARY KEY, tb_escomp codice);
+CREATE TABLE organig (codditt testo, og_conto codice, og_progr codice, og_descr testo,
+  PRIMARY KEY (codditt, og_conto, og_progr));

@@ -73,6 +73,8 @@ Namespace SytaVan
     Public Class NTSRichiestaProgramma
         Public strProg, strClass, strTitle, strDitta, strX, strDll, strParam As String
         Public oPar As CLE__CLDP
+        ' The table handed in oPar.ctlPar1 as the program got it (callers may clear theirs once it returns).
+        Public dtPar1 As DataTable
         Public bFlag1, bFlag2 As Boolean
         Public Overrides Function ToString() As String
             Dim s As String = strProg & " / " & strClass & If(strDll <> "", " (" & strDll & ")", "") & vbCrLf & "Titolo: " & strTitle &
@@ -126,6 +128,7 @@ Namespace SytaVan
                                  Optional ByVal bFlag1 As Boolean = True, Optional ByVal bFlag2 As Boolean = True) As Boolean
             Dim r As New NTSRichiestaProgramma With {.strProg = strProg, .strClass = strClass, .strTitle = strTitle, .strDitta = strDitta,
                 .strX = strX, .strDll = strDll, .oPar = oPar, .strParam = strParam, .bFlag1 = bFlag1, .bFlag2 = bFlag2}
+            If oPar IsNot Nothing AndAlso TypeOf oPar.ctlPar1 Is DataTable Then r.dtPar1 = CType(oPar.ctlPar1, DataTable).Copy
             ProgrammiRichiesti.Add(r)
             CLE__APP.Avviso("Programma richiesto (non presente): " & strClass, r.ToString)
             Return True

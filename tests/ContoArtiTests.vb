@@ -1,0 +1,505 @@
+Imports System.Windows.Forms
+
+' Jobs J12-J40 of the console FRMDKKONS (shared/gaps/jobs.md §2 accounts, §3 articles), through the console made by
+' the start: its handlers invoked, the grids' rows and the programs asked of the menu read back.
+Public Class ContoArtiTests
+
+    Private Const R_CONTO As String = "Posizionarsi prima su una riga della griglia clienti/fornitori"
+    Private Const R_ARTI As String = "Posizionarsi prima su una riga della griglia articoli"
+    Private Const TUTTI_CONTI As String = "anagra.an_conto IN (1001, 1002, 2001)"
+    Private Const TUTTI_ARTI As String = "artico.ar_codart IN ('A1', 'A2', 'A3')"
+
+    ' Accounts 1001 and 1002 (customers; 1001 with a wrong VAT number), 2001 (supplier); articles A1 (plain), A2 and
+    ' A3 (variants, A3 with sizes); warehouses 1, 2; lead 5 of 1001 and 6 of 1002; orders, offers, documents,
+    ' proposals, deadlines, price lists and discounts of both accounts and articles, recent and old, open and closed.
+    Private Function Apri() As FRMDKKONS
+        Svuota("anagra", "artico", "artfasi", "tabmaga", "tabcaum", "testord", "movord", "testmag", "movmag", "ordlist",
+               "scaden", "listini", "sconti", "leads", "tabanaz", "organig", "destdiv")
+        Db("INSERT INTO anagra (codditt, an_conto, an_tipo, an_descr1, an_pariva) VALUES (@p0, 1001, 'C', 'Rossi', '123')," &
+           " (@p0, 1002, 'C', 'Verdi', ''), (@p0, 2001, 'F', 'Bianchi', '');" &
+           " INSERT INTO artico (codditt, ar_codart, ar_descr, ar_gesvar, ar_codtagl) VALUES (@p0, 'A1', 'Vite', 'N', 0)," &
+           " (@p0, 'A2', 'Maglia', 'S', 0), (@p0, 'A3', 'Scarpa', 'S', 5);" &
+           " INSERT INTO tabmaga VALUES (@p0, 1, 'Sede'), (@p0, 2, 'Filiale'); INSERT INTO tabcaum VALUES (@p0, 1, 'Carico', 1);" &
+           " INSERT INTO leads (codditt, le_codlead, le_descr1, le_conto) VALUES (@p0, 5, 'Rossi', 1001), (@p0, 6, 'Verdi', 1002);" &
+           " INSERT INTO ordlist (codditt, ol_tipork, ol_progr, ol_conto, ol_codart, ol_stato) VALUES (@p0, 'O', 1, 2001, 'A1', ' ')," &
+           " (@p0, 'O', 2, 2001, 'A1', 'T'), (@p0, 'O', 3, 1001, 'A2', 'S');" &
+           " INSERT INTO scaden (codditt, sc_conto, sc_numpar, sc_datsca, sc_flsaldato) VALUES (@p0, 1001, 1, CURRENT_DATE, 'N')," &
+           " (@p0, 1001, 2, CURRENT_DATE, 'S'), (@p0, 1002, 3, CURRENT_DATE, 'N');" &
+           " INSERT INTO listini (codditt, lc_listino, lc_conto, lc_codart, lc_datagg, lc_datscad) VALUES" &
+           " (@p0, 1, 1001, 'A1', CURRENT_DATE - 10, CURRENT_DATE + 10), (@p0, 2, 1001, 'A1', CURRENT_DATE - 90, CURRENT_DATE - 1)," &
+           " (@p0, 3, 1002, 'A1', CURRENT_DATE - 10, CURRENT_DATE + 10);" &
+           " INSERT INTO sconti (codditt, so_codtpro, so_conto, so_codart, so_datagg, so_datscad) VALUES" &
+           " (@p0, 1, 1001, 'A1', CURRENT_DATE - 10, CURRENT_DATE + 10), (@p0, 2, 1001, 'A1', CURRENT_DATE - 90, CURRENT_DATE - 1)," &
+           " (@p0, 3, 1002, 'A1', CURRENT_DATE - 10, CURRENT_DATE + 10)", DITTA)
+        ' orders and commitments (number, account, article, days from today, fulfilled) and offers ('!', by lead)
+        Ord("R", 1, 1001, "A1", -10, "C") : Ord("R", 2, 1001, "A1", -200, "C") : Ord("R", 3, 1001, "A1", -5, "S")
+        Ord("O", 4, 2001, "A1", -5, "C") : Ord("R", 5, 1002, "A2", -5, "C")
+        Ord("!", 6, 0, "A1", -10, "C", 5) : Ord("!", 7, 0, "A1", -200, "C", 5) : Ord("!", 8, 0, "A1", -10, "C", 6)
+        ' picking notes W (fulfilled or not), delivery notes B (sales), goods received L (purchase, loads warehouse 2)
+        Mag("W", 1, 1001, "A1", -3, "C") : Mag("W", 2, 1001, "A1", -3, "S") : Mag("B", 3, 1001, "A1", -3, "C")
+        Mag("B", 4, 1001, "A1", -200, "C") : Mag("L", 5, 2001, "A1", -3, "C") : Mag("B", 6, 1002, "A2", -3, "C")
+        Return Console()
+    End Function
+
+    Private Sub Ord(ByVal t As String, ByVal n As Integer, ByVal c As Integer, ByVal a As String, ByVal g As Integer, ByVal ev As String,
+                    Optional ByVal lead As Integer = 0)
+        Db("INSERT INTO testord (codditt, td_tipork, td_anno, td_serie, td_numord, td_conto, td_datord, td_codlead) VALUES" &
+           " (@p0, @p1, 2024, 'A', @p2, @p3, CURRENT_DATE + @p4, @p5); INSERT INTO movord (codditt, mo_tipork, mo_anno, mo_serie," &
+           " mo_numord, mo_riga, mo_codart, mo_quant, mo_flevas, mo_datcons) VALUES (@p0, @p1, 2024, 'A', @p2, 1, @p6, 5, @p7, CURRENT_DATE)",
+           DITTA, t, n, c, g, lead, a, ev)
+    End Sub
+
+    Private Sub Mag(ByVal t As String, ByVal n As Integer, ByVal c As Integer, ByVal a As String, ByVal g As Integer, ByVal npr As String)
+        Db("INSERT INTO testmag (codditt, tm_tipork, tm_anno, tm_serie, tm_numdoc, tm_conto, tm_datdoc) VALUES" &
+           " (@p0, @p1, 2024, 'A', @p2, @p3, CURRENT_DATE + @p4); INSERT INTO movmag (codditt, mm_tipork, mm_anno, mm_serie, mm_numdoc," &
+           " mm_riga, mm_codart, mm_quant, mm_magaz, mm_causale, mm_nprflevas) VALUES (@p0, @p1, 2024, 'A', @p2, 1, @p5, 5, 2, @p6, @p7)",
+           DITTA, t, n, c, g, a, If(t = "L", 1, 0), npr)
+    End Sub
+
+    ' The console with the accounts loaded through its selection (the zoom's answer), 1001 focused.
+    Private Function ConConti() As FRMDKKONS
+        Dim frm As FRMDKKONS = Apri()
+        NTSZOOM.strTestAnswer = TUTTI_CONTI
+        frm.cmdContoSelez_Click(frm.cmdContoSelez, EventArgs.Empty)
+        Return frm
+    End Function
+
+    ' The console with the articles of strIn loaded through its selection, no stock test, the given row focused.
+    Private Function ConArticoli(Optional ByVal nRiga As Integer = 0) As FRMDKKONS
+        Dim frm As FRMDKKONS = Apri()
+        frm.cbTestEsist.SelectedValue = " "
+        NTSZOOM.strTestAnswer = TUTTI_ARTI
+        frm.cmdArtiSelez_Click(frm.cmdArtiSelez, EventArgs.Empty)
+        frm.grvArti.FocusedRowHandle = nRiga
+        Return frm
+    End Function
+
+    ' The values of a column in the grid's rows, in the order shown.
+    Private Function Righe(ByVal grv As NTSGridView, ByVal strCol As String) As String
+        Return String.Join(",", Enumerable.Range(0, grv.RowCount).Select(Function(i) CLN__STD.NTSCStr(grv.GetDataRow(i)(strCol))))
+    End Function
+
+    Private Function Ultimo(ByVal frm As FRMDKKONS) As NTSRichiestaProgramma
+        Assert.NotEmpty(Richieste(frm))
+        Return Richieste(frm).Last
+    End Function
+
+    ' Runs the action with the stand-ins interactive, answers the zoom dialog it opens with Annulla and gives that
+    ' dialog's title and the rows it listed.
+    Private Function Zoom(ByVal azione As Action, ByRef strTitolo As String) As DataView
+        Dim dv As DataView = Nothing, s As String = Nothing
+        AlDialogo(Sub(d)
+                      Dim f As Form = CType(d, Form)
+                      f.DialogResult = DialogResult.Cancel
+                      s = f.Text
+                      Dim g As DataGridView = f.Controls.OfType(Of DataGridView).FirstOrDefault
+                      If g IsNot Nothing Then dv = CType(g.DataSource, DataView)
+                  End Sub)
+        CLE__APP.bInterattivo = True
+        Try
+            azione()
+        Finally
+            CLE__APP.bInterattivo = False
+        End Try
+        strTitolo = s
+        Return dv
+    End Function
+
+    ' J12: the zoom's choice fills the account grid (wrong VAT number flagged and coloured) and starts its history.
+    <Fact>
+    Public Sub J12_SelezioneConti()
+        Using frm As FRMDKKONS = ConConti()
+            Assert.Equal("1001,1002,2001", Righe(frm.grvConto, "an_conto"))
+            Assert.Equal("S,N,N", Righe(frm.grvConto, "xx_errorecfpi"))
+            Assert.NotEqual(-1, CInt(frm.grvConto.GetDataRow(0)("backcolor_an_pariva")))
+            Assert.Equal(TUTTI_CONTI, frm.arConto(0))
+            Assert.Equal("1/1", frm.lbContoPosiz.Text)
+        End Using
+    End Sub
+
+    ' J13: the customer/supplier master opens on the loaded accounts of the focused row's type.
+    <Fact>
+    Public Sub J13_ApriAnagrafica()
+        Using frm As FRMDKKONS = ConConti()
+            frm.tlbContoApriAnagra_ItemClick(Nothing, Nothing)
+            Dim r As NTSRichiestaProgramma = Ultimo(frm)
+            Assert.Equal("BS--CLIE/CLS--CLIE", r.strProg & "/" & r.strClass)
+            Assert.Equal("anagra.an_conto IN ('1001','1002')", r.oPar.strPar1)
+            Assert.Equal("anagra.an_descr1|1001|C", r.oPar.strPar2 & "|" & r.oPar.strPar3 & "|" & r.oPar.strPar4)
+            Assert.True(r.bFlag1 And r.bFlag2)
+        End Using
+    End Sub
+
+    ' J14: the customer/supplier master opens empty.
+    <Fact>
+    Public Sub J14_NuovaAnagrafica()
+        Using frm As FRMDKKONS = Console()
+            frm.tlbContoNuovaAnagra_ItemClick(Nothing, Nothing)
+            Dim r As NTSRichiestaProgramma = Ultimo(frm)
+            Assert.Equal("BS--CLIE/CLS--CLIE", r.strProg & "/" & r.strClass)
+            Assert.Null(r.oPar)
+        End Using
+    End Sub
+
+    ' J15: the summary program gets the company's accounting year (TABANAZ) and the account.
+    <Fact>
+    Public Sub J15_SintesiStatistiche()
+        Using frm As FRMDKKONS = ConConti()
+            Db("INSERT INTO tabanaz (codditt, tb_escomp) VALUES (@p0, 2024)", DITTA)
+            frm.tlbContoDcst_ItemClick(Nothing, Nothing)
+            Dim r As NTSRichiestaProgramma = Ultimo(frm)
+            Assert.Equal("FRMCGDCST/BNCGDCST/BNCGPART", r.strClass & "/" & r.strDll & "/" & r.oPar.strNomProg)
+            Dim d As CLE__DCST = CType(r.oPar.ctlPar1, CLE__DCST)
+            Assert.Equal(2024, d.nEscomp)
+            Assert.Equal(1001, d.lConto)
+            Assert.True(d.bControllaInsoluti And Not d.bStatPagamenti)
+        End Using
+    End Sub
+
+    ' J16: the global situation fills the account's offers, sales, proposals, deadlines, price lists, discounts and
+    ' open orders (not the recent orders), orders last.
+    <Fact>
+    Public Sub J16_SituazioneGlobale()
+        Using frm As FRMDKKONS = ConConti()
+            frm.tlbContoGlobale_ItemClick(Nothing, Nothing)
+            Assert.Equal("6", Righe(frm.grvOff, "otd_numord"))
+            Assert.Equal("3", Righe(frm.grvMag, "tm_numdoc"))
+            Assert.Equal("3", Righe(frm.grvProp, "ol_progr"))
+            Assert.Equal("1", Righe(frm.grvScad, "sc_numpar"))
+            Assert.Equal("1", Righe(frm.grvList, "lc_listino"))
+            Assert.Equal("1", Righe(frm.grvSco, "so_codtpro"))
+            Assert.Equal("1,2", Righe(frm.grvOrd, "mo_numord"))
+            Assert.Empty(CLE__APP.Messaggi)
+        End Using
+    End Sub
+
+    ' J17: the organisation zoom lists the people of the focused account.
+    <Fact>
+    Public Sub J17_Organizzazione()
+        Using frm As FRMDKKONS = ConConti()
+            Db("INSERT INTO organig (codditt, og_conto, og_progr, og_descr) VALUES (@p0, 1001, 1, 'Anna'), (@p0, 1001, 2, 'Bruno')," &
+               " (@p0, 1002, 1, 'Carla')", DITTA)
+            NTSZOOM.strTestAnswer = Nothing
+            Dim s As String = Nothing
+            Dim dv As DataView = Zoom(Sub() frm.tlbContoVisOrganig_ItemClick(Nothing, Nothing), s)
+            Assert.Equal("ZOOMORGANIG", s)
+            Assert.Equal("Anna,Bruno", String.Join(",", dv.Cast(Of DataRowView).Select(Function(v) CStr(v("og_descr")))))
+        End Using
+    End Sub
+
+    ' J18: the destinations zoom lists the alternative destinations of the focused account.
+    <Fact>
+    Public Sub J18_Destinazioni()
+        Using frm As FRMDKKONS = ConConti()
+            Db("INSERT INTO destdiv (codditt, de_conto, de_coddest, de_descr) VALUES (@p0, 1001, 1, 'Magazzino Nord')," &
+               " (@p0, 1002, 1, 'Altro')", DITTA)
+            NTSZOOM.strTestAnswer = Nothing
+            Dim s As String = Nothing
+            Dim dv As DataView = Zoom(Sub() frm.tlbContoVisDestdiv_ItemClick(Nothing, Nothing), s)
+            Assert.Equal("ZOOMDESTDIV", s)
+            Assert.Equal("Magazzino Nord", String.Join(",", dv.Cast(Of DataRowView).Select(Function(v) CStr(v("de_descr")))))
+        End Using
+    End Sub
+
+    ' J19: the account's open orders/commitments, old ones too, not the fulfilled ones nor other accounts'.
+    <Fact>
+    Public Sub J19_OrdiniDaEvadere()
+        Using frm As FRMDKKONS = ConConti()
+            frm.tlbContoOrdDaEva_ItemClick(Nothing, Nothing)
+            Assert.Equal("1,2", Righe(frm.grvOrd, "mo_numord"))
+            Assert.EndsWith("§td_conto=1001§mo_flevas='C'", frm.arOrd(frm.nOrdQueryCorrente))
+        End Using
+    End Sub
+
+    ' J20: the account's picking notes still to fulfil.
+    <Fact>
+    Public Sub J20_NoteDaEvadere()
+        Using frm As FRMDKKONS = ConConti()
+            frm.tlbContoNoteDaEva_ItemClick(Nothing, Nothing)
+            Assert.Equal("W1", Righe(frm.grvMag, "tm_tipork") & Righe(frm.grvMag, "tm_numdoc"))
+        End Using
+    End Sub
+
+    ' J21: the account's recent orders, fulfilled or not, not the old ones.
+    <Fact>
+    Public Sub J21_OrdiniRecenti()
+        Using frm As FRMDKKONS = ConConti()
+            frm.tlbContoOrdRecent_ItemClick(Nothing, Nothing)
+            Assert.Equal("1,3", Righe(frm.grvOrd, "mo_numord"))
+        End Using
+    End Sub
+
+    ' J22: the account's recent warehouse documents, no picking notes, not the old ones.
+    <Fact>
+    Public Sub J22_VenditeAcquistiRecenti()
+        Using frm As FRMDKKONS = ConConti()
+            frm.tlbContoVendAcqRecent_ItemClick(Nothing, Nothing)
+            Assert.Equal("3", Righe(frm.grvMag, "tm_numdoc"))
+        End Using
+    End Sub
+
+    ' J23: the recent offers of the account's lead.
+    <Fact>
+    Public Sub J23_OfferteRecenti()
+        Using frm As FRMDKKONS = ConConti()
+            frm.tlbContoOffRecent_ItemClick(Nothing, Nothing)
+            Assert.Equal("6", Righe(frm.grvOff, "otd_numord"))
+            Assert.Equal("5", Righe(frm.grvOff, "otd_codlead"))
+        End Using
+    End Sub
+
+    ' J24: the account's order proposals that are not in state T.
+    <Fact>
+    Public Sub J24_Proposte()
+        Using frm As FRMDKKONS = ConConti()
+            frm.grvConto.FocusedRowHandle = 2
+            frm.tlbContoProposte_ItemClick(Nothing, Nothing)
+            Assert.Equal("1", Righe(frm.grvProp, "ol_progr"))
+        End Using
+    End Sub
+
+    ' J25: the account's open deadlines.
+    <Fact>
+    Public Sub J25_Scadenze()
+        Using frm As FRMDKKONS = ConConti()
+            frm.tlbContoScadenze_ItemClick(Nothing, Nothing)
+            Assert.Equal("1", Righe(frm.grvScad, "sc_numpar"))
+        End Using
+    End Sub
+
+    ' J26: the account's price lists in force today.
+    <Fact>
+    Public Sub J26_Listini()
+        Using frm As FRMDKKONS = ConConti()
+            frm.grvConto.FocusedRowHandle = 1
+            frm.tlbContoListini_ItemClick(Nothing, Nothing)
+            Assert.Equal("3", Righe(frm.grvList, "lc_listino"))
+        End Using
+    End Sub
+
+    ' J27: the account's discounts in force today.
+    <Fact>
+    Public Sub J27_Sconti()
+        Using frm As FRMDKKONS = ConConti()
+            frm.tlbContoSconti_ItemClick(Nothing, Nothing)
+            Assert.Equal("1", Righe(frm.grvSco, "so_codtpro"))
+        End Using
+    End Sub
+
+    ' J28: without the contracts licence bit the item is hidden; behind that check it opens the contracts program.
+    <Fact>
+    Public Sub J28_Contratti()
+        Using frm As FRMDKKONS = ConConti()
+            Assert.False(frm.tlbContoVisContratti.Visible)
+            frm.tlbContoVisContratti_ItemClick(Nothing, Nothing)
+            Dim r As NTSRichiestaProgramma = Ultimo(frm)
+            Assert.Equal("FRMREGTES/BNREGTES", r.strClass & "/" & r.strDll)
+            Assert.Equal(1001D, r.oPar.dPar1)
+            Assert.True(r.oPar.bPar1 And r.bFlag1 And r.bFlag2)
+        End Using
+    End Sub
+
+    ' J29: the VoIP program is asked to call the account.
+    <Fact>
+    Public Sub J29_Chiama()
+        Using frm As FRMDKKONS = ConConti()
+            frm.tlbSkype_ItemClick(Nothing, Nothing)
+            Dim r As NTSRichiestaProgramma = Ultimo(frm)
+            Assert.Equal("FRM__SKYP/BN__SKYP", r.strClass & "/" & r.strDll)
+            Assert.Equal("C|1001", r.oPar.strPar1 & "|" & r.oPar.dPar1)
+            Assert.True(Not r.bFlag1 And r.bFlag2)
+        End Using
+    End Sub
+
+    ' J30: the map program gets every loaded account, numbered in the grid's order.
+    <Fact>
+    Public Sub J30_LocalizzaConti()
+        Using frm As FRMDKKONS = ConConti()
+            frm.tlbContoLocalizza_ItemClick(Nothing, Nothing)
+            Dim r As NTSRichiestaProgramma = Ultimo(frm)
+            Assert.Equal("FRM__LOCA/BN__LOCA", r.strClass & "/" & r.strDll)
+            Assert.Equal("S1A1001,S2A1002,S3A2001", String.Join(",", r.dtPar1.Rows.Cast(Of DataRow).Select(
+                Function(d) CStr(d("xx_sel")) & CStr(d("xx_order")) & CStr(d("xx_tipo")) & CStr(d("xx_conto")))))
+        End Using
+    End Sub
+
+    ' J31: the article zoom's choice, only warehouse 2 (trailing comma dropped), no stock test: one row per article and
+    ' warehouse with its stock; the options are kept in the history entry (after the tab's first-visit load, J4).
+    <Fact>
+    Public Sub J31_SelezioneArticoli()
+        Using frm As FRMDKKONS = Apri()
+            frm.opMagazSolo.Checked = True
+            frm.edMagazSolo.Text = "2,"
+            frm.cbTestEsist.SelectedValue = " "
+            NTSZOOM.strTestAnswer = "artico.ar_codart IN ('A1', 'A2')"
+            frm.cmdArtiSelez_Click(frm.cmdArtiSelez, EventArgs.Empty)
+            Assert.Equal("A1,A2", Righe(frm.grvArti, "ar_codart"))
+            Assert.Equal("2,2", Righe(frm.grvArti, "xx_magaz"))
+            Assert.Equal(5D, CDec(frm.grvArti.GetDataRow(0)("xx_esist")))
+            Assert.Equal("1§2§ §artico.ar_codart IN ('A1', 'A2')", frm.arArti(1))
+            Assert.Equal("2/2", frm.lbArtiPosiz.Text)
+        End Using
+    End Sub
+
+    ' J32: the last search again with the options now on screen (each warehouse) as a new history entry.
+    <Fact>
+    Public Sub J32_RicaricaArticoli()
+        Using frm As FRMDKKONS = ConArticoli()
+            frm.opMagazTutti.Checked = True
+            frm.cmdArticoAggiorna_Click(frm.cmdArticoAggiorna, EventArgs.Empty)
+            Assert.Equal("0§§ §" & TUTTI_ARTI, frm.arArti(frm.nArtiQueryCorrente))
+            Assert.Equal("A1,A1,A2,A2,A3,A3", Righe(frm.grvArti, "ar_codart"))
+            Assert.Equal("3/3", frm.lbArtiPosiz.Text)
+        End Using
+    End Sub
+
+    ' J33: the master of the focused article by its kind: plain -> BSMGARTI on all loaded codes; variants -> BSMGARTV;
+    ' variants with sizes -> BSTCARTV, both with APRI;<code>.
+    <Fact>
+    Public Sub J33_ApriArticolo()
+        Using frm As FRMDKKONS = ConArticoli()
+            frm.tlbArtiApriArtico_ItemClick(Nothing, Nothing)
+            Dim r As NTSRichiestaProgramma = Ultimo(frm)
+            Assert.Equal("BSMGARTI/CLSMGARTI", r.strProg & "/" & r.strClass)
+            Assert.Equal("artico.ar_codart IN ('A1','A2','A3')|artico.ar_codart|A1", r.oPar.strPar1 & "|" & r.oPar.strPar2 & "|" & r.oPar.strPar3)
+            For Each s As String() In {New String() {"1", "BSMGARTV/CLSMGARTV", "APRI;A2"}, New String() {"2", "BSTCARTV/CLSTCARTV", "APRI;A3"}}
+                frm.grvArti.FocusedRowHandle = CInt(s(0))
+                frm.tlbArtiApriArtico_ItemClick(Nothing, Nothing)
+                r = Ultimo(frm)
+                Assert.Equal(s(1) & "|" & s(2), r.strProg & "/" & r.strClass & "|" & r.strParam)
+                Assert.Null(r.oPar)
+            Next
+        End Using
+    End Sub
+
+    ' J34: the article master opens empty.
+    <Fact>
+    Public Sub J34_NuovoArticolo()
+        Using frm As FRMDKKONS = Console()
+            frm.tlbArtiNuovoArtico_ItemClick(Nothing, Nothing)
+            Dim r As NTSRichiestaProgramma = Ultimo(frm)
+            Assert.Equal("BSMGARTI/CLSMGARTI", r.strProg & "/" & r.strClass)
+            Assert.Null(r.oPar)
+        End Using
+    End Sub
+
+    ' J35: the article's open supplier/production orders, then its open commitments.
+    <Fact>
+    Public Sub J35_OrdiniImpegniArticolo()
+        Using frm As FRMDKKONS = ConArticoli()
+            frm.tlbArtiVisOrdDaEva_ItemClick(Nothing, Nothing)
+            Assert.Equal("O4", Righe(frm.grvOrd, "mo_tipork") & Righe(frm.grvOrd, "mo_numord"))
+            frm.tlbArtiVisImpDaEva_ItemClick(Nothing, Nothing)
+            Assert.Equal("1,2", Righe(frm.grvOrd, "mo_numord"))
+        End Using
+    End Sub
+
+    ' J36: the article's picking notes still to fulfil.
+    <Fact>
+    Public Sub J36_NoteArticolo()
+        Using frm As FRMDKKONS = ConArticoli()
+            frm.tlbArtiNoteDaEva_ItemClick(Nothing, Nothing)
+            Assert.Equal("W1", Righe(frm.grvMag, "tm_tipork") & Righe(frm.grvMag, "tm_numdoc"))
+        End Using
+    End Sub
+
+    ' J37: the article's recent purchases/loads, then its recent sales/unloads.
+    <Fact>
+    Public Sub J37_AcquistiVenditeArticolo()
+        Using frm As FRMDKKONS = ConArticoli()
+            frm.tlbArtAcqRecent_ItemClick(Nothing, Nothing)
+            Assert.Equal("L5", Righe(frm.grvMag, "tm_tipork") & Righe(frm.grvMag, "tm_numdoc"))
+            frm.tlbArtVendRecent_ItemClick(Nothing, Nothing)
+            Assert.Equal("B3", Righe(frm.grvMag, "tm_tipork") & Righe(frm.grvMag, "tm_numdoc"))
+        End Using
+    End Sub
+
+    ' J38: the article's order proposals that are not in state T.
+    <Fact>
+    Public Sub J38_ProposteArticolo()
+        Using frm As FRMDKKONS = ConArticoli()
+            frm.tlbArtProposte_ItemClick(Nothing, Nothing)
+            Assert.Equal("1", Righe(frm.grvProp, "ol_progr"))
+        End Using
+    End Sub
+
+    ' J39: the article's price lists in force today, of every account.
+    <Fact>
+    Public Sub J39_ListiniArticolo()
+        Using frm As FRMDKKONS = ConArticoli()
+            frm.tlbArtListini_ItemClick(Nothing, Nothing)
+            Assert.Equal("1,3", Righe(frm.grvList, "lc_listino"))
+        End Using
+    End Sub
+
+    ' J40: the article's discounts in force today, of every account.
+    <Fact>
+    Public Sub J40_ScontiArticolo()
+        Using frm As FRMDKKONS = ConArticoli()
+            frm.tlbArtSconti_ItemClick(Nothing, Nothing)
+            Assert.Equal("1,3", Righe(frm.grvSco, "so_codtpro"))
+        End Using
+    End Sub
+
+    ' No account / article focused: the jobs that need one give [R-Conto] / [R-Arti] and stop; the organisation,
+    ' destinations, contracts and call jobs stop silently. Nothing is loaded and no program is asked for.
+    <Fact>
+    Public Sub NessunaRigaFocalizzata()
+        Using frm As FRMDKKONS = Console()
+            For Each s As String In {"ApriAnagra", "Dcst", "Globale", "OrdDaEva", "NoteDaEva", "OrdRecent", "VendAcqRecent",
+                                     "OffRecent", "Proposte", "Scadenze", "Listini", "Sconti"}
+                CLE__APP.Messaggi.Clear()
+                CallByName(frm, "tlbConto" & s & "_ItemClick", CallType.Method, Nothing, Nothing)
+                Assert.Equal({R_CONTO}, CLE__APP.Messaggi.ToArray)
+            Next
+            For Each s As String In {"tlbArtiApriArtico", "tlbArtiVisOrdDaEva", "tlbArtiVisImpDaEva", "tlbArtiNoteDaEva", "tlbArtAcqRecent",
+                                     "tlbArtVendRecent", "tlbArtProposte", "tlbArtListini", "tlbArtSconti"}
+                CLE__APP.Messaggi.Clear()
+                CallByName(frm, s & "_ItemClick", CallType.Method, Nothing, Nothing)
+                Assert.Equal({R_ARTI}, CLE__APP.Messaggi.ToArray)
+            Next
+            CLE__APP.Messaggi.Clear()
+            For Each s As String In {"tlbContoVisOrganig", "tlbContoVisDestdiv", "tlbContoVisContratti", "tlbSkype"}
+                CallByName(frm, s & "_ItemClick", CallType.Method, Nothing, Nothing)
+            Next
+            Assert.Empty(CLE__APP.Messaggi)
+            Assert.Empty(Richieste(frm))
+            Assert.True(frm.dsOrd Is Nothing And frm.dsMag Is Nothing And frm.dsList Is Nothing)
+        End Using
+    End Sub
+
+    ' A cancelled zoom (empty answer) loads nothing and leaves the history empty.
+    <Fact>
+    Public Sub ZoomAnnullato()
+        Using frm As FRMDKKONS = Apri()
+            NTSZOOM.strTestAnswer = ""
+            frm.cmdContoSelez_Click(frm.cmdContoSelez, EventArgs.Empty)
+            frm.cmdArtiSelez_Click(frm.cmdArtiSelez, EventArgs.Empty)
+            Assert.True(frm.dsConto Is Nothing And frm.dsArti Is Nothing)
+            Assert.Equal("0/0|0/0", frm.lbContoPosiz.Text & "|" & frm.lbArtiPosiz.Text)
+            Assert.Empty(CLE__APP.Messaggi)
+        End Using
+    End Sub
+
+    ' The warehouse list of "Solo": empty, or not made of codes and commas, is refused and nothing is loaded (the
+    ' tab's first-visit load, J4, is refused too); the re-run with no search yet is refused.
+    <Fact>
+    Public Sub ArticoliRifiuti()
+        Using frm As FRMDKKONS = Apri()
+            frm.cmdArticoAggiorna_Click(frm.cmdArticoAggiorna, EventArgs.Empty)
+            frm.opMagazSolo.Checked = True
+            NTSZOOM.strTestAnswer = TUTTI_ARTI
+            For Each s As String In {"", "1,a"}
+                frm.edMagazSolo.Text = s
+                frm.cmdArtiSelez_Click(frm.cmdArtiSelez, EventArgs.Empty)
+            Next
+            Assert.Equal({"Ancora non è stata fatta nessuna ricerca di articoli. Operazione annullata",
+                          "Attenzione: con selezionato 'Solo alcuni magazzini' è necessario indicare i codici dei magazzini, separati da ','",
+                          "Attenzione: nel campo 'Solo alcuni magazzini' è necessario indicare solo codici magazzini separati da ','"},
+                         CLE__APP.Messaggi.Distinct.ToArray)
+            Assert.True(frm.dsArti Is Nothing)
+            Assert.Empty(frm.arArti)
+        End Using
+    End Sub
+
+End Class
