@@ -32,6 +32,16 @@ Namespace SytaVan
 
     Public Class NTSGrid
         Inherits GridControl
+
+        ''' <summary>The data of the last drag started from the grid (its drop targets are other programs of the application).</summary>
+        Public Property NTSDatiTrascinati As Object
+
+        Public Shadows Function DoDragDrop(ByVal data As Object, ByVal allowedEffects As DragDropEffects) As DragDropEffects
+            NTSDatiTrascinati = data
+            ' The drag loop waits for the mouse button's release: like the modal boxes, only with a user at the screen.
+            If Not CLE__APP.bInterattivo Then Return DragDropEffects.None
+            Return MyBase.DoDragDrop(data, allowedEffects)
+        End Function
     End Class
 
     ''' <summary>
