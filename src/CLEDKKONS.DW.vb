@@ -58,31 +58,24 @@ Partial Public Class CLEDKKONS
         End Try
     End Function
 
-    ' nVal = sum of the field dd_alias of the facts of the statistic dd_coddwim. A statistic or a field that does
-    ' not exist is a configuration error: reported, False.
+    ' nVal = sum of the field dd_alias of the facts of the statistic dd_coddwim (read as for a chart). A statistic or
+    ' a field that does not exist is a configuration error: reported, False.
     Public Overridable Function CaricaValoreCruscotto(ByVal drRow As DataRow, ByRef nVal As Decimal) As Boolean
         nVal = 0
         Try
-            Dim strDitta As String = DittaRiga(drRow)
             Dim strAlias As String = NTSCStr(drRow("dd_alias")).Trim.ToLower
             Dim strGruppo As String = NTSCStr(drRow("dd_coddwim")).Trim
             Dim strCrus As String = "Cruscotto " & NTSCStr(drRow("dd_statist")) & "|" & NTSCStr(drRow("dd_progr")) & " '" & NTSCStr(drRow("dd_descr")) & "': "
             Dim nGruppo As Integer
             If Not Integer.TryParse(strGruppo, nGruppo) Then Return Rifiuta(strCrus & "statistica del datawarehouse '" & strGruppo & "' non valida.")
-
-            ' the field must be a numeric column of dwarehe (its name goes into the SQL text)
-            Dim dtCampi As New DataTable
-            Leggi("SELECT column_name FROM information_schema.columns WHERE table_schema = current_schema() AND table_name = 'dwarehe'" &
-                  " AND data_type IN ('numeric', 'integer', 'smallint', 'bigint', 'real', 'double precision')", dtCampi)
-            If Not dtCampi.Rows.Cast(Of DataRow).Any(Function(r) NTSCStr(r(0)) = strAlias) Then
+            Dim ds As DataSet = Nothing
+            If Not CaricaGrafico(nGruppo, "", ds) Then Return False
+            Dim dt As DataTable = ds.Tables("DWAREHE")
+            If Not dt.Columns.Contains(strAlias) OrElse Not {GetType(Integer), GetType(Short), GetType(Long), GetType(Decimal), GetType(Single),
+                                                              GetType(Double)}.Contains(dt.Columns(strAlias).DataType) Then
                 Return Rifiuta(strCrus & "campo '" & strAlias & "' non presente fra i valori del datawarehouse.")
             End If
-
-            Dim dt As New DataTable
-            Leggi("SELECT (SELECT COUNT(*) FROM dwgruppi WHERE codditt = @p0 AND dg_codgruppo = @p1) AS gruppi," &
-                  " (SELECT COALESCE(SUM(" & strAlias & "), 0) FROM dwarehe WHERE codditt = @p0 AND dw_codgruppo = @p1) AS valore", dt, strDitta, nGruppo)
-            If NTSCInt(dt.Rows(0)("gruppi")) = 0 Then Return Rifiuta(strCrus & "statistica del datawarehouse " & nGruppo & " inesistente.")
-            nVal = NTSCDec(dt.Rows(0)("valore"))
+            nVal = NTSCDec(dt.Compute("SUM([" & strAlias & "])", ""))
             Return True
         Catch ex As Exception
             Return Errore(ex)
@@ -109,7 +102,7 @@ Partial Public Class CLEDKKONS
         Try
             Dim dtGr As New DataTable
             Leggi("SELECT dg_descr FROM dwgruppi WHERE codditt = @p0 AND dg_codgruppo = @p1", dtGr, strDittaCorrente, nCodGruppo)
-            If dtGr.Rows.Count = 0 Then Return Rifiuta("Grafico: statistica del datawarehouse " & nCodGruppo & " inesistente.")
+            If dtGr.Rows.Count = 0 Then Return Rifiuta("Grafici e cruscotti: statistica del datawarehouse " & nCodGruppo & " inesistente.")
             strCaption = NTSCStr(dtGr.Rows(0)("dg_descr"))
             If ds Is Nothing Then ds = New DataSet
             If ds.Tables.Contains("DWAREHE") Then ds.Tables.Remove("DWAREHE")

@@ -17,26 +17,25 @@ Partial Public Class CLEDKKONS
     Public strControl As String = ""
     Public dsDwlayouteShared As DataSet = Nothing
 
-    Protected strConnessione As String = ""
+    ' connection string: appSetting "Database" (also serves EseguiQuery on an entity that was not initialised)
+    Protected Shared ReadOnly strConnessione As String = System.Configuration.ConfigurationManager.AppSettings("Database")
     ' company of the last list read (the members without a company argument work on it)
     Protected strDittaCorrente As String = ""
 
     Protected Const COLORE_ERRORE As Integer = -44966   ' Color.FromArgb(255, 80, 90).ToArgb
     Protected Const ERR_PIVA As String = "(an_pariva <> '' AND an_pariva !~ '^[0-9]{11}$')"
     Protected Const ERR_CODFIS As String = "(an_codfis <> '' AND an_codfis !~ '^([A-Za-z0-9]{16}|[0-9]{11})$')"
-    Protected Const CAMPI_MAG As String = "tm_tipork,tm_anno,tm_serie,tm_numdoc,mm_riga,tm_conto,tm_datdoc,tm_flevas,tm_flfatt," &
-        "tm_vistato,tm_scorpo,tm_valuta,mm_nprflevas,mm_prezzo,tm_tipobf,mm_tipork,mm_anno,mm_serie,mm_numdoc,mm_codart," &
+    ' warehouse columns: always read, and all those that strCampiSelectMag may ask for
+    Protected Const CAMPI_MAG_OBBL As String = "tm_tipork,tm_anno,tm_serie,tm_numdoc,mm_riga,tm_conto,tm_datdoc,tm_flevas,tm_flfatt," &
+        "tm_vistato,tm_scorpo,tm_valuta,mm_nprflevas,mm_prezzo"
+    Protected Const CAMPI_MAG As String = CAMPI_MAG_OBBL & ",tm_tipobf,mm_tipork,mm_anno,mm_serie,mm_numdoc,mm_codart," &
         "mm_descr,mm_fase,mm_unmis,mm_ump,mm_colli,mm_quant,mm_scont1,mm_scont2,mm_scont3,mm_valore,mm_magaz,mm_magaz2," &
         "mm_causale,mm_causale2,mm_ortipo,mm_oranno,mm_orserie,mm_ornum,mm_orriga,mm_stasino"
-    Protected Const N_CAMPI_MAG_OBBL As Integer = 14   ' the first 14 names of CAMPI_MAG are always read
+    Protected Const RESIDUO As String = "CASE WHEN mo_flevas = 'C' AND mo_quant > mo_quaeva THEN mo_quant - mo_quaeva ELSE 0 END"
     Protected Const JOIN_ORD As String = " FROM testord JOIN movord ON movord.codditt = testord.codditt AND mo_tipork = td_tipork" &
         " AND mo_anno = td_anno AND mo_serie = td_serie AND mo_numord = td_numord AND mo_vers = td_vers"
     Protected Const JOIN_MAG As String = " FROM testmag JOIN movmag ON movmag.codditt = testmag.codditt AND mm_tipork = tm_tipork" &
         " AND mm_anno = tm_anno AND mm_serie = tm_serie AND mm_numdoc = tm_numdoc"
-
-    Public Sub New()
-        MyBase.New()
-    End Sub
 
     ' Opens the connection once to check it: the members open their own (pooled) connections.
     Public Overrides Function Init(ByVal App As CLE__APP, ByVal Script As Object, ByVal CleComm As Object, ByVal Tabella As String,
@@ -44,7 +43,6 @@ Partial Public Class CLEDKKONS
         Try
             If Not MyBase.Init(App, Script, CleComm, Tabella, Remoting, RemoteServer, RemotePort) Then Return False
             strDittaCorrente = oApp.Ditta
-            strConnessione = System.Configuration.ConfigurationManager.AppSettings("Database")
             Using conn As Npgsql.NpgsqlConnection = Connessione()
             End Using
             Return True
@@ -91,7 +89,7 @@ Partial Public Class CLEDKKONS
     ' Reads in a read-only transaction: the forms' filters reach the database as SQL text.
     Protected Overridable Sub LeggiPar(ByVal strSQL As String, ByVal dt As DataTable, ByVal oPar As IDictionary(Of String, Object))
         Using conn As Npgsql.NpgsqlConnection = Connessione(), tr As Npgsql.NpgsqlTransaction = conn.BeginTransaction()
-            Comando(tr, "SET TRANSACTION READ ONLY", Par(New Object() {})).ExecuteNonQuery()
+            Esegui(tr, "SET TRANSACTION READ ONLY")
             Using da As New Npgsql.NpgsqlDataAdapter(Comando(tr, strSQL, oPar))
                 da.Fill(dt)
             End Using
@@ -127,17 +125,12 @@ Partial Public Class CLEDKKONS
         Next
         Return "(" & strRet & ")"
     End Function
-
-    Protected Function DittaRiga(ByVal dr As DataRow) As String
-        If dr.Table.Columns.Contains("codditt") Then Return NTSCStr(dr("codditt"))
-        Return strDittaCorrente
-    End Function
 #End Region
 
 #Region "Filtri"
     ' The forms' filter: conditions joined by §; "col|='A'|='B'" means col = 'A' OR col = 'B'; any other
     ' condition is SQL text written by the forms and dialogs and is kept as it is. Gives " AND (...)" clauses.
-    Public Overridable Function CreaWhere(ByVal strWhere As String) As String
+    Protected Overridable Function CreaWhere(ByVal strWhere As String) As String
         Dim strRet As String = ""
         For Each strCond As String In strWhere.Split("§"c)
             strCond = strCond.Trim
@@ -245,7 +238,7 @@ Partial Public Class CLEDKKONS
                     strSQL = "SELECT movord.*, 'N' AS xx_osel, 0 AS xx_opfattibile, td_tipork, td_anno, td_serie, td_numord, td_conto," &
                         " td_datord, td_tipobf, td_codagen, td_codagen2, td_coddest, td_coddest2, COALESCE(an_descr1, '') AS xx_conto," &
                         " COALESCE(an_descr2, '') AS xx_descr2, COALESCE(an_blocco, 'N') AS xx_blocco, " & Fase("mo_", "movord.codditt") &
-                        " AS xx_ordfase, CASE WHEN mo_flevas = 'C' AND mo_quant > mo_quaeva THEN mo_quant - mo_quaeva ELSE 0 END AS xx_ordqtares, " &
+                        " AS xx_ordfase, " & RESIDUO & " AS xx_ordqtares, " &
                         PrzNet("mo_") & " AS xx_ordprznet, " & Tab("tpbf", "td_tipobf", "testord.codditt") & " AS xx_tipobf, " &
                         Tab("maga", "mo_magaz", "movord.codditt") & " AS xx_ordmagaz, " & Giacenze("xx_ordesist", "xx_orddispnetta") &
                         JOIN_ORD & JoinAnagra("td_conto", "testord.codditt") & JoinArtico("mo_codart", "movord.codditt") &
@@ -275,14 +268,14 @@ Partial Public Class CLEDKKONS
                     strTabella = "SCADEN"
                     ' leading field: S = also the bank receipts (RB) issued and not yet due
                     Dim bRbEmesse As Boolean = strWhere.StartsWith("S§")
-                    If strWhere.StartsWith("S§") OrElse strWhere.StartsWith("N§") Then strWhere = strWhere.Substring(2)
+                    If bRbEmesse OrElse strWhere.StartsWith("N§") Then strWhere = strWhere.Substring(2)
                     Dim strSel As String = "SELECT scaden.*, COALESCE(an_descr1, '') AS xx_scadconto, " & Conto("sc_controp", "scaden.codditt") &
                         " AS xx_scadcontrop, " & Tab("paga", "sc_codpaga", "scaden.codditt") & " AS xx_codpaga, " &
                         Tab("banc", "sc_codbanc", "scaden.codditt") & " AS xx_codbanc FROM scaden" & JoinAnagra("sc_conto", "scaden.codditt") &
                         " WHERE scaden.codditt = @p0"
                     strSQL = strSel & CreaWhere(strWhere)
                     If bRbEmesse Then
-                        strSQL &= " UNION ALL " & strSel & CreaWhere(String.Join("§", strWhere.Split("§"c).Where(Function(s) Not s.Contains("sc_flsaldato")))) &
+                        strSQL &= " UNION " & strSel & CreaWhere(String.Join("§", strWhere.Split("§"c).Where(Function(s) Not s.Contains("sc_flsaldato")))) &
                             " AND sc_tippaga = 2 AND sc_flsaldato = 'S' AND sc_datsca >= CURRENT_DATE"
                     End If
                     strSQL &= " ORDER BY sc_datsca, sc_conto"
@@ -336,9 +329,9 @@ Partial Public Class CLEDKKONS
 
     ' Warehouse columns: the fixed ones plus the known names listed in strCampiSelectMag (all when it is empty).
     Protected Function CampiMag() As String
-        Dim aNoti() As String = CAMPI_MAG.Split(","c)
         If NTSCStr(strCampiSelectMag).Trim = "" Then Return CAMPI_MAG.Replace(",", ", ")
-        Dim lCampi As List(Of String) = aNoti.Take(N_CAMPI_MAG_OBBL).ToList
+        Dim aNoti() As String = CAMPI_MAG.Split(","c)
+        Dim lCampi As List(Of String) = CAMPI_MAG_OBBL.Split(","c).ToList
         For Each strCampo As String In strCampiSelectMag.Split(","c)
             strCampo = strCampo.Trim.ToLower
             If aNoti.Contains(strCampo) AndAlso Not lCampi.Contains(strCampo) Then lCampi.Add(strCampo)
@@ -365,20 +358,21 @@ Partial Public Class CLEDKKONS
             strMag = " AND mg.tb_codmaga = ANY(@p1)"
             aValori.Add(aParti(1).Split(","c).Where(Function(s) s.Trim <> "").Select(Function(s) NTSCInt(s)).ToArray)
         End If
+        ' stock figures of progmag: per warehouse, or summed over the warehouses (mode -1)
+        Dim strGiac As String = If(bMag, "progmag", "(SELECT codditt, codart, fase, SUM(esist) AS esist, SUM(ordin) AS ordin, SUM(impeg) AS impeg," &
+                                                    " SUM(prenot) AS prenot FROM progmag GROUP BY codditt, codart, fase)")
         Return "SELECT * FROM (SELECT artico.codditt, 'N' AS xx_asel, 0.0 AS xx_aqtaord, CURRENT_DATE + ar_rrfence AS xx_adatcons," &
-            " ar_forn AS xx_aforn, " & Conto("ar_forn", "artico.codditt") & " AS xx_adesforn, ar_codart, ar_descr, ar_desint, ar_forn, " &
-            Conto("ar_forn", "artico.codditt") & " AS xx_forn, ar_rrfence, ar_gesvar, ar_codtagl, ar_descrit, f.fase AS xx_fase," &
-            " f.descr AS xx_desfase, " & If(bMag, "mg.tb_codmaga AS xx_magaz, mg.tb_desmaga AS xx_desmaga", "0 AS xx_magaz, '' AS xx_desmaga") &
-            ", COALESCE(g.esist, 0) AS xx_esist, COALESCE(g.ordin, 0) AS xx_ordin, COALESCE(g.impeg, 0) AS xx_impeg," &
-            " COALESCE(g.prenot, 0) AS xx_prenot, COALESCE(g.esist + g.ordin - g.impeg, 0) AS xx_dispon," &
-            " COALESCE(g.esist - g.impeg - g.prenot, 0) AS xx_disponnet, ar_scomin AS xx_scomin, ar_scomax AS xx_scomax," &
-            " ar_lotto AS xx_lotto, ar_polriord AS xx_polriord FROM artico" &
+            " ar_forn AS xx_aforn, COALESCE(an_descr1, '') AS xx_adesforn, ar_codart, ar_descr, ar_desint, ar_forn, COALESCE(an_descr1, '') AS xx_forn," &
+            " ar_rrfence, ar_gesvar, ar_codtagl, ar_descrit, f.fase AS xx_fase, f.descr AS xx_desfase, " &
+            If(bMag, "mg.tb_codmaga AS xx_magaz, mg.tb_desmaga AS xx_desmaga", "0 AS xx_magaz, '' AS xx_desmaga") & ", " &
+            Giacenze("xx_esist", "xx_disponnet") & ", COALESCE(g.ordin, 0) AS xx_ordin, COALESCE(g.impeg, 0) AS xx_impeg," &
+            " COALESCE(g.prenot, 0) AS xx_prenot, COALESCE(g.esist + g.ordin - g.impeg, 0) AS xx_dispon, ar_scomin AS xx_scomin," &
+            " ar_scomax AS xx_scomax, ar_lotto AS xx_lotto, ar_polriord AS xx_polriord FROM artico" & JoinAnagra("ar_forn", "artico.codditt") &
             " JOIN (SELECT codditt, ar_codart AS codart, 0 AS fase, CAST('' AS varchar) AS descr FROM artico" &
             " UNION ALL SELECT codditt, af_codart, af_fase, af_descr FROM artfasi) f ON f.codditt = artico.codditt AND f.codart = ar_codart" &
             If(bMag, " JOIN tabmaga mg ON mg.codditt = artico.codditt" & strMag, "") &
-            " LEFT JOIN (SELECT codditt, codart, fase, " & If(bMag, "magaz", "0 AS magaz") & ", SUM(esist) AS esist, SUM(ordin) AS ordin," &
-            " SUM(impeg) AS impeg, SUM(prenot) AS prenot FROM progmag GROUP BY 1, 2, 3, 4) g ON g.codditt = artico.codditt" &
-            " AND g.codart = ar_codart AND g.fase = f.fase" & If(bMag, " AND g.magaz = mg.tb_codmaga", "") &
+            " LEFT JOIN " & strGiac & " g ON g.codditt = artico.codditt AND g.codart = ar_codart AND g.fase = f.fase" &
+            If(bMag, " AND g.magaz = mg.tb_codmaga", "") &
             " WHERE artico.codditt = @p0" & CreaWhere(aParti(3)) & ") q" & strTest & " ORDER BY ar_codart, xx_fase, xx_magaz"
     End Function
 
@@ -398,7 +392,7 @@ Partial Public Class CLEDKKONS
 #End Region
 
 #Region "Ordini"
-    ' Checks the ticked order rows (open, of one fulfillable type, account, agents and destinations) and gives in
+    ' Checks the ticked open order rows (one fulfillable type, account, agents and destinations) and gives in
     ' strErr the condition that identifies them, for the zoom ZOOMMOVORD.
     Public Overridable Function OrdPreparaQueryRigheEvadi(ByVal rws() As DataRow, ByRef strErr As String) As Boolean
         Try
@@ -407,7 +401,6 @@ Partial Public Class CLEDKKONS
                 Return Rifiuta("Con questa funzione è possibile evadere solo Impegni clienti, Ordini fornitori, Ordini di produzione, Impegni di trasferimento.")
             End If
             For Each dr As DataRow In rws
-                If NTSCStr(dr("mo_flevas")) <> "C" Then Return Rifiuta("Sono state selezionate delle righe già evase.")
                 For Each strCampo As String In New String() {"mo_tipork", "td_conto", "td_codagen", "td_codagen2", "td_coddest", "td_coddest2"}
                     If NTSCStr(dr(strCampo)) <> NTSCStr(rws(0)(strCampo)) Then
                         Return Rifiuta("Le righe selezionate devono avere stesso tipo documento, cliente/fornitore, agenti e destinazioni.")
@@ -428,7 +421,7 @@ Partial Public Class CLEDKKONS
                                                ByVal nRiga As Integer, ByRef dtOrdMat As DataTable) As Boolean
         Try
             Dim dt As New DataTable("ORDMAT")
-            Leggi("SELECT movord.*, CASE WHEN mo_flevas = 'C' AND mo_quant > mo_quaeva THEN mo_quant - mo_quaeva ELSE 0 END AS xx_resid, " &
+            Leggi("SELECT movord.*, " & RESIDUO & " AS xx_resid, " &
                   Giacenze("xx_esist", "xx_dispnetta") & " FROM movord" & JoinArtico("mo_codart", "movord.codditt") &
                   JoinGiacenze("mo_", "movord.codditt") & " WHERE movord.codditt = @p0 AND mo_tiporkor = @p1 AND mo_annoor = @p2" &
                   " AND mo_serieor = @p3 AND mo_numordor = @p4 AND mo_rigaor = @p5" &
@@ -447,7 +440,7 @@ Partial Public Class CLEDKKONS
     Public Overridable Function MagNotePrelPerEvasione(ByVal aRighe() As DataRow, ByRef dtNote As DataTable) As Boolean
         Try
             If aRighe Is Nothing OrElse aRighe.Length = 0 Then Return Rifiuta("Selezionare almeno una riga.")
-            Dim aValori As New List(Of Object) From {DittaRiga(aRighe(0))}
+            Dim aValori As New List(Of Object) From {strDittaCorrente}
             Dim dt As New DataTable("NOTE")
             Leggi("SELECT testmag.codditt, tm_tipork, tm_anno, tm_serie, tm_numdoc, mm_riga, tm_conto, tm_datdoc, mm_codart, mm_descr, mm_fase," &
                   " mm_unmis, mm_magaz, mm_quant, mm_prezzo, mm_ortipo, mm_oranno, mm_orserie, mm_ornum, mm_orriga" & JOIN_MAG &
@@ -472,7 +465,7 @@ Partial Public Class CLEDKKONS
             If aRighe.Select(Function(dr) NTSCStr(dr("tm_tipork"))).Distinct.Count > 1 Then
                 Return Rifiuta("Selezionare documenti di un solo tipo.")
             End If
-            Dim aValori As New List(Of Object) From {DittaRiga(aRighe(0))}
+            Dim aValori As New List(Of Object) From {strDittaCorrente}
             Dim dt As New DataTable("DOCU")
             Leggi("SELECT codditt, tm_tipork, tm_anno, tm_serie, tm_numdoc, tm_conto, tm_datdoc, tm_tipobf, tm_valuta, tm_scorpo FROM testmag" &
                   " WHERE codditt = @p0 AND tm_tipork IN ('M', 'B', 'T') AND tm_flfatt <> 'S' AND " &
@@ -493,28 +486,25 @@ Partial Public Class CLEDKKONS
         Try
             If Array.IndexOf(New String() {"D", "K", "£", "(", "P"}, strTipo) < 0 Then Return Rifiuta("Tipo di fattura non valido: " & strTipo)
             If nAnno <= 0 OrElse dtDocu Is Nothing OrElse dtDocu.Rows.Count = 0 Then Return Rifiuta("Nessun documento da fatturare.")
-            Dim dt As New DataTable("FATTURE")
-            For Each strCol As String In "codditt,tm_tipork,tm_serie,tm_scorpo,tm_anno,tm_numdoc,tm_conto,tm_valuta,tm_datdoc".Split(","c)
-                dt.Columns.Add(strCol, If(dt.Columns.Count < 4, GetType(String), If(strCol = "tm_datdoc", GetType(Date), GetType(Integer))))
-            Next
+            ' one row per invoice, with the columns of the documents (MagDocuPerFatturazione), in the order of the INSERT
+            Dim dt As DataTable = dtDocu.Clone()
+            dt.TableName = "FATTURE"
             strSerie = NTSCStr(strSerie)
-            Dim strDitta As String = DittaRiga(dtDocu.Rows(0))
             Using conn As Npgsql.NpgsqlConnection = Connessione(), tr As Npgsql.NpgsqlTransaction = conn.BeginTransaction()
                 Dim drFatt As DataRow = Nothing
                 Dim nRiga As Integer = 0
                 Dim nNumero As Integer = CInt(Comando(tr, "SELECT COALESCE(MAX(tm_numdoc), 0) + 1 FROM testmag WHERE codditt = @p0 AND tm_tipork = @p1" &
-                                                      " AND tm_anno = @p2 AND tm_serie = @p3", Par(New Object() {strDitta, strTipo, nAnno, strSerie})).ExecuteScalar())
+                                                      " AND tm_anno = @p2 AND tm_serie = @p3", Par(New Object() {strDittaCorrente, strTipo, nAnno, strSerie})).ExecuteScalar())
                 For Each drDoc As DataRow In dtDocu.Rows
                     If drFatt Is Nothing OrElse NTSCInt(drFatt("tm_conto")) <> NTSCInt(drDoc("tm_conto")) OrElse
                        NTSCInt(drFatt("tm_valuta")) <> NTSCInt(drDoc("tm_valuta")) OrElse NTSCStr(drFatt("tm_scorpo")) <> NTSCStr(drDoc("tm_scorpo")) Then
-                        drFatt = dt.Rows.Add(strDitta, strTipo, strSerie, NTSCStr(drDoc("tm_scorpo")), nAnno, nNumero + dt.Rows.Count,
-                                             NTSCInt(drDoc("tm_conto")), NTSCInt(drDoc("tm_valuta")), dData)
-                        Esegui(tr, "INSERT INTO testmag (codditt, tm_tipork, tm_anno, tm_serie, tm_numdoc, tm_conto, tm_datdoc, tm_tipobf, tm_flfatt," &
-                               " tm_valuta, tm_scorpo) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, 'S', @p8, @p9)", strDitta, strTipo, nAnno,
-                               strSerie, drFatt("tm_numdoc"), drFatt("tm_conto"), dData, NTSCInt(drDoc("tm_tipobf")), drFatt("tm_valuta"), drFatt("tm_scorpo"))
+                        drFatt = dt.Rows.Add(strDittaCorrente, strTipo, nAnno, strSerie, nNumero + dt.Rows.Count, drDoc("tm_conto"), dData,
+                                             drDoc("tm_tipobf"), drDoc("tm_valuta"), drDoc("tm_scorpo"))
+                        Esegui(tr, "INSERT INTO testmag (codditt, tm_tipork, tm_anno, tm_serie, tm_numdoc, tm_conto, tm_datdoc, tm_tipobf, tm_valuta," &
+                               " tm_scorpo, tm_flfatt) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, 'S')", drFatt.ItemArray)
                         nRiga = 0
                     End If
-                    Dim aChiave() As Object = {strDitta, NTSCStr(drDoc("tm_tipork")), NTSCInt(drDoc("tm_anno")), NTSCStr(drDoc("tm_serie")), NTSCInt(drDoc("tm_numdoc"))}
+                    Dim aChiave() As Object = {strDittaCorrente, NTSCStr(drDoc("tm_tipork")), NTSCInt(drDoc("tm_anno")), NTSCStr(drDoc("tm_serie")), NTSCInt(drDoc("tm_numdoc"))}
                     If Esegui(tr, "UPDATE testmag SET tm_flfatt = 'S' WHERE codditt = @p0 AND tm_tipork = @p1 AND tm_anno = @p2 AND tm_serie = @p3" &
                               " AND tm_numdoc = @p4 AND tm_flfatt <> 'S'", aChiave) = 0 Then
                         Return Rifiuta("Il documento " & String.Join("/", aChiave.Skip(1)) & " è già stato fatturato.")
@@ -540,7 +530,7 @@ Partial Public Class CLEDKKONS
     Public Overridable Function ModificaRigaVeboll(ByVal dr As DataRow) As Boolean
         Try
             Dim v As DataRowVersion = If(dr.HasVersion(DataRowVersion.Original), DataRowVersion.Original, DataRowVersion.Current)
-            Dim aValori As New List(Of Object) From {DittaRiga(dr), NTSCStr(dr("tm_tipork", v)), NTSCInt(dr("tm_anno", v)),
+            Dim aValori As New List(Of Object) From {strDittaCorrente, NTSCStr(dr("tm_tipork", v)), NTSCInt(dr("tm_anno", v)),
                                                      NTSCStr(dr("tm_serie", v)), NTSCInt(dr("tm_numdoc", v)), NTSCInt(dr("mm_riga", v))}
             Const CHIAVE As String = " WHERE codditt = @p0 AND mm_tipork = @p1 AND mm_anno = @p2 AND mm_serie = @p3 AND mm_numdoc = @p4 AND mm_riga = @p5"
             If Array.IndexOf(New String() {"U", "D", "K", "(", "£", "I", "P"}, aValori(1)) >= 0 Then

@@ -87,8 +87,7 @@ Partial Public Class FRMDKNEDO
 
     Public Overridable Sub cmdAnnulla_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdAnnulla.Click
         Try
-            ' An empty strPar1 tells the caller nothing is to be fulfilled.
-            oPar.strPar1 = ""
+            ' strPar1 stays "" (Init): nothing is to be fulfilled.
             Me.Close()
         Catch ex As Exception
             CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)

@@ -10,7 +10,6 @@ Partial Public Class FRMDKNEFA
     ''' date (short date text), bPar1 = print the invoices afterwards.
     ''' </summary>
     Public oPar As CLE__CLDP
-    Public strTipoDocu As String = ""
 
     Public Function Init(ByRef Menu As CLE__MENU, ByRef Param As CLE__CLDP, Optional ByVal Ditta As String = "", Optional ByRef SharedControls As CLE__EVNT = Nothing) As Boolean
         Try
@@ -26,7 +25,6 @@ Partial Public Class FRMDKNEFA
             Me.MinimumSize = Me.Size
 
             oPar = Param
-            strTipoDocu = CLN__STD.NTSCStr(oPar.strPar1)
             ' Closing the window any other way than "Conferma" counts as cancel.
             oPar.dPar1 = 0
             oPar.bPar1 = False
@@ -45,6 +43,7 @@ Partial Public Class FRMDKNEFA
             Dim dtTipo As New DataTable
             dtTipo.Columns.Add("cod", GetType(String))
             dtTipo.Columns.Add("val", GetType(String))
+            Dim strTipoDocu As String = CLN__STD.NTSCStr(oPar.strPar1)
             Dim bTutti As Boolean = ("BMT".IndexOf(strTipoDocu) < 0 Or strTipoDocu = "")
             If strTipoDocu = "B" Or bTutti Then
                 dtTipo.Rows.Add(New Object() {"D", "Fatture differite emesse"})
@@ -108,8 +107,7 @@ Partial Public Class FRMDKNEFA
 
     Public Overridable Sub cmdAnnulla_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdAnnulla.Click
         Try
-            ' dPar1 = 0 tells the caller nothing is to be invoiced.
-            oPar.dPar1 = 0
+            ' dPar1 stays 0 (Init): nothing is to be invoiced.
             Me.Close()
         Catch ex As Exception
             CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)

@@ -24,17 +24,13 @@ Public Module Program
             If strArg.ToUpper = "FRMDKKONS_F" Then strForm = "FRMDKKONS_F" Else oPar.strParam = strArg
         Next
 
-        ' The zooms of the framework read the database through the module's entity.
+        ' The zooms of the framework read the database through the module's entity (the console's own entity checks
+        ' the connection in its Init).
         Dim oCleZoom As New CLEDKKONS
-        If Not oCleZoom.Init(oApp, Nothing, Nothing, "TABZONE", False, "", "") Then Return Nothing
         CLE__APP.EseguiQuery = AddressOf oCleZoom.EseguiQuery
 
-        If strForm = "FRMDKKONS_F" Then
-            Dim frmF As New FRMDKKONS_F
-            If Not frmF.Init(oMenu, oPar, oApp.Ditta) Then Return Nothing
-            Return frmF
-        End If
-        Dim frm As New FRMDKKONS
+        ' the two consoles have the same Init (called late-bound)
+        Dim frm As Object = If(strForm = "FRMDKKONS_F", CObj(New FRMDKKONS_F), New FRMDKKONS)
         If Not frm.Init(oMenu, oPar, oApp.Ditta) Then Return Nothing
         Return frm
     End Function

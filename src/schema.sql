@@ -54,8 +54,8 @@ CREATE TABLE ordlist (codditt testo, ol_tipork varchar(1) NOT NULL, ol_progr cod
 
 -- instalments
 CREATE TABLE scaden (codditt testo, sc_conto codice, sc_annpar codice, sc_alfpar testo, sc_numpar codice,
-  sc_numrata codice, sc_datsca date, sc_importo numero, sc_importoda numero, sc_impvalda numero, sc_darave flag DEFAULT 'D',
-  sc_tippaga smallint NOT NULL DEFAULT 1, sc_codpaga codice, sc_insolu flag, sc_numratarif codice, sc_abi codice,
+  sc_numrata codice, sc_datsca date, sc_importo numero, sc_importoda numero, sc_darave flag DEFAULT 'D',
+  sc_tippaga smallint NOT NULL DEFAULT 1, sc_codpaga codice, sc_insolu flag, sc_abi codice,
   sc_cab codice, sc_banc1 testo, sc_banc2 testo, sc_controp codice, sc_codbanc codice, sc_flsaldato flag,
   sc_codincdiff codice, sc_dtsaldato date, sc_rgsaldato codice, sc_datreg date, sc_numreg codice,
   PRIMARY KEY (codditt, sc_conto, sc_annpar, sc_alfpar, sc_numpar, sc_numrata));
@@ -71,13 +71,13 @@ CREATE TABLE lavcent (codditt testo, as_tipork varchar(1) NOT NULL DEFAULT 'H', 
   PRIMARY KEY (codditt, as_tipork, as_anno, as_serie, as_numord, as_riga, as_fase));
 
 -- price lists and discounts
-CREATE TABLE listini (codditt testo, lc_progr serial, lc_conto codice, lc_coddest codice, lc_listino codice,
+CREATE TABLE listini (codditt testo, lc_conto codice, lc_coddest codice, lc_listino codice,
   lc_codart testo, lc_fase codice, lc_prezzo numero, lc_daquant numero, lc_aquant numero, lc_datagg date,
-  lc_datscad date, lc_codtpro codice, lc_netto flag, PRIMARY KEY (codditt, lc_progr));
-CREATE TABLE sconti (codditt testo, so_progr serial, so_conto codice, so_coddest codice, so_clscan codice,
+  lc_datscad date, lc_codtpro codice, lc_netto flag);
+CREATE TABLE sconti (codditt testo, so_conto codice, so_coddest codice, so_clscan codice,
   so_clscar codice, so_codart testo, so_fase codice, so_scont1 numero, so_scont2 numero, so_scont3 numero,
   so_scont4 numero, so_scont5 numero, so_scont6 numero, so_daquant numero, so_aquant numero, so_datagg date,
-  so_datscad date, so_codtpro codice, PRIMARY KEY (codditt, so_progr));
+  so_datscad date, so_codtpro codice);
 
 -- CRM leads (le_conto = the account the lead belongs to) and operators (ut_crm 'S' = CRM operator)
 CREATE TABLE leads (codditt testo, le_codlead codice, le_descr1 testo, le_indir testo, le_citta testo,
