@@ -9,21 +9,16 @@ Imports System.Drawing.Drawing2D
 Namespace DevExpress.Utils
 
     Public Enum DefaultBoolean
-        [True]
         [False]
         [Default]
     End Enum
 
     Public Enum WordWrap
-        [Default]
         Wrap
         NoWrap
     End Enum
 
     Public Enum HorzAlignment
-        [Default]
-        Near
-        Center
         Far
     End Enum
 
@@ -43,17 +38,33 @@ Namespace DevExpress.Utils
     Public Class AppearanceObject
         Public ReadOnly Property Options As New AppearanceOptions
         Public ReadOnly Property TextOptions As New TextOptions
-        Public Property BackColor As Color = Color.Empty
-        Public Property ForeColor As Color = Color.Empty
+        Public Property BackColor As Color
+        Public Property ForeColor As Color
         Public Property GradientMode As LinearGradientMode
         Public Property Font As Font
     End Class
 
-    Public Class AppearanceObjectEx
-        Inherits AppearanceObject
+    ''' <summary>A list the designers fill with AddRange; its owner may be told of each item added.</summary>
+    Public Class ItemList(Of T)
+        Inherits System.Collections.ObjectModel.Collection(Of T)
+        Private ReadOnly mOnAdd As Action(Of T)
+        Public Sub New()
+        End Sub
+        Friend Sub New(ByVal onAdd As Action(Of T))
+            mOnAdd = onAdd
+        End Sub
+        Public Sub AddRange(ByVal items As T())
+            For Each i As T In items
+                Add(i)
+            Next
+        End Sub
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As T)
+            MyBase.InsertItem(index, item)
+            If mOnAdd IsNot Nothing Then mOnAdd(item)
+        End Sub
     End Class
 
-    ''' <summary>Tooltip settings holder (the base form's frmPopup/frmAuto may be of this type).</summary>
+    ''' <summary>Type of the base form's frmPopup and frmAuto, whose Appearance the forms set.</summary>
     Public Class ToolTipController
         Inherits Component
         Public ReadOnly Property Appearance As New AppearanceObject
@@ -64,16 +75,12 @@ End Namespace
 Namespace DevExpress.LookAndFeel
 
     Public Enum LookAndFeelStyle
-        Flat
         UltraFlat
-        Style3D
-        Office2003
-        Skin
     End Enum
 
     Public Class UserLookAndFeel
-        Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
-        Public Property UseDefaultLookAndFeel As Boolean = True
+        Public Property Style As LookAndFeelStyle
+        Public Property UseDefaultLookAndFeel As Boolean
     End Class
 
 End Namespace
@@ -82,49 +89,26 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Enum BorderStyles
         NoBorder
-        Simple
-        Flat
-        HotFlat
-        UltraFlat
-        Style3D
-        Office2003
         [Default]
     End Enum
 
     Public Enum ButtonPredefines
-        Glyph
-        Ellipsis
         Combo
-        Close
     End Enum
 
     Public Enum TextEditStyles
-        Standard
         DisableTextEditor
         HideTextEditor
     End Enum
 
     Public Enum CheckStyles
-        Standard
         Radio
     End Enum
 
     Public Class EditorButton
         Public Sub New()
-            Me.New(ButtonPredefines.Ellipsis)
         End Sub
         Public Sub New(ByVal kind As ButtonPredefines)
-            Me.Kind = kind
-        End Sub
-        Public Property Kind As ButtonPredefines
-    End Class
-
-    Public Class EditorButtonCollection
-        Inherits System.Collections.ObjectModel.Collection(Of EditorButton)
-        Public Sub AddRange(ByVal buttons As EditorButton())
-            For Each b As EditorButton In buttons
-                Add(b)
-            Next
         End Sub
     End Class
 
@@ -137,7 +121,7 @@ Namespace DevExpress.XtraEditors.Repository
         Implements ISupportInitialize
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property AppearanceDisabled As New DevExpress.Utils.AppearanceObject
-        Public Property AutoHeight As Boolean = True
+        Public Property AutoHeight As Boolean
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -155,13 +139,13 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemButtonEdit
         Inherits RepositoryItemTextEdit
-        Public ReadOnly Property Buttons As New DevExpress.XtraEditors.Controls.EditorButtonCollection
+        Public ReadOnly Property Buttons As New DevExpress.Utils.ItemList(Of DevExpress.XtraEditors.Controls.EditorButton)
         Public Property TextEditStyle As DevExpress.XtraEditors.Controls.TextEditStyles
     End Class
 
     Public Class RepositoryItemComboBox
         Inherits RepositoryItemButtonEdit
-        Public Property DropDownRows As Integer = 7
+        Public Property DropDownRows As Integer
     End Class
 
     Public Class RepositoryItemCheckEdit
@@ -209,43 +193,20 @@ Namespace DevExpress.XtraEditors
     ''' <summary>Push button (a Windows Forms Button, so it serves as a form's Accept/CancelButton).</summary>
     Public Class SimpleButton
         Inherits Button
-        Public Property ToolTip As String = ""
+        Public Property ToolTip As String
     End Class
 
-    ''' <summary>Text editor: a TextBox whose EditValue is its text.</summary>
-    Public Class TextEdit
+    ''' <summary>Text editor with buttons: a TextBox whose EditValue is its text.</summary>
+    Public Class ButtonEdit
         Inherits TextBox
-        Protected mProperties As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-        Public Sub New()
-            mProperties = CreateProperties()
-        End Sub
-        Protected Overridable Function CreateProperties() As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-            Return New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-        End Function
-        Public ReadOnly Property Properties As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-            Get
-                Return mProperties
-            End Get
-        End Property
+        Public ReadOnly Property Properties As New DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
         Public Property EditValue As Object
             Get
                 Return Text
             End Get
             Set(ByVal value As Object)
-                Text = If(value Is Nothing OrElse IsDBNull(value), "", value.ToString)
+                Text = CStr(value)
             End Set
-        End Property
-    End Class
-
-    Public Class ButtonEdit
-        Inherits TextEdit
-        Protected Overrides Function CreateProperties() As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-            Return New DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
-        End Function
-        Public Shadows ReadOnly Property Properties As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
-            Get
-                Return CType(mProperties, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
-            End Get
         End Property
     End Class
 
@@ -261,28 +222,16 @@ Namespace DevExpress.XtraEditors
     ''' <summary>Check box; Properties.Caption is its text.</summary>
     Public Class CheckEdit
         Inherits CheckBox
-        Private ReadOnly mProperties As New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+        Public ReadOnly Property Properties As New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
         Public Sub New()
-            mProperties.Owner = Me
+            Properties.Owner = Me
         End Sub
-        Public ReadOnly Property Properties As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
-            Get
-                Return mProperties
-            End Get
-        End Property
         Public Property EditValue As Object
             Get
                 Return Checked
             End Get
             Set(ByVal value As Object)
-                Dim b As Boolean
-                If TypeOf value Is Boolean Then
-                    Checked = CBool(value)
-                ElseIf value IsNot Nothing AndAlso Boolean.TryParse(value.ToString, b) Then
-                    Checked = b
-                Else
-                    Checked = False
-                End If
+                Checked = CBool(value)
             End Set
         End Property
     End Class
@@ -302,11 +251,9 @@ Namespace DevExpress.XtraTab
 
     Public Class TabPageChangedEventArgs
         Inherits EventArgs
-        Public Sub New(ByVal prevPage As XtraTabPage, ByVal page As XtraTabPage)
-            Me.PrevPage = prevPage
+        Public Sub New(ByVal page As XtraTabPage)
             Me.Page = page
         End Sub
-        Public ReadOnly Property PrevPage As XtraTabPage
         Public ReadOnly Property Page As XtraTabPage
     End Class
 
@@ -352,9 +299,8 @@ Namespace DevExpress.XtraTab
         Private Sub CheckPageChanged()
             Dim page As XtraTabPage = SelectedTabPage
             If page Is mLastPage OrElse page Is Nothing Then Return
-            Dim prev As XtraTabPage = mLastPage
             mLastPage = page
-            RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(prev, page))
+            RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(page))
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -372,19 +318,11 @@ Namespace DevExpress.XtraBars
     End Enum
 
     Public Enum BarItemPaintStyle
-        Standard
-        Caption
         CaptionInMenu
-        CaptionGlyph
     End Enum
 
     Public Enum BarDockStyle
-        None
-        Left
         Top
-        Right
-        Bottom
-        Standalone
     End Enum
 
     Public Class BarShortcut
@@ -417,40 +355,22 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property BeginGroup As Boolean
     End Class
 
-    ''' <summary>Links of a bar or sub-menu; each link added is shown at once by its owner.</summary>
-    Public Class LinksInfo
-        Inherits System.Collections.ObjectModel.Collection(Of LinkPersistInfo)
-        Private ReadOnly mOnAdd As Action(Of LinkPersistInfo)
-        Friend Sub New(ByVal onAdd As Action(Of LinkPersistInfo))
-            mOnAdd = onAdd
-        End Sub
-        Public Sub AddRange(ByVal links As LinkPersistInfo())
-            For Each l As LinkPersistInfo In links
-                Add(l)
-            Next
-        End Sub
-        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As LinkPersistInfo)
-            MyBase.InsertItem(index, item)
-            mOnAdd(item)
-        End Sub
-    End Class
-
     ''' <summary>
     ''' A command of a bar or menu. Each place that shows it holds a ToolStripItem that follows its
-    ''' Caption, Glyph, Enabled and visibility; clicking that (or PerformClick) raises ItemClick.
+    ''' Caption, Glyph, Enabled and Visible; clicking that (or PerformClick) raises ItemClick.
     ''' </summary>
     Public Class BarItem
         Inherits Component
         Private mCaption As String = ""
         Private mGlyph As Image
         Private mEnabled As Boolean = True
-        Private mShown As Boolean = True
+        Private mVisible As Boolean = True
         Protected ReadOnly mUi As New List(Of ToolStripItem)
 
         Public Event ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs)
 
         Public Property Id As Integer
-        Public Property Name As String = ""
+        Public Property Name As String
         Public Property ItemShortcut As BarShortcut
         Public Property PaintStyle As BarItemPaintStyle
 
@@ -484,14 +404,21 @@ Namespace DevExpress.XtraBars
             End Set
         End Property
 
-        ''' <summary>Whether the item's links are shown (the NTS items publish it as Visible).</summary>
-        Friend Property Shown As Boolean
+        Public Property Visible As Boolean
             Get
-                Return mShown
+                Return mVisible
             End Get
             Set(ByVal value As Boolean)
-                mShown = value
+                mVisible = value
                 RefreshUi()
+            End Set
+        End Property
+
+        ''' <summary>Image file of the glyph (set on the framework's NTS items); a file that can't be read leaves the glyph as it is.</summary>
+        Public WriteOnly Property GlyphPath As String
+            Set(ByVal value As String)
+                Dim img As Image = SytaVan.NTSImages.LoadImage(value)
+                If img IsNot Nothing Then Glyph = img
             End Set
         End Property
 
@@ -515,7 +442,7 @@ Namespace DevExpress.XtraBars
             t.ToolTipText = mCaption
             t.Image = mGlyph
             t.Enabled = mEnabled
-            t.Visible = mShown
+            t.Visible = mVisible
         End Sub
 
         Protected Sub RefreshUi()
@@ -525,26 +452,18 @@ Namespace DevExpress.XtraBars
         End Sub
     End Class
 
-    Public Class BarButtonItem
-        Inherits BarItem
-    End Class
-
     ''' <summary>Item with a check state; a click flips Checked before ItemClick is raised.</summary>
     Public Class BarCheckItem
         Inherits BarItem
         Private mChecked As Boolean
-
-        Public Event CheckedChanged(ByVal sender As Object, ByVal e As ItemClickEventArgs)
 
         Public Property Checked As Boolean
             Get
                 Return mChecked
             End Get
             Set(ByVal value As Boolean)
-                If value = mChecked Then Return
                 mChecked = value
                 RefreshUi()
-                RaiseEvent CheckedChanged(Me, New ItemClickEventArgs(Me))
             End Set
         End Property
 
@@ -568,12 +487,13 @@ Namespace DevExpress.XtraBars
     End Class
 
     ''' <summary>Item holding other items: a drop-down on a bar, a sub-menu in a menu.</summary>
-    Public Class BarLinkContainerItem
+    Public Class BarSubItem
         Inherits BarItem
-        Public ReadOnly Property LinksPersistInfo As LinksInfo
+        ' Each link added is shown at once in the places that show the item.
+        Public ReadOnly Property LinksPersistInfo As DevExpress.Utils.ItemList(Of LinkPersistInfo)
 
         Public Sub New()
-            LinksPersistInfo = New LinksInfo(AddressOf LinkAdded)
+            LinksPersistInfo = New DevExpress.Utils.ItemList(Of LinkPersistInfo)(AddressOf LinkAdded)
         End Sub
 
         Private Sub LinkAdded(ByVal link As LinkPersistInfo)
@@ -600,14 +520,10 @@ Namespace DevExpress.XtraBars
         End Function
     End Class
 
-    Public Class BarSubItem
-        Inherits BarLinkContainerItem
-    End Class
-
     Public Class BarOptions
-        Public Property AllowQuickCustomization As Boolean = True
+        Public Property AllowQuickCustomization As Boolean
         Public Property DisableClose As Boolean
-        Public Property DrawDragBorder As Boolean = True
+        Public Property DrawDragBorder As Boolean
         Public Property UseWholeRow As Boolean
     End Class
 
@@ -616,70 +532,24 @@ Namespace DevExpress.XtraBars
         Inherits Component
         Friend ReadOnly ToolStrip As New ToolStrip
         Public ReadOnly Property OptionsBar As New BarOptions
-        Public ReadOnly Property LinksPersistInfo As LinksInfo
-        Public Property BarName As String = ""
+        Public ReadOnly Property LinksPersistInfo As DevExpress.Utils.ItemList(Of LinkPersistInfo)
+        Public Property BarName As String
         Public Property DockCol As Integer
         Public Property DockRow As Integer
-        Public Property DockStyle As BarDockStyle = BarDockStyle.Top
-        Public Property Text As String = ""
+        Public Property DockStyle As BarDockStyle
+        Public Property Text As String
 
         Public Sub New()
             ToolStrip.GripStyle = ToolStripGripStyle.Hidden
             ToolStrip.Font = Control.DefaultFont
             ToolStrip.Dock = System.Windows.Forms.DockStyle.Fill
-            LinksPersistInfo = New LinksInfo(Sub(l) BarLinkContainerItem.AddLink(ToolStrip.Items, l, True))
+            LinksPersistInfo = New DevExpress.Utils.ItemList(Of LinkPersistInfo)(Sub(l) BarSubItem.AddLink(ToolStrip.Items, l, True))
         End Sub
-
-        ''' <summary>The items shown on the bar (for tests and the NTS bar).</summary>
-        Public ReadOnly Property ToolStripItems As ToolStripItemCollection
-            Get
-                Return ToolStrip.Items
-            End Get
-        End Property
     End Class
 
     ''' <summary>Strip along one edge of the form; the top one carries the bars.</summary>
     Public Class BarDockControl
         Inherits Panel
-    End Class
-
-    Public Class Bars
-        Inherits System.Collections.ObjectModel.Collection(Of Bar)
-        Private ReadOnly mManager As BarManager
-        Friend Sub New(ByVal manager As BarManager)
-            mManager = manager
-        End Sub
-        Public Sub AddRange(ByVal bars As Bar())
-            For Each b As Bar In bars
-                Add(b)
-            Next
-            mManager.PlaceBars()
-        End Sub
-    End Class
-
-    Public Class BarItems
-        Inherits System.Collections.ObjectModel.Collection(Of BarItem)
-        Public Sub AddRange(ByVal items As BarItem())
-            For Each i As BarItem In items
-                Add(i)
-            Next
-        End Sub
-    End Class
-
-    Public Class BarDockControls
-        Inherits System.Collections.ObjectModel.Collection(Of BarDockControl)
-        Private ReadOnly mManager As BarManager
-        Friend Sub New(ByVal manager As BarManager)
-            mManager = manager
-        End Sub
-        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As BarDockControl)
-            MyBase.InsertItem(index, item)
-            ' The designers add them in the order top, bottom, left, right.
-            Dim docks As DockStyle() = {DockStyle.Top, DockStyle.Bottom, DockStyle.Left, DockStyle.Right}
-            item.Dock = docks(Math.Min(Count - 1, 3))
-            item.Size = New Size(0, 0)
-            mManager.PlaceBars()
-        End Sub
     End Class
 
     ''' <summary>Places its bars on the form (in the top dock control) and runs item shortcuts.</summary>
@@ -689,14 +559,14 @@ Namespace DevExpress.XtraBars
         Private mForm As Control
 
         Public Sub New()
-            Bars = New Bars(Me)
-            DockControls = New BarDockControls(Me)
+            Bars = New DevExpress.Utils.ItemList(Of Bar)(Sub(b) PlaceBars())
+            DockControls = New DevExpress.Utils.ItemList(Of BarDockControl)(AddressOf DockControlAdded)
         End Sub
 
-        Public ReadOnly Property Bars As Bars
-        Public ReadOnly Property DockControls As BarDockControls
-        Public ReadOnly Property Items As New BarItems
-        Public Property AllowCustomization As Boolean = True
+        Public ReadOnly Property Bars As DevExpress.Utils.ItemList(Of Bar)
+        Public ReadOnly Property DockControls As DevExpress.Utils.ItemList(Of BarDockControl)
+        Public ReadOnly Property Items As New DevExpress.Utils.ItemList(Of BarItem)
+        Public Property AllowCustomization As Boolean
         Public Property MaxItemId As Integer
 
         Public Property Form As Control
@@ -711,7 +581,15 @@ Namespace DevExpress.XtraBars
             End Set
         End Property
 
-        Friend Sub PlaceBars()
+        ' The designers add the dock controls in the order top, bottom, left, right.
+        Private Sub DockControlAdded(ByVal d As BarDockControl)
+            Dim docks As DockStyle() = {DockStyle.Top, DockStyle.Bottom, DockStyle.Left, DockStyle.Right}
+            d.Dock = docks(Math.Min(DockControls.Count - 1, 3))
+            d.Size = New Size(0, 0)
+            PlaceBars()
+        End Sub
+
+        Private Sub PlaceBars()
             Dim target As Control = mForm
             For Each d As BarDockControl In DockControls
                 If d.Dock = DockStyle.Top Then target = d
@@ -719,13 +597,8 @@ Namespace DevExpress.XtraBars
             If target Is Nothing Then Return
             For Each b As Bar In Bars
                 If b.ToolStrip.Parent Is Nothing OrElse (b.ToolStrip.Parent IsNot target AndAlso TypeOf target Is BarDockControl) Then
-                    If TypeOf target Is BarDockControl Then
-                        target.Height = Math.Max(b.ToolStrip.PreferredSize.Height, 25)
-                        target.Controls.Add(b.ToolStrip)
-                    Else
-                        b.ToolStrip.Dock = DockStyle.Top
-                        target.Controls.Add(b.ToolStrip)
-                    End If
+                    If TypeOf target Is BarDockControl Then target.Height = Math.Max(b.ToolStrip.PreferredSize.Height, 25) Else b.ToolStrip.Dock = DockStyle.Top
+                    target.Controls.Add(b.ToolStrip)
                 End If
             Next
         End Sub
@@ -789,7 +662,7 @@ Namespace DevExpress.XtraGrid.Columns
     End Class
 
     Public Class OptionsColumnFilter
-        Public Property AllowFilter As Boolean = True
+        Public Property AllowFilter As Boolean
     End Class
 
     ''' <summary>
@@ -798,7 +671,7 @@ Namespace DevExpress.XtraGrid.Columns
     ''' </summary>
     Public Class GridColumn
         Inherits Component
-        Private mView As DevExpress.XtraGrid.Views.Base.ColumnView
+        Private mView As DevExpress.XtraGrid.Views.Grid.GridView
         Private mName As String = ""
         Private mCaption As String = ""
         Private mFieldName As String = ""
@@ -819,17 +692,11 @@ Namespace DevExpress.XtraGrid.Columns
             OptionsColumn = New OptionsColumn(Me)
         End Sub
 
-        Public ReadOnly Property AppearanceCell As New DevExpress.Utils.AppearanceObjectEx
+        Public ReadOnly Property AppearanceCell As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property OptionsColumn As OptionsColumn
         Public ReadOnly Property OptionsFilter As New OptionsColumnFilter
         Public Property FilterMode As DevExpress.XtraGrid.ColumnFilterMode
-        Public Property CustomizationCaption As String = ""
-
-        Public ReadOnly Property View As DevExpress.XtraGrid.Views.Base.ColumnView
-            Get
-                Return mView
-            End Get
-        End Property
+        Public Property CustomizationCaption As String
 
         Public Property Name As String
             Get
@@ -893,7 +760,7 @@ Namespace DevExpress.XtraGrid.Columns
             End Set
         End Property
 
-        Friend Sub SetView(ByVal view As DevExpress.XtraGrid.Views.Base.ColumnView)
+        Friend Sub SetView(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView)
             mView = view
         End Sub
 
@@ -903,17 +770,13 @@ Namespace DevExpress.XtraGrid.Columns
         End Sub
     End Class
 
+    ''' <summary>The columns of a view (a CollectionBase: FRMDKKONS_F casts it to one to enumerate it).</summary>
     Public Class GridColumnCollection
         Inherits CollectionBase
-        Private ReadOnly mView As DevExpress.XtraGrid.Views.Base.ColumnView
-        Friend Sub New(ByVal view As DevExpress.XtraGrid.Views.Base.ColumnView)
+        Private ReadOnly mView As DevExpress.XtraGrid.Views.Grid.GridView
+        Friend Sub New(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView)
             mView = view
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Integer) As GridColumn
-            Get
-                Return CType(List(index), GridColumn)
-            End Get
-        End Property
         ''' <summary>The column with this FieldName (or Name), Nothing if none.</summary>
         Default Public ReadOnly Property Item(ByVal fieldName As String) As GridColumn
             Get
@@ -926,9 +789,6 @@ Namespace DevExpress.XtraGrid.Columns
                 Return Nothing
             End Get
         End Property
-        Public Function Add(ByVal column As GridColumn) As Integer
-            Return List.Add(column)
-        End Function
         Public Sub AddRange(ByVal columns As GridColumn())
             For Each c As GridColumn In columns
                 List.Add(c)
@@ -943,95 +803,42 @@ Namespace DevExpress.XtraGrid.Columns
         End Sub
     End Class
 
-    Public Class GridColumnReadOnlyCollection
-        Inherits ReadOnlyCollectionBase
-        Friend Sub New(ByVal columns As IEnumerable(Of GridColumn))
-            For Each c As GridColumn In columns
-                InnerList.Add(c)
-            Next
-        End Sub
-        Default Public ReadOnly Property Item(ByVal index As Integer) As GridColumn
-            Get
-                Return CType(InnerList(index), GridColumn)
-            End Get
-        End Property
-    End Class
-
 End Namespace
 
 Namespace DevExpress.XtraGrid.Views.Base
 
     Public Enum ShowFilterPanelMode
-        [Default]
-        ShowAlways
         Never
     End Enum
 
-    Public Class ColumnViewOptionsView
-        Public Property ShowFilterPanelMode As ShowFilterPanelMode
-    End Class
-
-    Public Class ColumnViewOptionsFilter
-        Public Property AllowFilterEditor As Boolean = True
-    End Class
-
+    ''' <summary>Arguments of a row update (the row is the view's NTSGetCurrentDataRow while it is raised).</summary>
     Public Class RowAllowEventArgs
         Inherits EventArgs
-        Public Sub New(ByVal rowHandle As Integer, ByVal allow As Boolean)
-            Me.RowHandle = rowHandle
-            Me.Allow = allow
-        End Sub
-        Public ReadOnly Property RowHandle As Integer
-        Public Property Allow As Boolean
     End Class
 
     Public Class FocusedColumnChangedEventArgs
         Inherits EventArgs
-        Public Sub New(ByVal prevFocusedColumn As DevExpress.XtraGrid.Columns.GridColumn, ByVal focusedColumn As DevExpress.XtraGrid.Columns.GridColumn)
-            Me.PrevFocusedColumn = prevFocusedColumn
+        Public Sub New(ByVal focusedColumn As DevExpress.XtraGrid.Columns.GridColumn)
             Me.FocusedColumn = focusedColumn
         End Sub
-        Public ReadOnly Property PrevFocusedColumn As DevExpress.XtraGrid.Columns.GridColumn
         Public ReadOnly Property FocusedColumn As DevExpress.XtraGrid.Columns.GridColumn
     End Class
 
     Public Class RowCellCustomDrawEventArgs
         Inherits EventArgs
-        Public Sub New(ByVal rowHandle As Integer, ByVal column As DevExpress.XtraGrid.Columns.GridColumn, ByVal cellValue As Object, ByVal graphics As Graphics, ByVal bounds As Rectangle)
-            Me.RowHandle = rowHandle
-            Me.Column = column
-            Me.CellValue = cellValue
-            Me.Graphics = graphics
-            Me.Bounds = bounds
-        End Sub
-        Public ReadOnly Property RowHandle As Integer
-        Public ReadOnly Property Column As DevExpress.XtraGrid.Columns.GridColumn
-        Public ReadOnly Property CellValue As Object
-        Public ReadOnly Property Graphics As Graphics
-        Public ReadOnly Property Bounds As Rectangle
-        Public Property Handled As Boolean
     End Class
 
     Public Class BaseView
         Inherits Component
         Implements ISupportInitialize
-        Private mGrid As DevExpress.XtraGrid.GridControl
         Private mInit As Integer
 
-        Public Property Name As String = ""
-
+        Public Property Name As String
         Public Property GridControl As DevExpress.XtraGrid.GridControl
-            Get
-                Return mGrid
-            End Get
-            Set(ByVal value As DevExpress.XtraGrid.GridControl)
-                mGrid = value
-            End Set
-        End Property
 
         Friend ReadOnly Property Initializing As Boolean
             Get
-                Return mInit > 0 OrElse (mGrid IsNot Nothing AndAlso mGrid.Initializing)
+                Return mInit > 0 OrElse (GridControl IsNot Nothing AndAlso GridControl.Initializing)
             End Get
         End Property
 
@@ -1041,28 +848,75 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             mInit -= 1
-            If Not Initializing AndAlso mGrid IsNot Nothing AndAlso mGrid.MainView Is Me Then mGrid.SyncColumns()
+            If Not Initializing AndAlso GridControl IsNot Nothing AndAlso GridControl.MainView Is Me Then GridControl.SyncColumns()
         End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Views.Grid
+
+    Public Enum NewItemRowPosition
+        Bottom
+    End Enum
+
+    Public Enum GroupFooterShowMode
+        Hidden
+        VisibleIfExpanded
+    End Enum
+
+    Public Class GridOptionsView
+        Public Property ColumnAutoWidth As Boolean
+        Public Property NewItemRowPosition As NewItemRowPosition
+        Public Property ShowFilterPanelMode As DevExpress.XtraGrid.Views.Base.ShowFilterPanelMode
+        Public Property ShowGroupPanel As Boolean
+    End Class
+
+    Public Class GridOptionsFilter
+        Public Property AllowFilterEditor As Boolean
+    End Class
+
+    Public Class GridOptionsNavigation
+        Public Property EnterMoveNextColumn As Boolean
+        Public Property UseTabKey As Boolean
+    End Class
+
+    Public Class GridOptionsSelection
+        Public Property EnableAppearanceFocusedRow As Boolean
+    End Class
+
+    Public Class GridOptionsCustomization
+        Public Property AllowRowSizing As Boolean
     End Class
 
     ''' <summary>
     ''' A view of rows in columns. The rows are those of the grid's data source, a row handle is the
     ''' row's index in it; the focused row is the data source's current position.
     ''' </summary>
-    Public Class ColumnView
-        Inherits BaseView
+    Public Class GridView
+        Inherits DevExpress.XtraGrid.Views.Base.BaseView
         Private mFocusedColumn As DevExpress.XtraGrid.Columns.GridColumn
         ' The row whose update is being raised; the current row while handlers run.
         Protected mRowInUpdate As DataRow
         ' backcolor_<field> columns that give the back colour of the cells of <field>.
         Friend ReadOnly BackColorColumns As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
 
+        ' The module's handlers of this event are empty: it is declared for them and never raised.
+        Public Event CustomDrawCell(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs)
+
         Public Sub New()
             Columns = New DevExpress.XtraGrid.Columns.GridColumnCollection(Me)
         End Sub
 
         Public ReadOnly Property Columns As DevExpress.XtraGrid.Columns.GridColumnCollection
-        Public Property ActiveFilterEnabled As Boolean = True
+        Public Property ActiveFilterEnabled As Boolean
+        Public ReadOnly Property OptionsView As New GridOptionsView
+        Public ReadOnly Property OptionsNavigation As New GridOptionsNavigation
+        Public ReadOnly Property OptionsCustomization As New GridOptionsCustomization
+        Public ReadOnly Property OptionsFilter As New GridOptionsFilter
+        Public ReadOnly Property OptionsSelection As New GridOptionsSelection
+        Public Property GroupFooterShowMode As GroupFooterShowMode
+        Public Property RowHeight As Integer
 
         Friend Function VisibleColumns() As List(Of DevExpress.XtraGrid.Columns.GridColumn)
             Return Columns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) If(c.VisibleIndex < 0, Integer.MaxValue, c.VisibleIndex)).ToList()
@@ -1083,13 +937,13 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Sub ChangeFocusedColumn(ByVal column As DevExpress.XtraGrid.Columns.GridColumn)
             Dim prev As DevExpress.XtraGrid.Columns.GridColumn = FocusedColumn
             mFocusedColumn = column
-            If column IsNot prev Then OnFocusedColumnChanged(New FocusedColumnChangedEventArgs(prev, column))
+            If column IsNot prev Then OnFocusedColumnChanged(New DevExpress.XtraGrid.Views.Base.FocusedColumnChangedEventArgs(column))
         End Sub
 
-        Protected Overridable Sub OnFocusedColumnChanged(ByVal e As FocusedColumnChangedEventArgs)
+        Protected Overridable Sub OnFocusedColumnChanged(ByVal e As DevExpress.XtraGrid.Views.Base.FocusedColumnChangedEventArgs)
         End Sub
 
-        Protected Overridable Sub OnBeforeRowUpdate(ByVal e As RowAllowEventArgs)
+        Protected Overridable Sub OnBeforeRowUpdate(ByVal e As DevExpress.XtraGrid.Views.Base.RowAllowEventArgs)
         End Sub
 
         ''' <summary>Whether the user may edit the cells of this column.</summary>
@@ -1098,7 +952,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         ''' <summary>Sub-menu shown on a right click in the grid (none here).</summary>
-        Protected Friend Overridable Function ContextMenuItem() As DevExpress.XtraBars.BarLinkContainerItem
+        Protected Friend Overridable Function ContextMenuItem() As DevExpress.XtraBars.BarSubItem
             Return Nothing
         End Function
 
@@ -1139,7 +993,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         ''' <summary>The columns the rows are sorted by (the data source's sort).</summary>
-        Public ReadOnly Property SortedColumns As DevExpress.XtraGrid.Columns.GridColumnReadOnlyCollection
+        Public ReadOnly Property SortedColumns As System.Collections.ObjectModel.ReadOnlyCollection(Of DevExpress.XtraGrid.Columns.GridColumn)
             Get
                 Dim res As New List(Of DevExpress.XtraGrid.Columns.GridColumn)
                 Dim sort As String = ""
@@ -1153,20 +1007,13 @@ Namespace DevExpress.XtraGrid.Views.Base
                     Dim c As DevExpress.XtraGrid.Columns.GridColumn = Columns(field)
                     If c IsNot Nothing Then res.Add(c)
                 Next
-                Return New DevExpress.XtraGrid.Columns.GridColumnReadOnlyCollection(res)
+                Return res.AsReadOnly
             End Get
         End Property
 
         ''' <summary>Shows again the values of the rows (after code changed them).</summary>
         Public Sub RefreshData()
             If GridControl IsNot Nothing Then GridControl.InnerGrid.Invalidate()
-        End Sub
-
-        ''' <summary>Ends the cell edit in progress and commits the focused row (raising the update).</summary>
-        Public Sub UpdateCurrentRow()
-            If GridControl Is Nothing Then Return
-            GridControl.InnerGrid.EndEdit()
-            RowEdited(FocusedRowHandle)
         End Sub
 
         ''' <summary>
@@ -1191,80 +1038,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             If drv Is Nothing Then Return
             If drv.IsEdit Then drv.EndEdit()
             If drv.Row.RowState = DataRowState.Unchanged OrElse drv.Row.RowState = DataRowState.Detached Then Return
-            Dim e As New RowAllowEventArgs(rowHandle, True)
             mRowInUpdate = drv.Row
             Try
-                OnBeforeRowUpdate(e)
+                OnBeforeRowUpdate(New DevExpress.XtraGrid.Views.Base.RowAllowEventArgs)
             Finally
                 mRowInUpdate = Nothing
             End Try
-            If Not e.Allow Then drv.Row.RejectChanges()
-        End Sub
-    End Class
-
-    Public Class ViewRepositoryCollection
-        Inherits System.Collections.ObjectModel.Collection(Of BaseView)
-        Public Sub AddRange(ByVal views As BaseView())
-            For Each v As BaseView In views
-                If Not Contains(v) Then Add(v)
-            Next
-        End Sub
-    End Class
-
-End Namespace
-
-Namespace DevExpress.XtraGrid.Views.Grid
-
-    Public Enum NewItemRowPosition
-        None
-        Top
-        Bottom
-    End Enum
-
-    Public Enum GroupFooterShowMode
-        Hidden
-        VisibleIfExpanded
-        VisibleAlways
-    End Enum
-
-    Public Class GridOptionsView
-        Inherits DevExpress.XtraGrid.Views.Base.ColumnViewOptionsView
-        Public Property ColumnAutoWidth As Boolean = True
-        Public Property NewItemRowPosition As NewItemRowPosition
-        Public Property ShowGroupPanel As Boolean = True
-    End Class
-
-    Public Class GridOptionsFilter
-        Inherits DevExpress.XtraGrid.Views.Base.ColumnViewOptionsFilter
-    End Class
-
-    Public Class GridOptionsNavigation
-        Public Property EnterMoveNextColumn As Boolean
-        Public Property UseTabKey As Boolean = True
-    End Class
-
-    Public Class GridOptionsSelection
-        Public Property EnableAppearanceFocusedRow As Boolean = True
-    End Class
-
-    Public Class GridOptionsCustomization
-        Public Property AllowRowSizing As Boolean
-    End Class
-
-    Public Class GridView
-        Inherits DevExpress.XtraGrid.Views.Base.ColumnView
-        Public ReadOnly Property OptionsView As New GridOptionsView
-        Public ReadOnly Property OptionsNavigation As New GridOptionsNavigation
-        Public ReadOnly Property OptionsCustomization As New GridOptionsCustomization
-        Public ReadOnly Property OptionsFilter As New GridOptionsFilter
-        Public ReadOnly Property OptionsSelection As New GridOptionsSelection
-        Public Property GroupFooterShowMode As GroupFooterShowMode
-        Public Property RowHeight As Integer = -1
-
-        Public Event CustomDrawCell(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs)
-
-        Friend Sub RaiseCustomDrawCell(ByVal e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs)
-            RaiseEvent CustomDrawCell(Me, e)
         End Sub
     End Class
 
@@ -1273,13 +1052,8 @@ End Namespace
 Namespace DevExpress.XtraGrid
 
     Public Enum ColumnFilterMode
-        Value
         DisplayText
     End Enum
-
-    Public Class ControlNavigator
-        Inherits Control
-    End Class
 
     ''' <summary>
     ''' Grid control: shows the rows of its DataSource (a DataTable, DataView or BindingSource) in
@@ -1296,7 +1070,7 @@ Namespace DevExpress.XtraGrid
         Private mList As BindingSource
         Private mInit As Integer
         Private mSyncing As Boolean
-        Private mMenuOwner As DevExpress.XtraBars.BarLinkContainerItem
+        Private mMenuOwner As DevExpress.XtraBars.BarSubItem
         Private mMenu As ContextMenuStrip
 
         Public Sub New()
@@ -1322,14 +1096,14 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         ''' <summary>The DataGridView that shows the rows.</summary>
-        Public ReadOnly Property InnerGrid As DataGridView
+        Friend ReadOnly Property InnerGrid As DataGridView
             Get
                 Return mGrid
             End Get
         End Property
 
-        Public ReadOnly Property EmbeddedNavigator As New ControlNavigator
-        Public ReadOnly Property ViewCollection As New DevExpress.XtraGrid.Views.Base.ViewRepositoryCollection
+        Public ReadOnly Property EmbeddedNavigator As New Control
+        Public ReadOnly Property ViewCollection As New DevExpress.Utils.ItemList(Of DevExpress.XtraGrid.Views.Base.BaseView)
 
         Public Property MainView As DevExpress.XtraGrid.Views.Base.BaseView
             Get
@@ -1380,9 +1154,9 @@ Namespace DevExpress.XtraGrid
             End Get
         End Property
 
-        Private ReadOnly Property View As DevExpress.XtraGrid.Views.Base.ColumnView
+        Private ReadOnly Property View As DevExpress.XtraGrid.Views.Grid.GridView
             Get
-                Return TryCast(mMainView, DevExpress.XtraGrid.Views.Base.ColumnView)
+                Return TryCast(mMainView, DevExpress.XtraGrid.Views.Grid.GridView)
             End Get
         End Property
 
@@ -1428,7 +1202,7 @@ Namespace DevExpress.XtraGrid
         End Function
 
         ''' <summary>Whether the cell of a check column shows a tick.</summary>
-        Public Function IsCellChecked(ByVal rowHandle As Integer, ByVal column As DevExpress.XtraGrid.Columns.GridColumn) As Boolean
+        Private Function IsCellChecked(ByVal rowHandle As Integer, ByVal column As DevExpress.XtraGrid.Columns.GridColumn) As Boolean
             Dim cv As Object() = CheckValues(column)
             If cv Is Nothing OrElse mList Is Nothing OrElse rowHandle < 0 OrElse rowHandle >= mList.Count Then Return False
             Dim drv As DataRowView = TryCast(mList(rowHandle), DataRowView)
@@ -1519,8 +1293,8 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         ''' <summary>Back colour of a cell from the view's backcolor_&lt;field&gt; column (-1 = none).</summary>
-        Public Function GetCellBackColor(ByVal rowHandle As Integer, ByVal column As DevExpress.XtraGrid.Columns.GridColumn) As Color
-            Dim v As DevExpress.XtraGrid.Views.Base.ColumnView = View
+        Private Function GetCellBackColor(ByVal rowHandle As Integer, ByVal column As DevExpress.XtraGrid.Columns.GridColumn) As Color
+            Dim v As DevExpress.XtraGrid.Views.Grid.GridView = View
             If v Is Nothing OrElse column Is Nothing OrElse mList Is Nothing OrElse rowHandle < 0 OrElse rowHandle >= mList.Count Then Return Color.Empty
             Dim drv As DataRowView = TryCast(mList(rowHandle), DataRowView)
             If drv Is Nothing Then Return Color.Empty
@@ -1563,13 +1337,8 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Private Sub GridCellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
-            Dim gv As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(mMainView, DevExpress.XtraGrid.Views.Grid.GridView)
             Dim c As DevExpress.XtraGrid.Columns.GridColumn = ColumnOf(e.ColumnIndex)
-            If gv Is Nothing OrElse c Is Nothing OrElse e.RowIndex < 0 Then Return
-            Dim a As New DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs(e.RowIndex, c, e.Value, e.Graphics, e.CellBounds)
-            gv.RaiseCustomDrawCell(a)
-            e.Handled = a.Handled
-            If e.Handled OrElse CheckValues(c) Is Nothing Then Return
+            If c Is Nothing OrElse e.RowIndex < 0 OrElse CheckValues(c) Is Nothing Then Return
             ' Check cell: background and borders, then a box ticked by the stored value.
             e.Paint(e.ClipBounds, DataGridViewPaintParts.Background Or DataGridViewPaintParts.Border Or DataGridViewPaintParts.SelectionBackground Or DataGridViewPaintParts.Focus)
             Dim sz As Integer = Math.Min(13, Math.Min(e.CellBounds.Width, e.CellBounds.Height) - 2)
@@ -1584,13 +1353,13 @@ Namespace DevExpress.XtraGrid
         Private Sub GridMouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
             OnMouseUp(e)
             If e.Button <> MouseButtons.Right OrElse View Is Nothing Then Return
-            Dim owner As DevExpress.XtraBars.BarLinkContainerItem = View.ContextMenuItem()
+            Dim owner As DevExpress.XtraBars.BarSubItem = View.ContextMenuItem()
             If owner Is Nothing Then Return
             If owner IsNot mMenuOwner Then
                 mMenuOwner = owner
                 mMenu = New ContextMenuStrip With {.Font = Control.DefaultFont}
                 For Each l As DevExpress.XtraBars.LinkPersistInfo In owner.LinksPersistInfo
-                    DevExpress.XtraBars.BarLinkContainerItem.AddLink(mMenu.Items, l, False)
+                    DevExpress.XtraBars.BarSubItem.AddLink(mMenu.Items, l, False)
                 Next
             End If
             mMenu.Show(mGrid, e.Location)

@@ -71,7 +71,7 @@ Namespace SytaVan
 
     ' A call of oMenu.RunChild, as recorded by the menu stand-in.
     Public Class NTSRichiestaProgramma
-        Public strProg, strClass, strTitle, strDitta, strX, strDll, strParam As String
+        Public strProg, strClass, strTitle, strDitta, strDll, strParam As String
         Public oPar As CLE__CLDP
         ' The table handed in oPar.ctlPar1 as the program got it (callers may clear theirs once it returns).
         Public dtPar1 As DataTable
@@ -93,7 +93,6 @@ Namespace SytaVan
         Public nDestin As Integer
         Public Formule As New Dictionary(Of String, String)
         Public strSelectionFormula As String = ""
-        Public strFile As String = ""
         Public bEseguita As Boolean
     End Class
 
@@ -101,16 +100,12 @@ Namespace SytaVan
         ' File of the settings read and written with GetSettingBus/SaveSettingBus (one "prog|section|sub|key=value" a line).
         Public Shared Property strFileImpostazioni As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "SytaVan", "impostazioni.txt")
         ' Folder where the report stand-in writes each report it is asked to print.
-        Public Shared Property strDirStampe As String = Path.Combine(Path.GetTempPath(), "SytaVan_stampe")
+        Private Shared ReadOnly strDirStampe As String = Path.Combine(Path.GetTempPath(), "SytaVan_stampe")
 
         Public Property App As CLE__APP
         Public Property oCleComm As Object
         Public ReadOnly Property ProgrammiRichiesti As New List(Of NTSRichiestaProgramma)
         Public ReadOnly Property Stampe As New List(Of NTSStampaReport)
-
-        Public Sub New()
-            Me.New(New CLE__APP)
-        End Sub
 
         Public Sub New(ByVal oApp As CLE__APP)
             App = oApp
@@ -127,7 +122,7 @@ Namespace SytaVan
                                  ByVal strX As String, ByVal strDll As String, ByVal oPar As CLE__CLDP, Optional ByVal strParam As String = "",
                                  Optional ByVal bFlag1 As Boolean = True, Optional ByVal bFlag2 As Boolean = True) As Boolean
             Dim r As New NTSRichiestaProgramma With {.strProg = strProg, .strClass = strClass, .strTitle = strTitle, .strDitta = strDitta,
-                .strX = strX, .strDll = strDll, .oPar = oPar, .strParam = strParam, .bFlag1 = bFlag1, .bFlag2 = bFlag2}
+                .strDll = strDll, .oPar = oPar, .strParam = strParam, .bFlag1 = bFlag1, .bFlag2 = bFlag2}
             If oPar IsNot Nothing AndAlso TypeOf oPar.ctlPar1 Is DataTable Then r.dtPar1 = CType(oPar.ctlPar1, DataTable).Copy
             ProgrammiRichiesti.Add(r)
             CLE__APP.Avviso("Programma richiesto (non presente): " & strClass, r.ToString)
@@ -233,8 +228,7 @@ Namespace SytaVan
             Next
             sb.AppendLine("Selezione: " & j.strSelectionFormula)
             Directory.CreateDirectory(strDirStampe)
-            j.strFile = Path.Combine(strDirStampe, Path.GetFileNameWithoutExtension(j.strReport) & "_" & nJob & "_" & Now.ToString("yyyyMMddHHmmss") & ".txt")
-            File.WriteAllText(j.strFile, sb.ToString)
+            File.WriteAllText(Path.Combine(strDirStampe, Path.GetFileNameWithoutExtension(j.strReport) & "_" & nJob & "_" & Now.ToString("yyyyMMddHHmmss") & ".txt"), sb.ToString)
             j.bEseguita = True
             CLE__APP.Avviso("Stampa " & j.strReport, sb.ToString)
             Return 1
@@ -244,9 +238,9 @@ Namespace SytaVan
     Public Class CLE__CLDP
         Public strParam As String = ""
         Public strPar1, strPar2, strPar3, strPar4, strPar5 As String
-        Public dPar1, dPar2, dPar3 As Decimal
-        Public bPar1, bPar2, bPar3 As Boolean
-        Public ctlPar1, ctlPar2, ctlPar3 As Object
+        Public dPar1 As Decimal
+        Public bPar1 As Boolean
+        Public ctlPar1, ctlPar2 As Object
         Public Ditta As String = ""
         Public strNomProg As String = ""
 
@@ -261,11 +255,8 @@ Namespace SytaVan
 
     Public Class NTSEventArgs
         Inherits EventArgs
-        Public Property TipoEvento As String = ""
-        Public Property Message As String = ""
-
-        Public Sub New()
-        End Sub
+        Public Property TipoEvento As String
+        Public Property Message As String
 
         Public Sub New(ByVal strTipoEvento As String, ByVal strMessage As String)
             TipoEvento = strTipoEvento
@@ -277,17 +268,11 @@ Namespace SytaVan
     Public Class CLE__BASN
         Public Event RemoteEvent(ByVal sender As Object, ByRef e As NTSEventArgs)
         Public oApp As CLE__APP
-        Public oScript As Object
-        Public oCleComm As Object
-        Public strTabella As String = ""
-        Public bRemoting As Boolean
-        Public strRemoteServer As String = ""
-        Public strRemotePort As String = ""
 
+        ' Keeps the application; the script, communication object, table and remoting settings are not used here.
         Public Overridable Function Init(ByVal App As CLE__APP, ByVal Script As Object, ByVal CleComm As Object, ByVal Tabella As String,
                                          ByVal Remoting As Boolean, ByVal RemoteServer As String, ByVal RemotePort As String) As Boolean
-            oApp = App : oScript = Script : oCleComm = CleComm : strTabella = Tabella
-            bRemoting = Remoting : strRemoteServer = RemoteServer : strRemotePort = RemotePort
+            oApp = App
             Return True
         End Function
 

@@ -1,8 +1,8 @@
 ' Stand-in for the host application framework's NTS controls (grid, editors, buttons, panels, tabs,
 ' toolbar items), written from the callers in src/: only the members the module uses, on top of the
 ' DevExpress stand-in (stubs/DevExpress.vb). The NTSSetParam* set-ups keep what a control needs to
-' show and edit its value (check values, combo lists, formats, lengths); the descriptive caption
-' and lookup-table codes they also receive are kept for the framework.
+' show and edit its value (check values, combo lists, formats, lengths) and a text field's lookup
+' table (for the standard zoom); the captions and the grid columns' lookup tables go unused.
 Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Base
@@ -61,7 +61,6 @@ Namespace SytaVan
         Public Property NTSAllowDelete As Boolean
         Public Property MinRowHeight As Integer
         Public Property NTSMenuContext As NTSBarSubItem
-        Public Property NTSCaption As String = ""
 
         ''' <summary>Whether the cells of the view may be edited (each column also by its Enabled).</summary>
         Public Property Enabled As Boolean
@@ -92,7 +91,6 @@ Namespace SytaVan
         End Property
 
         Public Sub NTSSetParam(ByVal oMenu As CLE__MENU, ByVal strCaption As String)
-            NTSCaption = strCaption
         End Sub
 
         ''' <summary>The DataRow of the focused row (of the row being updated while NTSBeforeRowUpdate runs), Nothing if none.</summary>
@@ -112,7 +110,7 @@ Namespace SytaVan
             Return MyBase.CanEdit(column) AndAlso mEnabled AndAlso mAllowUpdate AndAlso (nc Is Nothing OrElse nc.Enabled)
         End Function
 
-        Protected Friend Overrides Function ContextMenuItem() As BarLinkContainerItem
+        Protected Friend Overrides Function ContextMenuItem() As BarSubItem
             Return NTSMenuContext
         End Function
 
@@ -136,9 +134,6 @@ Namespace SytaVan
         Public Property NTSRepositoryItemText As RepositoryItemTextEdit
         Public Property ArtiPerFase As NTSGridColumn
         Public Property CliePerDestdiv As NTSGridColumn
-        Public Property NTSCaption As String = ""
-        ''' <summary>Lookup table the column's code belongs to (0 = none).</summary>
-        Public Property NTSTabella As Integer
 
         Public Property Enabled As Boolean
             Get
@@ -151,36 +146,28 @@ Namespace SytaVan
         End Property
 
         Public Sub NTSSetParamSTR(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal nMaxLen As Integer, ByVal bFlag As Boolean, Optional ByVal bMemo As Boolean = False)
-            NTSCaption = strCaption
             MaxLength = nMaxLen
             Changed(False)
         End Sub
 
         Public Sub NTSSetParamSTRTabe(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal nTabella As Integer, Optional ByVal bFlag As Boolean = False)
-            NTSCaption = strCaption
-            NTSTabella = nTabella
         End Sub
 
         Public Sub NTSSetParamNUM(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal strFormat As String, ByVal nLen As Integer, Optional ByVal dMin As Decimal = 0, Optional ByVal dMax As Decimal = 0)
-            NTSCaption = strCaption
             DisplayFormat = strFormat
             Changed(False)
         End Sub
 
         Public Sub NTSSetParamNUMTabe(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal nTabella As Integer)
-            NTSCaption = strCaption
-            NTSTabella = nTabella
         End Sub
 
         Public Sub NTSSetParamDATA(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal bFlag As Boolean)
-            NTSCaption = strCaption
             DisplayFormat = "dd/MM/yyyy"
             Changed(False)
         End Sub
 
         ''' <summary>Check column storing strChecked / strUnchecked.</summary>
         Public Sub NTSSetParamCHK(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal strChecked As String, ByVal strUnchecked As String)
-            NTSCaption = strCaption
             CheckedValue = strChecked
             UncheckedValue = strUnchecked
             Changed(False)
@@ -188,7 +175,6 @@ Namespace SytaVan
 
         ''' <summary>Combo column: shows strDisplay of the dtValues row whose strValue is the cell's value.</summary>
         Public Sub NTSSetParamCMB(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal dtValues As DataTable, ByVal strDisplay As String, ByVal strValue As String)
-            NTSCaption = strCaption
             ComboSource = dtValues
             ComboDisplay = strDisplay
             ComboValue = strValue
@@ -203,16 +189,14 @@ Namespace SytaVan
     ''' <summary>Text field of the framework (base of the string, number and date fields).</summary>
     Public Class NTSTextBox
         Inherits ButtonEdit
-        Public Property NTSDbField As String = ""
+        Public Property NTSDbField As String
         Public Property NTSForzaVisZoom As Boolean
-        Public Property NTSOldValue As String = ""
-        Public Property NTSCaption As String = ""
+        Public Property NTSOldValue As String
         ''' <summary>Lookup table of the field's code (0 = none) and the named zoom it opens.</summary>
         Public Property NTSTabella As Integer
         Public Property NTSZoom As String = ""
 
         Public Sub NTSSetParamTabe(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal nTabella As Integer, Optional ByVal bFlag As Boolean = False)
-            NTSCaption = strCaption
             NTSTabella = nTabella
         End Sub
 
@@ -233,7 +217,6 @@ Namespace SytaVan
         End Property
 
         Public Sub NTSSetParam(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal nMaxLen As Integer, Optional ByVal bFlag As Boolean = False)
-            NTSCaption = strCaption
             If nMaxLen > 0 Then MaxLength = nMaxLen
         End Sub
     End Class
@@ -278,7 +261,6 @@ Namespace SytaVan
         End Property
 
         Public Sub NTSSetParam(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal bFlag As Boolean)
-            NTSCaption = strCaption
         End Sub
     End Class
 
@@ -298,8 +280,7 @@ Namespace SytaVan
 
         Public Shadows Event SelectedValueChanged(ByVal sender As Object, ByVal e As EventArgs)
 
-        Public Property NTSDbField As String = ""
-        Public Property NTSCaption As String = ""
+        Public Property NTSDbField As String
 
         Public Shadows Property DataSource As Object
             Get
@@ -343,7 +324,6 @@ Namespace SytaVan
         End Property
 
         Public Sub NTSSetParam(ByVal strCaption As String)
-            NTSCaption = strCaption
         End Sub
 
         Private Sub Fill()
@@ -387,12 +367,10 @@ Namespace SytaVan
 
     Public Class NTSCheckBox
         Inherits CheckEdit
-        Public Property NTSCheckValue As String = "S"
-        Public Property NTSUnCheckValue As String = "N"
-        Public Property NTSCaption As String = ""
+        Public Property NTSCheckValue As String
+        Public Property NTSUnCheckValue As String
 
         Public Sub NTSSetParam(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal strCheckValue As String, ByVal strUnCheckValue As String)
-            NTSCaption = strCaption
             NTSCheckValue = strCheckValue
             NTSUnCheckValue = strUnCheckValue
         End Sub
@@ -401,11 +379,9 @@ Namespace SytaVan
     ''' <summary>Option button: checking one unchecks the other NTSRadioButtons of the same container.</summary>
     Public Class NTSRadioButton
         Inherits CheckEdit
-        Public Property NTSCheckValue As String = "S"
-        Public Property NTSCaption As String = ""
+        Public Property NTSCheckValue As String
 
         Public Sub NTSSetParam(ByVal oMenu As CLE__MENU, ByVal strCaption As String, ByVal strCheckValue As String)
-            NTSCaption = strCaption
             NTSCheckValue = strCheckValue
         End Sub
 
@@ -430,16 +406,12 @@ Namespace SytaVan
 
     Public Class NTSButton
         Inherits SimpleButton
-        Private mImagePath As String = ""
-        Public Property ImageText As String = ""
+        Public Property ImageText As String
         Public Property NTSContextMenu As ContextMenuStrip
 
-        Public Property ImagePath As String
-            Get
-                Return mImagePath
-            End Get
+        ''' <summary>Image file of the button; a file that can't be read leaves the image as it is.</summary>
+        Public WriteOnly Property ImagePath As String
             Set(ByVal value As String)
-                mImagePath = value
                 Dim img As Image = LoadImage(value)
                 If img IsNot Nothing Then Image = img
             End Set
@@ -448,8 +420,8 @@ Namespace SytaVan
 
     Public Class NTSLabel
         Inherits Label
-        Public Property NTSDbField As String = ""
-        Public Property Tooltip As String = ""
+        Public Property NTSDbField As String
+        Public Property Tooltip As String
     End Class
 
     Public Class NTSPanel
@@ -489,7 +461,7 @@ Namespace SytaVan
         Inherits Bar
         ''' <summary>Each item of the bar shows its caption as tooltip.</summary>
         Public Sub NTSSetToolTip()
-            For Each t As ToolStripItem In ToolStripItems
+            For Each t As ToolStripItem In ToolStrip.Items
                 t.ToolTipText = t.Text
             Next
         End Sub
@@ -498,7 +470,6 @@ Namespace SytaVan
     ''' <summary>Menu command; with NTSIsCheckBox a click flips Checked before ItemClick.</summary>
     Public Class NTSBarMenuItem
         Inherits BarCheckItem
-        Private mGlyphPath As String = ""
         Public Property NTSIsCheckBox As Boolean
 
         Protected Overrides ReadOnly Property ToggleOnClick As Boolean
@@ -506,76 +477,14 @@ Namespace SytaVan
                 Return NTSIsCheckBox
             End Get
         End Property
-
-        Public Property Visible As Boolean
-            Get
-                Return Shown
-            End Get
-            Set(ByVal value As Boolean)
-                Shown = value
-            End Set
-        End Property
-
-        Public Property GlyphPath As String
-            Get
-                Return mGlyphPath
-            End Get
-            Set(ByVal value As String)
-                mGlyphPath = value
-                Dim img As Image = LoadImage(value)
-                If img IsNot Nothing Then Glyph = img
-            End Set
-        End Property
     End Class
 
     Public Class NTSBarSubItem
         Inherits BarSubItem
-        Private mGlyphPath As String = ""
-
-        Public Property Visible As Boolean
-            Get
-                Return Shown
-            End Get
-            Set(ByVal value As Boolean)
-                Shown = value
-            End Set
-        End Property
-
-        Public Property GlyphPath As String
-            Get
-                Return mGlyphPath
-            End Get
-            Set(ByVal value As String)
-                mGlyphPath = value
-                Dim img As Image = LoadImage(value)
-                If img IsNot Nothing Then Glyph = img
-            End Set
-        End Property
     End Class
 
     Public Class NTSBarButtonItem
-        Inherits BarButtonItem
-        Private mGlyphPath As String = ""
-
-        Public Property Visible As Boolean
-            Get
-                Return Shown
-            End Get
-            Set(ByVal value As Boolean)
-                Shown = value
-            End Set
-        End Property
-
-        Public Property GlyphPath As String
-            Get
-                Return mGlyphPath
-            End Get
-            Set(ByVal value As String)
-                mGlyphPath = value
-                Dim img As Image = LoadImage(value)
-                If img IsNot Nothing Then Glyph = img
-            End Set
-        End Property
+        Inherits BarItem
     End Class
 
 End Namespace

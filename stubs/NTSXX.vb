@@ -10,10 +10,9 @@ Namespace SytaVan
         Inherits UserControl
 
         Public Property lbValue As Label
-        Public Property strNomeCampo As String = ""
+        Public Property strNomeCampo As String
         Private oMenu As CLE__MENU
         Private strNome As String = ""
-        Private strLayout As String = " "
         Private dMin, dMax, dRange1, dRange2, dValore As Decimal
         Private bReverse, bFontChiaro As Boolean
         Private strCaption As String = ""
@@ -28,8 +27,8 @@ Namespace SytaVan
             strNome = strName
         End Sub
 
+        ' The layout (a drawing style) is not drawn differently: the gauge is drawn anew.
         Public Sub NTSCreaCruscotto(ByVal Layout As String)
-            strLayout = If(Layout, " ")
             Invalidate()
         End Sub
 
@@ -55,7 +54,7 @@ Namespace SytaVan
             strCaption = strTesto : bFontChiaro = bFont : Invalidate()
         End Sub
 
-        ' True when the layout is drawn on a dark background (the caption then needs a light font).
+        ' True when the gauge's background is dark (the caption then needs a light font); the layout does not change it.
         Public Function NTSRitornaFontBackground(ByVal Layout As String) As Boolean
             Return BackColor.GetBrightness < 0.5
         End Function
@@ -123,7 +122,7 @@ Namespace SytaVan
     Public Class NTSXXCHAR
         Inherits UserControl
 
-        Public Property strNomeCampo As String = ""
+        Public Property strNomeCampo As String
         Private bVisibile As Boolean
         Private aX As New List(Of String)
         Private aLinee As New List(Of String)
@@ -202,7 +201,7 @@ Namespace SytaVan
 
         Public Event NTSRequestData(ByVal sender As Object, ByRef e As NTSEventArgs)
         Public Event NTSEditAppointmentFormShow(ByVal sender As Object, ByRef e As NTSEventArgs)
-        Public Property strNomeCampo As String = ""
+        Public Property strNomeCampo As String
         Private dtPlan As DataTable
         Private dInizio As Date = New Date(Today.Year, Today.Month, 1)
         Private lbTitolo As New Label With {.AutoSize = True, .Font = New Font(SystemFonts.DefaultFont, FontStyle.Bold)}
@@ -306,8 +305,8 @@ Namespace SytaVan
         Public Property tlbGuida As New NTSBarButtonItem
         Public Property NTSMenuContextCartella As NTSBarSubItem
         Public Property NTSMenuContextEmail As NTSBarSubItem
-        Public Property strDittaInUso As String = ""
-        Public Property strNomeCampo As String = ""
+        Public Property strDittaInUso As String
+        Public Property strNomeCampo As String
         Public Property ttController As DevExpress.Utils.ToolTipController
         Public Property xxi_testo As Control
 
