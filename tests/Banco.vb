@@ -11,32 +11,46 @@ Public Module Banco
 
     ' Runs SQL on the test database; @p0, @p1 ... take the values given.
     Public Sub Db(ByVal strSQL As String, ByVal ParamArray oValori() As Object)
+        Esegui(strSQL, oValori, False)
+    End Sub
+
+    ' The first value the SQL gives (@p0, @p1 ... take the values given).
+    Public Function Valore(ByVal strSQL As String, ByVal ParamArray oValori() As Object) As Object
+        Return Esegui(strSQL, oValori, True)
+    End Function
+
+    Private Function Esegui(ByVal strSQL As String, ByVal oValori() As Object, ByVal bValore As Boolean) As Object
         Using cn As New NpgsqlConnection(Configuration.ConfigurationManager.AppSettings("Database"))
             cn.Open()
             Using cmd As New NpgsqlCommand(strSQL, cn)
                 For i As Integer = 0 To oValori.Length - 1
                     cmd.Parameters.AddWithValue("p" & i, oValori(i))
                 Next
-                cmd.ExecuteNonQuery()
+                If bValore Then Return cmd.ExecuteScalar()
+                Return cmd.ExecuteNonQuery()
             End Using
         End Using
-    End Sub
+    End Function
 
     ' Deletes the company's rows of the tables named.
     Public Sub Svuota(ByVal ParamArray strTabelle() As String)
-        For Each t As String In strTabelle
-            Db("DELETE FROM " & t & " WHERE codditt = @p0", DITTA)
-        Next
+        SvuotaDitta(DITTA, strTabelle)
     End Sub
 
-    ' Starts the program as Main does (a fresh settings file, no windows of the stand-ins, no zoom answer), shows the
-    ' console so that Load runs, and returns it.
-    Public Function Avvia(ByVal ParamArray args() As String) As Form
+    Public Sub SvuotaDitta(ByVal strDitta As String, ByVal ParamArray strTabelle() As String)
+        Db(String.Concat(strTabelle.Select(Function(t) "DELETE FROM " & t & " WHERE codditt = @p0;")), strDitta)
+    End Sub
+
+    ' Starts the program as Main does with the command-line argument strArg (none when ""), on a settings file holding
+    ' only the lines given ("prog|section|sub|key=value"), no windows of the stand-ins, no zoom answer; shows the form
+    ' so that Load runs, and returns it.
+    Public Function Avvia(Optional ByVal strArg As String = "", Optional ByVal strImpostazioni() As String = Nothing) As Form
         CLE__APP.bInterattivo = False
         CLE__APP.Messaggi.Clear()
         NTSZOOM.strTestAnswer = Nothing
         CLE__MENU.strFileImpostazioni = IO.Path.GetTempFileName()
-        Dim frm As Form = Program.Avvia(args)
+        If strImpostazioni IsNot Nothing Then IO.File.WriteAllLines(CLE__MENU.strFileImpostazioni, strImpostazioni)
+        Dim frm As Form = Program.Avvia(If(strArg = "", New String() {}, {strArg}))
         Assert.NotNull(frm)
         frm.Show()
         Application.DoEvents()
@@ -44,8 +58,8 @@ Public Module Banco
     End Function
 
     ' The console FRMDKKONS from the start.
-    Public Function Console(ByVal ParamArray args() As String) As FRMDKKONS
-        Return CType(Avvia(args), FRMDKKONS)
+    Public Function Console(Optional ByVal strArg As String = "", Optional ByVal strImpostazioni() As String = Nothing) As FRMDKKONS
+        Return CType(Avvia(strArg, strImpostazioni), FRMDKKONS)
     End Function
 
     ' Answers the next modal dialog the console opens (ShowDialog): a timer of the test finds it among the open forms
@@ -64,9 +78,59 @@ Public Module Banco
         t.Start()
     End Sub
 
-    ' The programs the console asked the menu for, newest last.
+    ' Runs the action, answering the selection dialog it opens: fills it (compila), then "Seleziona" (or "Annulla").
+    Public Sub Seleziona(ByVal azione As Action, Optional ByVal compila As Action(Of Object) = Nothing, Optional ByVal bAnnulla As Boolean = False)
+        AlDialogo(Sub(d)
+                      If compila IsNot Nothing Then compila(d)
+                      If bAnnulla Then d.cmdAnnulla_Click(Nothing, EventArgs.Empty) Else d.cmdOk_Click(Nothing, EventArgs.Empty)
+                  End Sub)
+        azione()
+    End Sub
+
+    ' Runs the action with the stand-ins interactive, cancels the zoom window it opens and gives "<window title>:<the
+    ' values of the column strCol in the rows it listed>".
+    Public Function Zoom(ByVal azione As Action, ByVal strCol As String) As String
+        Dim s As String = Nothing
+        NTSZOOM.strTestAnswer = Nothing
+        AlDialogo(Sub(d)
+                      Dim f As Form = CType(d, Form)
+                      f.DialogResult = DialogResult.Cancel
+                      Dim g As DataGridView = f.Controls.OfType(Of DataGridView).FirstOrDefault
+                      s = f.Text & ":" & If(g Is Nothing, "", String.Join(",", CType(g.DataSource, DataView).Cast(Of DataRowView).Select(
+                          Function(v) CLN__STD.NTSCStr(v(strCol)))))
+                  End Sub)
+        CLE__APP.bInterattivo = True
+        Try
+            azione()
+        Finally
+            CLE__APP.bInterattivo = False
+        End Try
+        Return s
+    End Function
+
+    ' The programs the console asked the menu for, newest last; the last one.
     Public Function Richieste(ByVal frm As FRM__CHIL) As List(Of NTSRichiestaProgramma)
         Return frm.oMenu.ProgrammiRichiesti
+    End Function
+
+    Public Function Ultima(ByVal frm As FRM__CHIL) As NTSRichiestaProgramma
+        Return Richieste(frm).Last
+    End Function
+
+    ' The last message shown ("" when none).
+    Public Function UltimoMessaggio() As String
+        Return If(CLE__APP.Messaggi.Count = 0, "", CLE__APP.Messaggi.Last)
+    End Function
+
+    ' The values of a column in the grid's rows, in the order shown, joined by ",".
+    Public Function Righe(ByVal grv As NTSGridView, ByVal strCol As String) As String
+        Return String.Join(",", Enumerable.Range(0, grv.RowCount).Select(Function(i) CLN__STD.NTSCStr(grv.GetDataRow(i)(strCol))))
+    End Function
+
+    ' Row handle of the first grid row where strCond holds.
+    Public Function Riga(ByVal grv As NTSGridView, ByVal strCond As String) As Integer
+        Dim dr As DataRow = grv.GetDataRow(0).Table.Select(strCond)(0)
+        Return Enumerable.Range(0, grv.RowCount).First(Function(i) grv.GetDataRow(i) Is dr)
     End Function
 
 End Module

@@ -15,11 +15,12 @@ Public Class ConsoleFTests
     Private Shared ReadOnly Filtro2() As String = {"an_conto > 0", "ar_codart > ''", "td_conto > 0", "tm_conto > 0",
         "sc_conto > 0§sc_flsaldato='N'", "lc_conto > 0", "so_conto > 0"}
 
-    ' The console FRMDKKONS_F from the start, on a company holding only the rows the test inserts (bDati: those of Dati()).
-    Private Shared Function Nuova(Optional ByVal bDati As Boolean = True) As FRMDKKONS_F
-        Svuota("anagra", "artico", "tabmaga", "tabcaum", "tabanaz", "testord", "movord", "testmag", "movmag", "scaden", "listini", "sconti")
+    ' The console FRMDKKONS_F from the start (with these settings), on a company holding only the rows the test inserts
+    ' (bDati: those of Dati()).
+    Private Shared Function Nuova(Optional ByVal bDati As Boolean = True, Optional ByVal strImpostazioni() As String = Nothing) As FRMDKKONS_F
+        Svuota("anagra", "artico", "tabmaga", "tabcaum", "tabanaz", "testord", "movord", "testmag", "movmag", "scaden", "listini", "sconti", "destdiv")
         If bDati Then Dati()
-        Return CType(Avvia("FRMDKKONS_F"), FRMDKKONS_F)
+        Return CType(Avvia("FRMDKKONS_F", strImpostazioni), FRMDKKONS_F)
     End Function
 
     ' Two accounts, two articles, two warehouses, and for each account an order, a document, a deadline, a price list
@@ -79,25 +80,6 @@ Public Class ConsoleFTests
         Ins("sconti", "so_conto, so_codart, so_scont1, so_datagg, so_datscad", nConto, strArt, 10, Oggi.AddDays(nDa), Oggi.AddDays(nA))
     End Sub
 
-    Private Shared Function Ultimo() As String
-        Return If(CLE__APP.Messaggi.Count = 0, "", CLE__APP.Messaggi.Last)
-    End Function
-
-    Private Shared Function Ultima(ByVal frm As FRMDKKONS_F) As NTSRichiestaProgramma
-        Return Richieste(frm).Last
-    End Function
-
-    ' Focuses the grid row where strCond holds.
-    Private Shared Sub Riga(ByVal grv As NTSGridView, ByVal strCond As String)
-        Dim dr As DataRow = grv.GetDataRow(0).Table.Select(strCond)(0)
-        grv.FocusedRowHandle = Enumerable.Range(0, grv.RowCount).First(Function(i) grv.GetDataRow(i) Is dr)
-    End Sub
-
-    ' The values of a column of a grid's rows, in grid order.
-    Private Shared Function Col(ByVal grv As NTSGridView, ByVal strCol As String) As String()
-        Return Enumerable.Range(0, grv.RowCount).Select(Function(i) CLN__STD.NTSCStr(grv.GetDataRow(i)(strCol))).ToArray
-    End Function
-
     ' The program asked for: program/class, strParam, modal flags.
     Private Shared Sub Chiesto(ByVal frm As FRMDKKONS_F, ByVal strProg As String, ByVal strParam As String)
         Dim r As NTSRichiestaProgramma = Ultima(frm)
@@ -108,14 +90,6 @@ Public Class ConsoleFTests
 
     ' A move of the mouse with the left button held.
     Private Shared ReadOnly Sx As New MouseEventArgs(MouseButtons.Left, 0, 5, 5, 0)
-
-    ' Answers the selection dialog the action opens with its defaults ("Seleziona"), or cancels it.
-    Private Shared Sub Seleziona(ByVal azione As Action, Optional ByVal bAnnulla As Boolean = False)
-        AlDialogo(Sub(d)
-                      If bAnnulla Then d.cmdAnnulla_Click(Nothing, EventArgs.Empty) Else d.cmdOk_Click(Nothing, EventArgs.Empty)
-                  End Sub)
-        azione()
-    End Sub
 
     ' J1, J10: the start opens FRMDKKONS_F: one strip of seven tabs, empty grids, its images, children forced non-modal,
     ' stock test "Tutto", the warehouse fields without tm_flevas/mm_nprflevas, order and warehouse grids locked.
@@ -142,14 +116,10 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J3: a panel goes to the tab its setting names (1, 2, 5-9 -> &1-&7); other values leave it where it is.
+    ' J3: at Load a panel goes to the tab its setting names (1, 2, 5-9 -> &1-&7); other values leave it where it is.
     <Fact>
     Public Sub J3_DisponiOggetti()
-        Using frm As FRMDKKONS_F = Nuova(False)
-            frm.oMenu.SaveSettingBus("BSDKKONS", "OPZIONIUT", ".", "pnListini", "5", " ", "NS.", "...", "...")
-            frm.oMenu.SaveSettingBus("BSDKKONS", "OPZIONIUT", ".", "pnSconti", "3", " ", "NS.", "...", "...")
-            Assert.True(frm.DisponiOggetti(frm.pnListini))
-            Assert.True(frm.DisponiOggetti(frm.pnSconti))
+        Using frm As FRMDKKONS_F = Nuova(False, {"BSDKKONS|OPZIONIUT|.|pnListini=5", "BSDKKONS|OPZIONIUT|.|pnSconti=3"})
             Assert.Same(frm.pnDati5, frm.pnListini.Parent)
             Assert.Equal("&3 - Listini", frm.pnDati5.Parent.Text)
             Assert.Same(frm.pnDati9, frm.pnSconti.Parent)
@@ -165,9 +135,9 @@ Public Class ConsoleFTests
             Ordine("R", 3, 1001, "A1", 30) : Ordine("Q", 4, 1001, "A1") : Ordine("R", 5, 1001, "A1", 0, "S")
             Scadenza(1001, 3, 30) : Scadenza(1001, 4, 1, "S")
             frm.tsKonsTop.SelectedTabPageIndex = 1
-            Assert.Equal({"2", "1"}, Col(frm.grvOrd, "mo_numord"))
+            Assert.Equal("2,1", Righe(frm.grvOrd, "mo_numord"))
             frm.tsKonsTop.SelectedTabPageIndex = 4
-            Assert.Equal({"1", "2"}, Col(frm.grvScad, "sc_numpar"))
+            Assert.Equal("1,2", Righe(frm.grvScad, "sc_numpar"))
             Try
                 CLN__STD.bEdizioneBis = True
                 frm.tsKonsTop.SelectedTabPageIndex = 2
@@ -193,7 +163,7 @@ Public Class ConsoleFTests
         Using frm As FRMDKKONS_F = Nuova()
             Assert.True(frm.barDockControlTop.Focus())   ' focus out of the tab strip
             frm.tlbRicaricaGriglia.PerformClick()
-            Assert.Equal("Posizionarsi prima sulla griglia da aggiornare", Ultimo())
+            Assert.Equal("Posizionarsi prima sulla griglia da aggiornare", UltimoMessaggio())
             frm.tsKonsTop.SelectedTabPageIndex = 6
             frm.cmdRicarica7.Focus()
             frm.cmdRicarica7.PerformClick()
@@ -235,7 +205,7 @@ Public Class ConsoleFTests
                 Assert.Equal(n & "/" & n & " 2", CStr(lb.Text) & " " & CStr(grv.RowCount))
                 CallByName(frm, "cmd" & g & "FiltroCorr_Click", CallType.Method, Nothing, EventArgs.Empty)
                 Assert.Equal(If(g = "Arti", "Magazzino: Ignora magazzino" & vbNewLine & "Test esist.: Tutto" & vbNewLine, "") &
-                             Filtro2(i).Replace("§", " e" & vbNewLine), Ultimo())
+                             Filtro2(i).Replace("§", " e" & vbNewLine), UltimoMessaggio())
             Next
         End Using
     End Sub
@@ -258,7 +228,7 @@ Public Class ConsoleFTests
         Using frm As FRMDKKONS_F = Nuova()
             NTSZOOM.strTestAnswer = "anagra.an_conto IN (1001, 1002)"
             frm.cmdContoSelez_Click(Nothing, EventArgs.Empty)
-            Assert.Equal({"Rossi", "Bianchi"}, Col(frm.grvConto, "an_descr1"))
+            Assert.Equal("Rossi,Bianchi", Righe(frm.grvConto, "an_descr1"))
             NTSZOOM.strTestAnswer = ""
             frm.cmdContoSelez_Click(Nothing, EventArgs.Empty)
             Assert.Equal({"2", "1/1"}, {frm.grvConto.RowCount.ToString, frm.lbContoPosiz.Text})
@@ -270,15 +240,15 @@ Public Class ConsoleFTests
     Public Sub J13_J14_J18_Anagrafica()
         Using frm As FRMDKKONS_F = Nuova()
             frm.ContoCaricaGriglia("an_conto > 0", False)
-            Riga(frm.grvConto, "an_conto = 1002")
+            frm.grvConto.FocusedRowHandle = Riga(frm.grvConto, "an_conto = 1002")
             frm.tlbContoApriAnagra.PerformClick()
             Chiesto(frm, "BS--CLIE/CLS--CLIE", "APRI;F;000001002")
             Assert.Equal({"Anagrafica clienti/fornitori", "False", "False"}, {Ultima(frm).strTitle, Ultima(frm).bFlag1.ToString, Ultima(frm).bFlag2.ToString})
             frm.tlbContoNuovaAnagra.PerformClick()
             Chiesto(frm, "BS--CLIE/CLS--CLIE", "")
-            NTSZOOM.strTestAnswer = "2"
-            frm.tlbContoVisDestdiv.PerformClick()
-            Assert.Equal("2", NTSZOOM.strIn)
+            Ins("destdiv", "de_conto, de_coddest, de_descr", 1002, 1, "Magazzino Nord")
+            Ins("destdiv", "de_conto, de_coddest, de_descr", 1001, 1, "Altro")
+            Assert.Equal("ZOOMDESTDIV:Magazzino Nord", Zoom(Sub() frm.tlbContoVisDestdiv.PerformClick(), "de_descr"))
             Assert.Equal(2, Richieste(frm).Count)
         End Using
     End Sub
@@ -307,11 +277,11 @@ Public Class ConsoleFTests
             Ordine("Q", 3, 1001, "A1") : Ordine("R", 4, 1001, "A1", 0, "S")
             frm.ContoCaricaGriglia("an_conto = 1001", False)
             frm.tlbContoGlobale.PerformClick()
-            Assert.Equal({"1001"}, Col(frm.grvMag, "tm_conto"))
-            Assert.Equal({"1"}, Col(frm.grvScad, "sc_numpar"))
-            Assert.Equal({"A1"}, Col(frm.grvList, "lc_codart"))
-            Assert.Equal({"A1"}, Col(frm.grvSco, "so_codart"))
-            Assert.Equal({"1"}, Col(frm.grvOrd, "mo_numord"))
+            Assert.Equal("1001", Righe(frm.grvMag, "tm_conto"))
+            Assert.Equal("1", Righe(frm.grvScad, "sc_numpar"))
+            Assert.Equal("A1", Righe(frm.grvList, "lc_codart"))
+            Assert.Equal("A1", Righe(frm.grvSco, "so_codart"))
+            Assert.Equal("1", Righe(frm.grvOrd, "mo_numord"))
             Assert.Same(frm.NtsTabPage2, frm.tsKonsTop.SelectedTabPage)
         End Using
     End Sub
@@ -323,7 +293,7 @@ Public Class ConsoleFTests
             Ordine("R", 3, 1001, "A1", 0, "S", -10) : Ordine("R", 4, 1001, "A1", 0, "C", -100) : Ordine("V", 5, 1001, "A1")
             frm.ContoCaricaGriglia("an_conto = 1001", False)
             frm.tlbContoOrdRecent.PerformClick()
-            Assert.Equal({"1", "3"}, Col(frm.grvOrd, "mo_numord"))
+            Assert.Equal("1,3", Righe(frm.grvOrd, "mo_numord"))
         End Using
     End Sub
 
@@ -372,19 +342,19 @@ Public Class ConsoleFTests
             Const Z As String = "artico.ar_codart IN ('A1', 'A2')"
             NTSZOOM.strTestAnswer = Z
             frm.cmdArtiSelez_Click(Nothing, EventArgs.Empty)
-            Assert.Equal({"A1", "A2"}, Col(frm.grvArti, "ar_codart"))
+            Assert.Equal("A1,A2", Righe(frm.grvArti, "ar_codart"))
             frm.opMagazIgnora.Checked = False : frm.opMagazTutti.Checked = True
             frm.cmdArtiSelez_Click(Nothing, EventArgs.Empty)
-            Assert.Equal({"A1|1", "A1|2", "A2|1", "A2|2"}, Enumerable.Range(0, 4).Select(Function(i) Col(frm.grvArti, "ar_codart")(i) & "|" & Col(frm.grvArti, "xx_magaz")(i)))
+            Assert.Equal("A1,A1,A2,A2|1,2,1,2", Righe(frm.grvArti, "ar_codart") & "|" & Righe(frm.grvArti, "xx_magaz"))
             frm.opMagazTutti.Checked = False : frm.opMagazSolo.Checked = True
             frm.cmdArtiSelez_Click(Nothing, EventArgs.Empty)
-            Assert.Equal("Attenzione: con selezionato 'Solo alcuni magazzini' è necessario indicare i codici dei magazzini, separati da ','", Ultimo())
+            Assert.Equal("Attenzione: con selezionato 'Solo alcuni magazzini' è necessario indicare i codici dei magazzini, separati da ','", UltimoMessaggio())
             frm.edMagazSolo.Text = "1, "
             frm.cbTestEsist.SelectedValue = "2"
             frm.cmdArtiSelez_Click(Nothing, EventArgs.Empty)
-            Assert.Equal({"A1"}, Col(frm.grvArti, "ar_codart"))
+            Assert.Equal("A1", Righe(frm.grvArti, "ar_codart"))
             frm.cmdArtiFiltroCorr_Click(Nothing, EventArgs.Empty)
-            Assert.Equal("Solo i magazzini: 1" & vbNewLine & "Test esist.: esistenza minore di scorta minima" & vbNewLine & Z, Ultimo())
+            Assert.Equal("Solo i magazzini: 1" & vbNewLine & "Test esist.: esistenza minore di scorta minima" & vbNewLine & Z, UltimoMessaggio())
             Assert.Equal("4/4", frm.lbArtiPosiz.Text)   ' the tab's first visit loaded its default before
         End Using
     End Sub
@@ -395,15 +365,15 @@ Public Class ConsoleFTests
     Public Sub J32_AggiornaArticoli()
         Using frm As FRMDKKONS_F = Nuova()
             frm.cmdArticoAggiorna_Click(Nothing, EventArgs.Empty)
-            Assert.Equal("Ancora non è stata fatta nessuna ricerca di articoli. Operazione annullata", Ultimo())
+            Assert.Equal("Ancora non è stata fatta nessuna ricerca di articoli. Operazione annullata", UltimoMessaggio())
             frm.ArtiCaricaGriglia("ar_codart > ''", False)
             frm.cbTestEsist.SelectedValue = "1"
             Ins("tabcaum", "tb_codcaum, tb_segno", 2, -1)
             Ins("movmag", "mm_tipork, mm_anno, mm_serie, mm_numdoc, mm_riga, mm_codart, mm_quant, mm_causale", "M", A, "A", 2, 2, "A2", 10, 2)
             frm.cmdArticoAggiorna_Click(Nothing, EventArgs.Empty)
-            Assert.Equal({"A2"}, Col(frm.grvArti, "ar_codart"))
+            Assert.Equal("A2", Righe(frm.grvArti, "ar_codart"))
             frm.cmdArtiFiltroCorr_Click(Nothing, EventArgs.Empty)
-            Assert.Equal("Magazzino: Ignora magazzino" & vbNewLine & "Test esist.: esistenza minori di 0" & vbNewLine & "ar_codart > ''", Ultimo())
+            Assert.Equal("Magazzino: Ignora magazzino" & vbNewLine & "Test esist.: esistenza minori di 0" & vbNewLine & "ar_codart > ''", UltimoMessaggio())
             Assert.Equal("3/3", frm.lbArtiPosiz.Text)
         End Using
     End Sub
@@ -413,12 +383,12 @@ Public Class ConsoleFTests
     Public Sub J33_J34_AnagraficaArticoli()
         Using frm As FRMDKKONS_F = Nuova()
             frm.tlbArtiApriArtico.PerformClick()
-            Assert.Equal("Posizionarsi prima su una riga della griglia articoli", Ultimo())
+            Assert.Equal("Posizionarsi prima su una riga della griglia articoli", UltimoMessaggio())
             Db("UPDATE artico SET ar_gesvar = 'S', ar_codtagl = CASE ar_codart WHEN 'A2' THEN 3 ELSE 0 END WHERE codditt = @p0", DITTA)
             Ins("artico", "ar_codart", "A3")
             frm.ArtiCaricaGriglia("", False)
             For Each c As String() In {New String() {"A1", "BSMGARTV/CLSMGARTV"}, New String() {"A2", "BSTCARTV/CLSTCARTV"}, New String() {"A3", "BSMGARTI/CLSMGARTI"}}
-                Riga(frm.grvArti, "ar_codart = '" & c(0) & "'")
+                frm.grvArti.FocusedRowHandle = Riga(frm.grvArti, "ar_codart = '" & c(0) & "'")
                 frm.tlbArtiApriArtico.PerformClick()
                 Chiesto(frm, c(1), "APRI;" & c(0))
                 Assert.Equal("Anagrafica articoli", Ultima(frm).strTitle)
@@ -439,17 +409,17 @@ Public Class ConsoleFTests
             frm.oMenu.SaveSettingBus("BSDKKONS", "OPZIONI", ".", "GGMagazRecenti", "30", " ", "NS.", "...", "...")
             frm.ArtiCaricaGriglia("ar_codart = 'A1'", False)
             frm.tlbArtiVisOrdDaEva.PerformClick()
-            Assert.Equal({"H3"}, Col(frm.grvOrd, "mo_tipork").Zip(Col(frm.grvOrd, "mo_numord"), Function(t, n) t & n))
+            Assert.Equal("H|3", Righe(frm.grvOrd, "mo_tipork") & "|" & Righe(frm.grvOrd, "mo_numord"))
             frm.tlbArtiVisImpDaEva.PerformClick()
-            Assert.Equal({"R1", "Y4"}, Col(frm.grvOrd, "mo_tipork").Zip(Col(frm.grvOrd, "mo_numord"), Function(t, n) t & n))
+            Assert.Equal("R,Y|1,4", Righe(frm.grvOrd, "mo_tipork") & "|" & Righe(frm.grvOrd, "mo_numord"))
             frm.tlbArtAcqRecent.PerformClick()
-            Assert.Equal({"T"}, Col(frm.grvMag, "tm_tipork"))
+            Assert.Equal("T", Righe(frm.grvMag, "tm_tipork"))
             frm.tlbArtVendRecent.PerformClick()
-            Assert.Equal({"U", "B"}, Col(frm.grvMag, "tm_tipork"))
+            Assert.Equal("U,B", Righe(frm.grvMag, "tm_tipork"))
             frm.tlbArtListini.PerformClick()
-            Assert.Equal({"1001"}, Col(frm.grvList, "lc_conto"))
+            Assert.Equal("1001", Righe(frm.grvList, "lc_conto"))
             frm.tlbArtSconti.PerformClick()
-            Assert.Equal({"1001", "1002"}, Col(frm.grvSco, "so_conto"))
+            Assert.Equal("1001,1002", Righe(frm.grvSco, "so_conto"))
             Assert.Same(frm.NtsTabPage7, frm.tsKonsTop.SelectedTabPage)
         End Using
     End Sub
@@ -465,7 +435,7 @@ Public Class ConsoleFTests
             For Each c As String() In {New String() {"xx_aqtaord", "2", "quantità da ordinare uguale a 0"}, New String() {"xx_aforn", "1002", "senza cliente/fornitore"},
                                        New String() {"xx_magaz", "1", "magazzino uguale a 0"}}
                 frm.grArti_MouseMove(frm.grArti, Sx)
-                Assert.Contains(c(2), Ultimo())
+                Assert.Contains(c(2), UltimoMessaggio())
                 dr(c(0)) = c(1)
             Next
             CLE__APP.Messaggi.Clear()
@@ -481,8 +451,8 @@ Public Class ConsoleFTests
         Using frm As FRMDKKONS_F = Nuova()
             Ordine("R", 3, 1001, "A1", 0, "S")
             Seleziona(Sub() frm.cmdOrdSelez_Click(Nothing, EventArgs.Empty))
-            Assert.Equal({"2", "1"}, Col(frm.grvOrd, "mo_numord"))
-            Seleziona(Sub() frm.cmdOrdSelez_Click(Nothing, EventArgs.Empty), True)
+            Assert.Equal("2,1", Righe(frm.grvOrd, "mo_numord"))
+            Seleziona(Sub() frm.cmdOrdSelez_Click(Nothing, EventArgs.Empty), bAnnulla:=True)
             Assert.Equal({"2", "2/2"}, {frm.grvOrd.RowCount.ToString, frm.lbOrdPosiz.Text})
         End Using
     End Sub
@@ -495,18 +465,18 @@ Public Class ConsoleFTests
             Ordine("Y", 123, 0, "A1")
             Ins("movmag", "mm_tipork, mm_anno, mm_serie, mm_numdoc, mm_riga, mm_ortipo, mm_oranno, mm_orserie, mm_ornum, mm_orriga", "B", A, "A", 1, 2, "R", A, "A", 1, 1)
             frm.OrdCaricaGriglia("mo_flevas='C'", False)
-            Riga(frm.grvOrd, "mo_numord = 123")
+            frm.grvOrd.FocusedRowHandle = Riga(frm.grvOrd, "mo_numord = 123")
             frm.tlbOrdApriDoc.PerformClick()
             Chiesto(frm, "BSORGSOR/CLSORGSOR", "APRI;H;" & A & ";A;000000123;")
             frm.tlbOrdNuovoDoc.PerformClick()
             Chiesto(frm, "BSORGSOR/CLSORGSOR", "")
             frm.tlbOrdProdVisFlusso.PerformClick()
-            Assert.Equal("Funzione non disponibile per questo tipo di documento", Ultimo())
-            Riga(frm.grvOrd, "mo_numord = 1")
+            Assert.Equal("Funzione non disponibile per questo tipo di documento", UltimoMessaggio())
+            frm.grvOrd.FocusedRowHandle = Riga(frm.grvOrd, "mo_numord = 1")
             frm.tlbOrdProdVisFlusso.PerformClick()
             Chiesto(frm, "BS__FLDO/CLS__FLDO", "APRI;R;" & A & ";A;000000001;000001001;" & Oggi.ToString("dd/MM/yyyy") & ";000000000;0000;0000; ;000000000;0000;1")
             frm.tlbOrdProdDettEvasione.PerformClick()
-            Assert.Equal({"2"}, Col(frm.grvMag, "mm_riga"))
+            Assert.Equal("2", Righe(frm.grvMag, "mm_riga"))
             Assert.Equal(3, Richieste(frm).Count)
         End Using
     End Sub
@@ -523,10 +493,10 @@ Public Class ConsoleFTests
             Assert.False(frm.grvOrd.EditCell(0, "mo_quant", 1))
             Assert.True(frm.grvOrd.EditCell(0, "xx_osel", "S"))
             frm.grOrd_MouseMove(frm.grOrd, Sx)
-            Assert.StartsWith("ATTENZIONE: Con questa funzione è possibile evasere solo", Ultimo())
+            Assert.StartsWith("ATTENZIONE: Con questa funzione è possibile evasere solo", UltimoMessaggio())
             frm.grvOrd.EditCell(0, "xx_osel", "N") : frm.grvOrd.EditCell(1, "xx_osel", "S") : frm.grvOrd.EditCell(2, "xx_osel", "S")
             frm.grOrd_MouseMove(frm.grOrd, Sx)
-            Assert.Contains("cliente/fornitore diverso", Ultimo())
+            Assert.Contains("cliente/fornitore diverso", UltimoMessaggio())
             CLE__APP.Messaggi.Clear()
             frm.grvOrd.EditCell(2, "xx_osel", "N")
             frm.grOrd_MouseMove(frm.grOrd, Sx)
@@ -544,7 +514,7 @@ Public Class ConsoleFTests
         Using frm As FRMDKKONS_F = Nuova()
             Documento("B", 3, 1001, "A1", -400)
             Seleziona(Sub() frm.cmdMagSelez_Click(Nothing, EventArgs.Empty))
-            Assert.Equal({"1", "2"}, Col(frm.grvMag, "tm_numdoc").OrderBy(Function(s) s))
+            Assert.Equal("1,2", Righe(frm.grvMag, "tm_numdoc"))
         End Using
     End Sub
 
@@ -554,7 +524,7 @@ Public Class ConsoleFTests
     Public Sub J55_J56_J61_Documento()
         Using frm As FRMDKKONS_F = Nuova()
             frm.tlbMagApriDoc.PerformClick()
-            Assert.Equal("Posizionarsi prima su una riga della griglia magazzino", Ultimo())
+            Assert.Equal("Posizionarsi prima su una riga della griglia magazzino", UltimoMessaggio())
             Documento("T", 7, 1002, "A1")
             frm.MagCaricaGriglia("tm_numdoc = 7", False)
             frm.tlbMagApriDoc.PerformClick()
@@ -579,14 +549,14 @@ Public Class ConsoleFTests
             frm.tlbMagAbilitaModificheDoc.PerformClick()
             Assert.False(frm.grvMag.EditCell(0, "mm_quant", 9))
             Assert.True(frm.grvMag.EditCell(0, "mm_prezzo", 12))
-            Riga(frm.grvMag, "tm_numdoc = 3")
+            frm.grvMag.FocusedRowHandle = Riga(frm.grvMag, "tm_numdoc = 3")
             frm.grvMag.EditCell(frm.grvMag.FocusedRowHandle, "mm_prezzo", 12)
-            Assert.Equal("Nei documenti IVA compresa e/o in valuta diversa da 0 il prezzo non può essere modificato", Ultimo())
-            Riga(frm.grvMag, "tm_numdoc = 4")
+            Assert.Equal("Nei documenti IVA compresa e/o in valuta diversa da 0 il prezzo non può essere modificato", UltimoMessaggio())
+            frm.grvMag.FocusedRowHandle = Riga(frm.grvMag, "tm_numdoc = 4")
             frm.grvMag.EditCell(frm.grvMag.FocusedRowHandle, "mm_scont1", 5)
-            Assert.StartsWith("Non è possibile modificare dati in documenti di tipo 'Scarico a produzione'", Ultimo())
+            Assert.StartsWith("Non è possibile modificare dati in documenti di tipo 'Scarico a produzione'", UltimoMessaggio())
             frm.MagCaricaGriglia("tm_tipork|='B'|='U'", True)
-            Assert.Equal({"12", "10", "10"}, Col(frm.grvMag, "mm_prezzo").Select(Function(s) CDec(s).ToString("0")))
+            Assert.Equal({12D, 10D, 10D}, Enumerable.Range(0, 3).Select(Function(i) CDec(frm.grvMag.GetDataRow(i)("mm_prezzo"))))
             frm.tlbMagAbilitaModificheDoc.PerformClick()
             Assert.False(frm.grvMag.Enabled)
         End Using
@@ -599,11 +569,11 @@ Public Class ConsoleFTests
         Using frm As FRMDKKONS_F = Nuova()
             Scadenza(1001, 3, 1, "S") : Scadenza(1001, 4, 20, "S", 2)
             Seleziona(Sub() frm.cmdScadSelez_Click(Nothing, EventArgs.Empty))
-            Assert.Equal({"1", "2"}, Col(frm.grvScad, "sc_numpar"))
+            Assert.Equal("1,2", Righe(frm.grvScad, "sc_numpar"))
             Assert.Empty(CLE__APP.Messaggi)
             frm.ckRbEmesseNoScad.Checked = True
-            Assert.Equal({"1", "2", "4"}, Col(frm.grvScad, "sc_numpar"))
-            Assert.StartsWith("ATTENZIONE: visualizzando ANCHE le RB emesse non scadute", Ultimo())
+            Assert.Equal("1,2,4", Righe(frm.grvScad, "sc_numpar"))
+            Assert.StartsWith("ATTENZIONE: visualizzando ANCHE le RB emesse non scadute", UltimoMessaggio())
             frm.ckRbEmesseNoScad.Checked = False
             Assert.Equal(2, frm.grvScad.RowCount)
         End Using
@@ -619,12 +589,12 @@ Public Class ConsoleFTests
             frm.tlbScadApriCG.PerformClick()
             Chiesto(frm, "BSCGPRIN/CLSCGPRIN", "APRI;" & New Date(2024, 3, 5).ToShortDateString & ";000042")
             frm.tlbScadApriCGpag.PerformClick()
-            Assert.Equal("La scadenza non è sadata", Ultimo())
+            Assert.Equal("La scadenza non è sadata", UltimoMessaggio())
             frm.tlbScadVisFlusso.PerformClick()
             Chiesto(frm, "BS__FLDO/CLS__FLDO", "APRI; ;0000; ;999999999;000001001;          ;000000000;0000;" & A & ";A;000000001;0002;6")
-            Riga(frm.grvScad, "sc_numpar = 2")
+            frm.grvScad.FocusedRowHandle = Riga(frm.grvScad, "sc_numpar = 2")
             frm.tlbScadApriCG.PerformClick()
-            Assert.Equal("La scadenza non è stata generata da prima nota", Ultimo())
+            Assert.Equal("La scadenza non è stata generata da prima nota", UltimoMessaggio())
             frm.tlbScadApriNuovaCG.PerformClick()
             Chiesto(frm, "BSCGPRIN/CLSCGPRIN", "")
             Assert.Equal(3, Richieste(frm).Count)
@@ -637,10 +607,10 @@ Public Class ConsoleFTests
         Using frm As FRMDKKONS_F = Nuova()
             Listino(1001, "A2", -9, -1) : Sconto(1002, "A1", 1, 9)
             Seleziona(Sub() frm.cmdListSelez_Click(Nothing, EventArgs.Empty))
-            Assert.Equal({"A1", "A2"}, Col(frm.grvList, "lc_codart"))
-            Assert.Equal({"1001", "1002"}, Col(frm.grvList, "lc_conto"))
+            Assert.Equal("A1,A2", Righe(frm.grvList, "lc_codart"))
+            Assert.Equal("1001,1002", Righe(frm.grvList, "lc_conto"))
             Seleziona(Sub() frm.cmdScoSelez_Click(Nothing, EventArgs.Empty))
-            Assert.Equal({"1001", "1002"}, Col(frm.grvSco, "so_conto"))
+            Assert.Equal("1001,1002", Righe(frm.grvSco, "so_conto"))
             Assert.Same(frm.NtsTabPage7, frm.tsKonsTop.SelectedTabPage)
         End Using
     End Sub

@@ -4,21 +4,10 @@ Imports System.Drawing
 ' Jobs of the console FRMDKKONS (shared/gaps/jobs.md), through the form as the start makes it.
 Public Class ConsoleTests
 
-    ' J1: the console opens from the start on an empty company, with its entity and empty grids.
+    ' J1: the console opens from the start with its entity, on an empty company and on one with rows: every tab of
+    ' both strips is visited (default loads) without a message; with rows the default lists are filled.
     <Fact>
     Public Sub J1_Apertura()
-        Svuota("anagra")
-        Using frm As FRMDKKONS = Console()
-            Assert.True(frm.Visible)
-            Assert.NotNull(frm.oCleKons)
-            Assert.Equal(DITTA, frm.DittaCorrente)
-        End Using
-    End Sub
-
-    ' The console opens on an empty database and on one with rows: every tab of both strips is visited (default
-    ' loads) without a message; with rows the default lists are filled.
-    <Fact>
-    Public Sub J1_DatabaseVuotoEConRighe()
         For Each bRighe As Boolean In {False, True}
             Pulisci()
             If bRighe Then
@@ -26,6 +15,8 @@ Public Class ConsoleTests
                 Scadenza(1001, 1, 3)
             End If
             Using frm As FRMDKKONS = Console()
+                Assert.True(frm.Visible)
+                Assert.Equal(DITTA, frm.DittaCorrente)
                 Assert.Equal("0/0", frm.lbContoPosiz.Text)
                 Assert.Contains("tm_flevas,", frm.oCleKons.strCampiSelectMag)
                 For Each ts As NTSTabControl In {frm.tsKonsTop, frm.tsKonsBottom}
@@ -79,7 +70,7 @@ Public Class ConsoleTests
     <Fact>
     Public Sub J3_PannelliDaImpostazioni()
         Pulisci()
-        Using frm As FRMDKKONS = ConsoleCon(POS & "pnConto=7", POS & "pnScadenze=1", POS & "pnArticoli=Z", POS & "pnMagaz=C")
+        Using frm As FRMDKKONS = Console(strImpostazioni:={POS & "pnConto=7", POS & "pnScadenze=1", POS & "pnArticoli=Z", POS & "pnMagaz=C"})
             Assert.Same(frm.pnDati7, frm.pnConto.Parent)
             Assert.Equal("&7 - " & frm.pnConto.Text, frm.pnDati7.Parent.Text)
             Assert.Same(frm.pnDati1, frm.pnScadenze.Parent)
@@ -278,7 +269,7 @@ Public Class ConsoleTests
             strFile = CLE__MENU.strFileImpostazioni
         End Using
         Assert.Contains("BSDKKONS|RECENT|.|ChildNoModal=-1", IO.File.ReadAllLines(strFile))
-        Using frm As FRMDKKONS = ConsoleCon(IO.File.ReadAllLines(strFile))
+        Using frm As FRMDKKONS = Console(strImpostazioni:=IO.File.ReadAllLines(strFile))
             Assert.True(frm.tlbNoModal.Checked)
         End Using
     End Sub
@@ -413,20 +404,6 @@ Public Class ConsoleTests
         Db("INSERT INTO scaden (codditt, sc_conto, sc_numpar, sc_datsca, sc_importo) VALUES (@p0, @p1, @p2, CURRENT_DATE + @p3, 100)",
            DITTA, nConto, nPartita, nGiorni)
     End Sub
-
-    ' The console from the start with these settings ("prog|section|sub|key=value") instead of a fresh file.
-    Private Function ConsoleCon(ByVal ParamArray strRighe() As String) As FRMDKKONS
-        Dim strFile As String = IO.Path.GetTempFileName()
-        IO.File.WriteAllLines(strFile, strRighe)
-        CLE__APP.bInterattivo = False
-        CLE__APP.Messaggi.Clear()
-        NTSZOOM.strTestAnswer = Nothing
-        CLE__MENU.strFileImpostazioni = strFile
-        Dim frm As FRMDKKONS = CType(Program.Avvia(New String() {}), FRMDKKONS)
-        frm.Show()
-        Application.DoEvents()
-        Return frm
-    End Function
 
     ' "Seleziona" of the accounts, the zoom answering with this condition.
     Private Sub SelezionaConti(ByVal frm As FRMDKKONS, ByVal strWhere As String)

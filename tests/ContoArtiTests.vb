@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ' Jobs J12-J40 of the console FRMDKKONS (shared/gaps/jobs.md §2 accounts, §3 articles), through the console made by
 ' the start: its handlers invoked, the grids' rows and the programs asked of the menu read back.
 Public Class ContoArtiTests
@@ -64,45 +62,14 @@ Public Class ContoArtiTests
         Return frm
     End Function
 
-    ' The console with the articles of strIn loaded through its selection, no stock test, the given row focused.
-    Private Function ConArticoli(Optional ByVal nRiga As Integer = 0) As FRMDKKONS
+    ' The console with the articles A1-A3 loaded through its selection, no stock test, A1 focused.
+    Private Function ConArticoli() As FRMDKKONS
         Dim frm As FRMDKKONS = Apri()
         frm.cbTestEsist.SelectedValue = " "
         NTSZOOM.strTestAnswer = TUTTI_ARTI
         frm.cmdArtiSelez_Click(frm.cmdArtiSelez, EventArgs.Empty)
-        frm.grvArti.FocusedRowHandle = nRiga
+        frm.grvArti.FocusedRowHandle = 0
         Return frm
-    End Function
-
-    ' The values of a column in the grid's rows, in the order shown.
-    Private Function Righe(ByVal grv As NTSGridView, ByVal strCol As String) As String
-        Return String.Join(",", Enumerable.Range(0, grv.RowCount).Select(Function(i) CLN__STD.NTSCStr(grv.GetDataRow(i)(strCol))))
-    End Function
-
-    Private Function Ultimo(ByVal frm As FRMDKKONS) As NTSRichiestaProgramma
-        Assert.NotEmpty(Richieste(frm))
-        Return Richieste(frm).Last
-    End Function
-
-    ' Runs the action with the stand-ins interactive, answers the zoom dialog it opens with Annulla and gives that
-    ' dialog's title and the rows it listed.
-    Private Function Zoom(ByVal azione As Action, ByRef strTitolo As String) As DataView
-        Dim dv As DataView = Nothing, s As String = Nothing
-        AlDialogo(Sub(d)
-                      Dim f As Form = CType(d, Form)
-                      f.DialogResult = DialogResult.Cancel
-                      s = f.Text
-                      Dim g As DataGridView = f.Controls.OfType(Of DataGridView).FirstOrDefault
-                      If g IsNot Nothing Then dv = CType(g.DataSource, DataView)
-                  End Sub)
-        CLE__APP.bInterattivo = True
-        Try
-            azione()
-        Finally
-            CLE__APP.bInterattivo = False
-        End Try
-        strTitolo = s
-        Return dv
     End Function
 
     ' J12: the zoom's choice fills the account grid (wrong VAT number flagged and coloured) and starts its history.
@@ -122,7 +89,7 @@ Public Class ContoArtiTests
     Public Sub J13_ApriAnagrafica()
         Using frm As FRMDKKONS = ConConti()
             frm.tlbContoApriAnagra_ItemClick(Nothing, Nothing)
-            Dim r As NTSRichiestaProgramma = Ultimo(frm)
+            Dim r As NTSRichiestaProgramma = Ultima(frm)
             Assert.Equal("BS--CLIE/CLS--CLIE", r.strProg & "/" & r.strClass)
             Assert.Equal("anagra.an_conto IN ('1001','1002')", r.oPar.strPar1)
             Assert.Equal("anagra.an_descr1|1001|C", r.oPar.strPar2 & "|" & r.oPar.strPar3 & "|" & r.oPar.strPar4)
@@ -135,7 +102,7 @@ Public Class ContoArtiTests
     Public Sub J14_NuovaAnagrafica()
         Using frm As FRMDKKONS = Console()
             frm.tlbContoNuovaAnagra_ItemClick(Nothing, Nothing)
-            Dim r As NTSRichiestaProgramma = Ultimo(frm)
+            Dim r As NTSRichiestaProgramma = Ultima(frm)
             Assert.Equal("BS--CLIE/CLS--CLIE", r.strProg & "/" & r.strClass)
             Assert.Null(r.oPar)
         End Using
@@ -147,7 +114,7 @@ Public Class ContoArtiTests
         Using frm As FRMDKKONS = ConConti()
             Db("INSERT INTO tabanaz (codditt, tb_escomp) VALUES (@p0, 2024)", DITTA)
             frm.tlbContoDcst_ItemClick(Nothing, Nothing)
-            Dim r As NTSRichiestaProgramma = Ultimo(frm)
+            Dim r As NTSRichiestaProgramma = Ultima(frm)
             Assert.Equal("FRMCGDCST/BNCGDCST/BNCGPART", r.strClass & "/" & r.strDll & "/" & r.oPar.strNomProg)
             Dim d As CLE__DCST = CType(r.oPar.ctlPar1, CLE__DCST)
             Assert.Equal(2024, d.nEscomp)
@@ -179,11 +146,7 @@ Public Class ContoArtiTests
         Using frm As FRMDKKONS = ConConti()
             Db("INSERT INTO organig (codditt, og_conto, og_progr, og_descr) VALUES (@p0, 1001, 1, 'Anna'), (@p0, 1001, 2, 'Bruno')," &
                " (@p0, 1002, 1, 'Carla')", DITTA)
-            NTSZOOM.strTestAnswer = Nothing
-            Dim s As String = Nothing
-            Dim dv As DataView = Zoom(Sub() frm.tlbContoVisOrganig_ItemClick(Nothing, Nothing), s)
-            Assert.Equal("ZOOMORGANIG", s)
-            Assert.Equal("Anna,Bruno", String.Join(",", dv.Cast(Of DataRowView).Select(Function(v) CStr(v("og_descr")))))
+            Assert.Equal("ZOOMORGANIG:Anna,Bruno", Zoom(Sub() frm.tlbContoVisOrganig_ItemClick(Nothing, Nothing), "og_descr"))
         End Using
     End Sub
 
@@ -193,11 +156,7 @@ Public Class ContoArtiTests
         Using frm As FRMDKKONS = ConConti()
             Db("INSERT INTO destdiv (codditt, de_conto, de_coddest, de_descr) VALUES (@p0, 1001, 1, 'Magazzino Nord')," &
                " (@p0, 1002, 1, 'Altro')", DITTA)
-            NTSZOOM.strTestAnswer = Nothing
-            Dim s As String = Nothing
-            Dim dv As DataView = Zoom(Sub() frm.tlbContoVisDestdiv_ItemClick(Nothing, Nothing), s)
-            Assert.Equal("ZOOMDESTDIV", s)
-            Assert.Equal("Magazzino Nord", String.Join(",", dv.Cast(Of DataRowView).Select(Function(v) CStr(v("de_descr")))))
+            Assert.Equal("ZOOMDESTDIV:Magazzino Nord", Zoom(Sub() frm.tlbContoVisDestdiv_ItemClick(Nothing, Nothing), "de_descr"))
         End Using
     End Sub
 
@@ -292,7 +251,7 @@ Public Class ContoArtiTests
         Using frm As FRMDKKONS = ConConti()
             Assert.False(frm.tlbContoVisContratti.Visible)
             frm.tlbContoVisContratti_ItemClick(Nothing, Nothing)
-            Dim r As NTSRichiestaProgramma = Ultimo(frm)
+            Dim r As NTSRichiestaProgramma = Ultima(frm)
             Assert.Equal("FRMREGTES/BNREGTES", r.strClass & "/" & r.strDll)
             Assert.Equal(1001D, r.oPar.dPar1)
             Assert.True(r.oPar.bPar1 And r.bFlag1 And r.bFlag2)
@@ -304,7 +263,7 @@ Public Class ContoArtiTests
     Public Sub J29_Chiama()
         Using frm As FRMDKKONS = ConConti()
             frm.tlbSkype_ItemClick(Nothing, Nothing)
-            Dim r As NTSRichiestaProgramma = Ultimo(frm)
+            Dim r As NTSRichiestaProgramma = Ultima(frm)
             Assert.Equal("FRM__SKYP/BN__SKYP", r.strClass & "/" & r.strDll)
             Assert.Equal("C|1001", r.oPar.strPar1 & "|" & r.oPar.dPar1)
             Assert.True(Not r.bFlag1 And r.bFlag2)
@@ -316,7 +275,7 @@ Public Class ContoArtiTests
     Public Sub J30_LocalizzaConti()
         Using frm As FRMDKKONS = ConConti()
             frm.tlbContoLocalizza_ItemClick(Nothing, Nothing)
-            Dim r As NTSRichiestaProgramma = Ultimo(frm)
+            Dim r As NTSRichiestaProgramma = Ultima(frm)
             Assert.Equal("FRM__LOCA/BN__LOCA", r.strClass & "/" & r.strDll)
             Assert.Equal("S1A1001,S2A1002,S3A2001", String.Join(",", r.dtPar1.Rows.Cast(Of DataRow).Select(
                 Function(d) CStr(d("xx_sel")) & CStr(d("xx_order")) & CStr(d("xx_tipo")) & CStr(d("xx_conto")))))
@@ -359,13 +318,13 @@ Public Class ContoArtiTests
     Public Sub J33_ApriArticolo()
         Using frm As FRMDKKONS = ConArticoli()
             frm.tlbArtiApriArtico_ItemClick(Nothing, Nothing)
-            Dim r As NTSRichiestaProgramma = Ultimo(frm)
+            Dim r As NTSRichiestaProgramma = Ultima(frm)
             Assert.Equal("BSMGARTI/CLSMGARTI", r.strProg & "/" & r.strClass)
             Assert.Equal("artico.ar_codart IN ('A1','A2','A3')|artico.ar_codart|A1", r.oPar.strPar1 & "|" & r.oPar.strPar2 & "|" & r.oPar.strPar3)
             For Each s As String() In {New String() {"1", "BSMGARTV/CLSMGARTV", "APRI;A2"}, New String() {"2", "BSTCARTV/CLSTCARTV", "APRI;A3"}}
                 frm.grvArti.FocusedRowHandle = CInt(s(0))
                 frm.tlbArtiApriArtico_ItemClick(Nothing, Nothing)
-                r = Ultimo(frm)
+                r = Ultima(frm)
                 Assert.Equal(s(1) & "|" & s(2), r.strProg & "/" & r.strClass & "|" & r.strParam)
                 Assert.Null(r.oPar)
             Next
@@ -377,7 +336,7 @@ Public Class ContoArtiTests
     Public Sub J34_NuovoArticolo()
         Using frm As FRMDKKONS = Console()
             frm.tlbArtiNuovoArtico_ItemClick(Nothing, Nothing)
-            Dim r As NTSRichiestaProgramma = Ultimo(frm)
+            Dim r As NTSRichiestaProgramma = Ultima(frm)
             Assert.Equal("BSMGARTI/CLSMGARTI", r.strProg & "/" & r.strClass)
             Assert.Null(r.oPar)
         End Using

@@ -58,10 +58,6 @@ Public Class CruscottiTests
         Application.DoEvents()
     End Sub
 
-    Private Shared Function Ultima(ByVal frm As FRMDKKONS) As NTSRichiestaProgramma
-        Return Richieste(frm).Last
-    End Function
-
     ' J74: the first visit of the dashboards tab shows the gauge set in the settings (caption, layout font size);
     ' "Aggiorna cruscotti" reads the definitions again.
     <Fact>

@@ -1,23 +1,18 @@
 Imports System.Reflection
 Imports System.Windows.Forms
 
-' The selection and input dialogs, driven as the console drives them: made by NTSNewFormModal,
-' Init(menu, par, company), shown (here: the Load event raised instead of ShowDialog), fields
-' given values, then the "Seleziona"/"Conferma" or "Annulla" handler. No modal window: no
-' ShowDialog, and no message box can open (CLE__APP.bInterattivo stays False).
+' The filters the selection dialogs build from their fields (their defaults, cancelling and mode fields are tested
+' through the console, DocumentiTests): made by NTSNewFormModal, Init(menu, par, company), the Load event raised
+' instead of ShowDialog, fields given values, then "Seleziona". No modal window and no message box can open.
 Public Class DialogTests
-
-    Private Shared ReadOnly Y As String = Date.Now.Year.ToString
 
     ' The date text the date boxes hold for a fixed dd/MM/yyyy date.
     Private Shared Function D(ByVal s As String) As String
         Return CLN__STD.IntSetDate(s)
     End Function
 
-    ' Creates the dialog through the framework, calls its Init and raises its Load event (or shows
-    ' it, not modal, when bMostra).
-    Private Shared Function Apri(ByVal strNome As String, ByVal oPar As CLE__CLDP, Optional ByVal strFlag As String = "", Optional ByVal bFlag As Boolean = False,
-                                 Optional ByVal bMostra As Boolean = False) As Object
+    ' Creates the dialog through the framework, calls its Init, sets its mode flag (if any) and raises its Load event.
+    Private Shared Function Apri(ByVal strNome As String, ByVal oPar As CLE__CLDP, Optional ByVal strFlag As String = "", Optional ByVal bFlag As Boolean = False) As Object
         CLE__APP.bInterattivo = False
         Assert.NotNull(GetType(FRMDKSEOR).Assembly) ' the program's assembly loaded, so the framework finds its forms
         Dim oMenu As New CLE__MENU(New CLE__APP With {.Ditta = "PROVA"})
@@ -25,12 +20,7 @@ Public Class DialogTests
         Assert.Equal(strNome, oFrm.GetType.Name)
         Assert.True(CBool(oFrm.Init(oMenu, oPar, "PROVA", Nothing)))
         If strFlag <> "" Then oFrm.GetType.GetField(strFlag).SetValue(oFrm, bFlag)
-        If bMostra Then
-            oFrm.Show()
-            Application.DoEvents()
-        Else
-            GetType(Form).GetMethod("OnLoad", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(oFrm, New Object() {EventArgs.Empty})
-        End If
+        GetType(Form).GetMethod("OnLoad", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(oFrm, New Object() {EventArgs.Empty})
         Return oFrm
     End Function
 
@@ -39,18 +29,11 @@ Public Class DialogTests
         Return oPar.strParam
     End Function
 
-    Private Shared Function Annulla(ByVal f As Object, ByVal oPar As CLE__CLDP) As String
-        oPar.strParam = "x"
-        f.cmdAnnulla_Click(Nothing, EventArgs.Empty)
-        Return oPar.strParam
-    End Function
-
     ' J54 FRMDKSEDO -> MagCaricaGriglia
     <Fact>
     Public Sub J54_Documenti()
         Dim p As New CLE__CLDP
         Dim f As Object = Apri("FRMDKSEDO", p)
-        Assert.Equal("tm_datdoc >= '" & Y & "-01-01'§mm_causale <= 999", Ok(Apri("FRMDKSEDO", p), p))
         f.cbTipodoc.SelectedValue = "W"
         f.cbEvaso.SelectedValue = "C"
         f.edContoDa.Text = "1001" : f.edContoA.Text = "1002"
@@ -65,14 +48,12 @@ Public Class DialogTests
         f.cbTipodoc.SelectedValue = "+"
         f.edDataDa.Text = D("01/01/1900")
         Assert.Equal("tm_tipork|='J'|='K'|='L'|='M'|='T'|='Z'§mm_causale <= 999", Ok(f, p))
-        Assert.Equal("", Annulla(Apri("FRMDKSEDO", p), p))
     End Sub
 
     ' J69 FRMDKSELA -> LavCaricaGriglia
     <Fact>
     Public Sub J69_Lavorazioni()
         Dim p As New CLE__CLDP
-        Assert.Equal("at_flevas = 'C'§at_dtminima >= '" & Y & "-01-01'§at_datcons >= '" & Y & "-01-01'", Ok(Apri("FRMDKSELA", p), p))
         Dim f As Object = Apri("FRMDKSELA", p)
         f.cbTipodoc.SelectedValue = "E"
         f.cbEvaso.SelectedValue = " "
@@ -81,7 +62,6 @@ Public Class DialogTests
         f.edDataDa.Text = D("01/01/1900")
         f.edDatConsDa.Text = D("15/06/2024") : f.edDatConsA.Text = D("30/06/2024")
         Assert.Equal("at_terzista|='S'|='E'§as_codcent >= 2§as_codcent <= 5§at_codlavo >= 7§at_codlavo <= 7§at_datcons >= '2024-06-15'§at_datcons <= '2024-06-30'", Ok(f, p))
-        Assert.Equal("", Annulla(Apri("FRMDKSELA", p), p))
     End Sub
 
     ' J72 FRMDKSELI (bSconti = False) -> ListCaricaGriglia
@@ -95,7 +75,6 @@ Public Class DialogTests
         f.edDataDa.Text = D("01/03/2024") : f.edDataA.Text = D("31/03/2024")
         Assert.Equal("lc_codart >= 'A1'§lc_conto >= 1001§lc_conto <= 1001§lc_listino >= 2§lc_listino <= 2§" &
                      "(lc_datagg <= '2024-03-01' AND lc_datscad >= '2024-03-01') OR (lc_datagg <= '2024-03-31' AND lc_datscad >= '2024-03-31')§lc_coddest <= 999999999", Ok(f, p))
-        Assert.Equal("", Annulla(Apri("FRMDKSELI", p, "bSconti", False), p))
     End Sub
 
     ' J73 FRMDKSELI (bSconti = True) -> ScoCaricaGriglia
@@ -103,21 +82,18 @@ Public Class DialogTests
     Public Sub J73_Sconti()
         Dim p As New CLE__CLDP
         Dim f As Object = Apri("FRMDKSELI", p, "bSconti", True)
-        Assert.Equal("SELEZIONE SCONTI", f.Text)
         f.edPromoDa.Text = "4"
         f.edClscarDa.Text = "1" : f.edClscarA.Text = "3"
         f.edClscanA.Text = "8"
         f.edDataDa.Text = D("01/01/1900") : f.edDataA.Text = D("31/12/2099")
         f.edCoddestIni.Text = "5"
         Assert.Equal("so_codtpro >= 4§so_clscar >= 1§so_clscar <= 3§so_clscan <= 8§so_coddest >= 5§so_coddest <= 999999999", Ok(f, p))
-        Assert.Equal("", Annulla(Apri("FRMDKSELI", p, "bSconti", True), p))
     End Sub
 
     ' J41 FRMDKSEOF -> OffCaricaGriglia
     <Fact>
     Public Sub J41_Offerte()
         Dim p As New CLE__CLDP
-        Assert.Equal("mo_flevas = 'C'§td_chiuso = 'N'§td_datord >= '" & Y & "-01-01'§mo_datcons >= '" & Y & "-01-01'", Ok(Apri("FRMDKSEOF", p), p))
         Dim f As Object = Apri("FRMDKSEOF", p)
         f.cbEvaso.SelectedValue = " " : f.cbChiuso.SelectedValue = "S"
         f.cbAnnullato.SelectedValue = "N" : f.cbConfermato.SelectedValue = "S"
@@ -128,14 +104,12 @@ Public Class DialogTests
         f.strWhereFxar = "ar_codart LIKE 'A%'" : f.strWhereFxle = "le_citta = 'Roma'"
         Assert.Equal("td_chiuso = 'S'§td_annull = 'N'§mo_confermato = 'S'§td_codlead >= 5§td_codlead <= 6§td_codagen >= 3§td_codagen <= 9§" &
                      "td_datord <= '2024-12-31'§ar_codart LIKE 'A%'§le_citta = 'Roma'", Ok(f, p))
-        Assert.Equal("", Annulla(Apri("FRMDKSEOF", p), p))
     End Sub
 
     ' J65 FRMDKSESC -> ScadCaricaGriglia
     <Fact>
     Public Sub J65_Scadenze()
         Dim p As New CLE__CLDP
-        Assert.Equal("sc_flsaldato = 'N'§sc_codincdiff = 0", Ok(Apri("FRMDKSESC", p), p))
         Dim f As Object = Apri("FRMDKSESC", p)
         f.cbTiposcad.SelectedValue = 2S
         f.cbSaldato.SelectedValue = "S"
@@ -146,18 +120,17 @@ Public Class DialogTests
                      "sc_controp <= 2000§sc_codpaga >= 1§sc_codbanc <= 3§sc_datsca <= '2024-12-31'", Ok(f, p))
         f = Apri("FRMDKSESC", p)
         f.cbSaldato.SelectedValue = "S" : f.ckCodincdiff.Checked = False
-        Assert.Equal("sc_flsaldato = 'S'", Ok(f, p))
+        f.edDatScadDa.Text = D("02/01/1900")
+        Assert.Equal("sc_flsaldato = 'S'§sc_datsca >= '1900-01-02'", Ok(f, p))
         f = Apri("FRMDKSESC", p)
         f.cbSaldato.SelectedValue = " "
         Assert.Equal("1 = 1", Ok(f, p))
-        Assert.Equal("", Annulla(Apri("FRMDKSESC", p), p))
     End Sub
 
     ' J45 FRMDKSEOR (bPropOrdini = False) -> OrdCaricaGriglia
     <Fact>
     Public Sub J45_Ordini()
         Dim p As New CLE__CLDP
-        Assert.Equal("mo_flevas = 'C'", Ok(Apri("FRMDKSEOR", p, "bPropOrdini", False), p))
         Dim f As Object = Apri("FRMDKSEOR", p, "bPropOrdini", False)
         f.cbTipork.SelectedValue = "-"
         f.edContoDa.Text = "1001" : f.edContoA.Text = "1001"
@@ -167,21 +140,18 @@ Public Class DialogTests
         Assert.Equal("td_tipork|='R'|='#'|='Y'|='X'§mo_flevas = 'C'§td_conto >= 1001§td_conto <= 1001§mo_codart >= 'A1'§mo_codart <= 'A9'§" &
                      "td_numord >= 10§mo_magaz <= 2§td_datord >= '2024-01-01'§mo_datcons <= '2024-06-30'", Ok(f, p))
         f = Apri("FRMDKSEOR", p, "bPropOrdini", False)
-        f.cbTipork.SelectedValue = "#" : f.cbEvaso.SelectedValue = " "
-        Assert.Equal("td_tipork = '#'", Ok(f, p))
+        f.cbTipork.SelectedValue = "#" : f.cbEvaso.SelectedValue = " " : f.edArtDa.Text = "L'ART"
+        Assert.Equal("td_tipork = '#'§mo_codart >= 'L''ART'", Ok(f, p))
         f = Apri("FRMDKSEOR", p, "bPropOrdini", False)
         f.cbEvaso.SelectedValue = " "
         Assert.Equal("1 = 1", Ok(f, p))
-        Assert.Equal("", Annulla(Apri("FRMDKSEOR", p, "bPropOrdini", False), p))
     End Sub
 
     ' J62 FRMDKSEOR (bPropOrdini = True) -> PropCaricaGriglia
     <Fact>
     Public Sub J62_Proposte()
         Dim p As New CLE__CLDP
-        Assert.Equal("ol_stato <> 'T'", Ok(Apri("FRMDKSEOR", p, "bPropOrdini", True), p))
         Dim f As Object = Apri("FRMDKSEOR", p, "bPropOrdini", True)
-        Assert.Equal("SELEZIONE PROPOSTE D'ORDINE", f.Text)
         f.cbTipork.SelectedValue = "O" : f.cbStato.SelectedValue = " "
         f.edContoDa.Text = "2001" : f.edArtA.Text = "B"
         f.edNumDa.Text = "5" : f.edNumA.Text = "8" : f.edMagazDa.Text = "1"
@@ -191,78 +161,9 @@ Public Class DialogTests
         f = Apri("FRMDKSEOR", p, "bPropOrdini", True)
         f.cbStato.SelectedValue = "*"
         Assert.Equal("1 = 1", Ok(f, p))
-        Assert.Equal("", Annulla(Apri("FRMDKSEOR", p, "bPropOrdini", True), p))
     End Sub
 
-    ' J58 FRMDKNEDO: type, year, series of the document to generate; "" = cancelled
-    <Fact>
-    Public Sub J58_NotePrelievo()
-        Dim p As New CLE__CLDP
-        Dim f As Object = Apri("FRMDKNEDO", p)
-        Assert.Equal("", p.strPar1)
-        f.cbTipork.SelectedValue = "A" : f.edAnno.Text = "2024" : f.edSerie.Text = "B"
-        f.cmdOk_Click(Nothing, EventArgs.Empty)
-        Assert.Equal("EVNO;A;2024;B", "EVNO;" & p.strPar1 & ";" & p.dPar1 & ";" & p.strPar2)
-        p = New CLE__CLDP
-        f = Apri("FRMDKNEDO", p)
-        Assert.Equal("B", f.cbTipork.SelectedValue)
-        f.edAnno.Text = "0"
-        f.cmdOk_Click(Nothing, EventArgs.Empty)
-        Assert.Equal("", p.strPar1)
-        Assert.Equal("Indicare un anno valido.", CLE__APP.Messaggi.Last)
-        f.cmdAnnulla_Click(Nothing, EventArgs.Empty)
-        Assert.Equal("", p.strPar1)
-    End Sub
-
-    ' J57 FRMDKNEFA: invoice type from the documents' type, year, series, date, print; dPar1 = 0 = cancelled
-    <Fact>
-    Public Sub J57_Fatturazione()
-        Dim p As New CLE__CLDP With {.strPar1 = "B"}
-        Dim f As Object = Apri("FRMDKNEFA", p)
-        Assert.Equal(0D, p.dPar1)
-        Assert.Equal("D", f.cbTipork.SelectedValue)
-        f.edAnno.Text = "2024" : f.edSerie.Text = "A" : f.edData.Text = D("30/04/2024") : f.ckStampa.Checked = True
-        f.cmdOk_Click(Nothing, EventArgs.Empty)
-        Assert.Equal(New Object() {"D", 2024D, "A", New Date(2024, 4, 30), True}, New Object() {p.strPar1, p.dPar1, p.strPar2, CLN__STD.NTSCDate(p.strPar3), p.bPar1})
-        p = New CLE__CLDP With {.strPar1 = "M"}
-        f = Apri("FRMDKNEFA", p)
-        f.edData.Text = D("01/01/2000")
-        f.cmdOk_Click(Nothing, EventArgs.Empty)
-        Assert.Equal(0D, p.dPar1)
-        f.edData.Text = Date.Now.ToShortDateString
-        f.cmdOk_Click(Nothing, EventArgs.Empty)
-        Assert.Equal("K", p.strPar1)
-        Assert.Equal(CDec(Date.Now.Year), p.dPar1)
-        Assert.False(p.bPar1)
-        p = New CLE__CLDP With {.strPar1 = "T"}
-        Apri("FRMDKNEFA", p).cmdAnnulla_Click(Nothing, EventArgs.Empty)
-        Assert.Equal(0D, p.dPar1)
-    End Sub
-
-    ' Branches: CStrSQL quoting, CDataSQL dates, the Da/A copy.
-    <Fact>
-    Public Sub CStrSQL_RaddoppiaApici()
-        Assert.Equal("'O''Brien'", CLN__STD.CStrSQL("O'Brien"))
-        Assert.Equal("''", CLN__STD.CStrSQL(Nothing))
-        Dim p As New CLE__CLDP
-        Dim f As Object = Apri("FRMDKSEOR", p, "bPropOrdini", False)
-        f.edArtDa.Text = "L'ART" : f.cbEvaso.SelectedValue = " "
-        Assert.Equal("mo_codart >= 'L''ART'", Ok(f, p))
-    End Sub
-
-    <Fact>
-    Public Sub CDataSQL_Date()
-        Assert.Equal("'2024-02-29'", CLN__STD.CDataSQL(D("29/02/2024")))
-        Assert.Equal("'2099-12-31'", CLN__STD.CDataSQL(D("31/12/2099")))
-        Assert.Equal(New Date(1900, 1, 1), CLN__STD.NTSCDate(""))
-        ' 01/01/1900 and 31/12/2099 are the "no bound" dates of the dialogs.
-        Dim p As New CLE__CLDP
-        Dim f As Object = Apri("FRMDKSESC", p)
-        f.cbSaldato.SelectedValue = " "
-        f.edDatScadDa.Text = D("02/01/1900")
-        Assert.Equal("sc_datsca >= '1900-01-02'", Ok(f, p))
-    End Sub
-
+    ' A "Da" field, once validated, copies its value into the "A" field unless it holds the default.
     <Fact>
     Public Sub DaA_Copia()
         Dim p As New CLE__CLDP
@@ -288,26 +189,6 @@ Public Class DialogTests
         f.edLeadDa.Text = "7"
         f.edContoDa_Validated(Nothing, EventArgs.Empty)
         Assert.Equal("7", f.edLeadA.Text)
-    End Sub
-
-    ' The new dialogs open (window shown, not modal) with the fields of their mode.
-    <Fact>
-    Public Sub NuoveMaschere_SiAprono()
-        For Each bProp As Boolean In New Boolean() {False, True}
-            Dim p As New CLE__CLDP
-            Dim f As Object = Apri("FRMDKSEOR", p, "bPropOrdini", bProp, True)
-            Assert.Equal(Not bProp, CBool(f.cbEvaso.Visible))
-            Assert.Equal(Not bProp, CBool(f.edDataDa.Visible))
-            Assert.Equal(bProp, CBool(f.cbStato.Visible))
-            Assert.True(CBool(f.edDatConsDa.Visible))
-            f.cmdAnnulla_Click(Nothing, EventArgs.Empty)
-            Assert.True(CBool(f.IsDisposed))
-        Next
-        For Each strNome As String In New String() {"FRMDKNEDO", "FRMDKNEFA"}
-            Dim f As Object = Apri(strNome, New CLE__CLDP With {.strPar1 = "B"}, "", False, True)
-            Assert.True(CBool(f.cbTipork.Visible) And CBool(f.edSerie.Visible))
-            f.Close()
-        Next
     End Sub
 
 End Class

@@ -60,27 +60,19 @@ Public Class DocumentiTests
         Next
     End Sub
 
-    ' Answers the selection dialog the action opens: fills it, then "Seleziona" (or "Annulla" when bAnnulla).
-    Private Shared Sub Seleziona(ByVal azione As Action, Optional ByVal compila As Action(Of Object) = Nothing, Optional ByVal bAnnulla As Boolean = False)
-        AlDialogo(Sub(d)
-                      If compila IsNot Nothing Then compila(d)
-                      If bAnnulla Then d.cmdAnnulla_Click(Nothing, EventArgs.Empty) Else d.cmdOk_Click(Nothing, EventArgs.Empty)
-                  End Sub)
-        azione()
-    End Sub
-
     Private Shared Sub Clic(ByVal gestore As Action(Of Object, DevExpress.XtraBars.ItemClickEventArgs))
         gestore(Nothing, Nothing)
     End Sub
 
     ' The last program asked for: program/class, strParam, modal flag.
-    Private Shared Function Ultima(ByVal frm As FRMDKKONS) As String
-        Dim r As NTSRichiestaProgramma = Richieste(frm).Last
+    Private Shared Function Programma(ByVal frm As FRMDKKONS) As String
+        Dim r As NTSRichiestaProgramma = Ultima(frm)
         Return r.strProg & "/" & r.strClass & "|" & r.strParam & "|" & r.bFlag1
     End Function
 
-    Private Shared Function Valori(ByVal ds As DataSet, ByVal strCol As String) As String
-        Return String.Join(",", ds.Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CLN__STD.NTSCStr(r(strCol))))
+    ' The mode fields FRMDKSEOR shows: fulfilled and order date (orders), state (proposals); delivery date in both.
+    Private Shared Function CampiSeor(ByVal d As Object) As String
+        Return String.Join(" ", {"cbEvaso", "edDataDa", "cbStato", "edDatConsDa"}.Where(Function(c) CBool(CallByName(d, c, CallType.Get).Visible)))
     End Function
 
     ' ---- Offers ----
@@ -92,7 +84,7 @@ Public Class DocumentiTests
             Ordine("!", 7, 2)
             Ordine("R", 8)
             Seleziona(Sub() frm.cmdOffSelez_Click(Nothing, EventArgs.Empty))
-            Assert.Equal("1,2", Valori(frm.dsOff, "omo_riga"))
+            Assert.Equal("1,2", Righe(frm.grvOff, "omo_riga"))
             Assert.Equal("7", CLN__STD.NTSCStr(frm.grvOff.NTSGetCurrentDataRow()("otd_numord")))
             Assert.Equal("mo_flevas = 'C'§td_chiuso = 'N'§td_datord >= '" & A & "-01-01'§mo_datcons >= '" & A & "-01-01'", frm.arOff(frm.nOffQueryCorrente))
             Assert.Equal("2/2", frm.lbOffPosiz.Text)
@@ -107,9 +99,9 @@ Public Class DocumentiTests
             frm.OffCaricaGriglia("1 = 1", False)
             Clic(AddressOf frm.tlbOffApriDoc_ItemClick)
             Dim m As String = CStr(Not frm.tlbNoModal.Checked)
-            Assert.Equal("BSCRGSOF/CLSCRGSOF|APRI;" & A & ";A;000000007;000000000;|" & m, Ultima(frm))
+            Assert.Equal("BSCRGSOF/CLSCRGSOF|APRI;" & A & ";A;000000007;000000000;|" & m, Programma(frm))
             Clic(AddressOf frm.tlbOffNuovoDoc_ItemClick)
-            Assert.Equal("BSCRGSOF/CLSCRGSOF||" & m, Ultima(frm))
+            Assert.Equal("BSCRGSOF/CLSCRGSOF||" & m, Programma(frm))
         End Using
     End Sub
 
@@ -123,8 +115,8 @@ Public Class DocumentiTests
                 Ordine("!", 7)
                 frm.OffCaricaGriglia("1 = 1", False)
                 Clic(AddressOf frm.tlbOffGeneraIC_ItemClick)
-                Assert.Equal("SytaVan/FRMCRGNIC|NUOV;" & A & ";A;000000007;000000000;|True", Ultima(frm))
-                Assert.Equal("BNCRGNIC", Richieste(frm).Last.strDll)
+                Assert.Equal("SytaVan/FRMCRGNIC|NUOV;" & A & ";A;000000007;000000000;|True", Programma(frm))
+                Assert.Equal("BNCRGNIC", Ultima(frm).strDll)
             End Using
         Finally
             Db("DELETE FROM operat WHERE ut_nome = 'admin'")
@@ -167,7 +159,7 @@ Public Class DocumentiTests
             frm.OffCaricaGriglia("1 = 1", False)
             Clic(AddressOf frm.tlbOffProdVisFlusso_ItemClick)
             Assert.Equal("BS__FLDO/CLS__FLDO|APRI;!;" & A & ";A;000000007;000000055;" & DataFlusso & ";000000000;0000;0000; ;000000000;0000;7|" &
-                         CStr(Not frm.tlbNoModal.Checked), Ultima(frm))
+                         CStr(Not frm.tlbNoModal.Checked), Programma(frm))
         End Using
     End Sub
 
@@ -181,12 +173,12 @@ Public Class DocumentiTests
             Ordine("!", 7)
             Ordine("O", 9)
             Db("UPDATE movord SET mo_flevas = 'S' WHERE codditt = @p0 AND mo_tipork = 'O'", DITTA)
-            Dim bStato As Boolean = True
-            Seleziona(Sub() frm.cmdOrdSelez_Click(Nothing, EventArgs.Empty), Sub(d) bStato = d.cbStato.Visible)
-            Assert.False(bStato)
+            Dim strCampi As String = ""
+            Seleziona(Sub() frm.cmdOrdSelez_Click(Nothing, EventArgs.Empty), Sub(d) strCampi = CampiSeor(d))
+            Assert.Equal("cbEvaso edDataDa edDatConsDa", strCampi)
             Assert.Equal("mo_flevas = 'C'", frm.arOrd(frm.nOrdQueryCorrente))
-            Assert.Equal("R,R", Valori(frm.dsOrd, "td_tipork"))
-            Assert.Equal("1,2", Valori(frm.dsOrd, "mo_riga"))
+            Assert.Equal("R,R", Righe(frm.grvOrd, "td_tipork"))
+            Assert.Equal("1,2", Righe(frm.grvOrd, "mo_riga"))
         End Using
     End Sub
 
@@ -199,14 +191,14 @@ Public Class DocumentiTests
             frm.OrdCaricaGriglia("1 = 1", False)
             frm.grvOrd.FocusedRowHandle = 2
             Clic(AddressOf frm.tlbOrdApriDoc_ItemClick)
-            Dim r As NTSRichiestaProgramma = Richieste(frm).Last
-            Assert.Equal("BSORGSOR/CLSORGSOR||" & CStr(Not frm.tlbNoModal.Checked), Ultima(frm))
+            Dim r As NTSRichiestaProgramma = Ultima(frm)
+            Assert.Equal("BSORGSOR/CLSORGSOR||" & CStr(Not frm.tlbNoModal.Checked), Programma(frm))
             Dim dt As DataTable = CType(r.oPar.ctlPar1, DataTable)
             Assert.Equal("R;" & A & ";A;8|H;" & A & ";A;9", String.Join("|", dt.Rows.Cast(Of DataRow).Select(Function(x) String.Join(";", x.ItemArray))))
             Assert.Equal("H;" & A & ";A;9", r.oPar.strPar5)
             Clic(AddressOf frm.tlbOrdNuovoDoc_ItemClick)
-            Assert.Null(Richieste(frm).Last.oPar)
-            Assert.Equal("BSORGSOR/CLSORGSOR||" & CStr(Not frm.tlbNoModal.Checked), Ultima(frm))
+            Assert.Null(Ultima(frm).oPar)
+            Assert.Equal("BSORGSOR/CLSORGSOR||" & CStr(Not frm.tlbNoModal.Checked), Programma(frm))
         End Using
     End Sub
 
@@ -218,7 +210,7 @@ Public Class DocumentiTests
             Ordine("R", 9)
             frm.OrdCaricaGriglia("1 = 1", False)
             Clic(AddressOf frm.tlbOrdStessoOrdine_ItemClick)
-            Assert.Equal("S,S,N", Valori(frm.dsOrd, "xx_osel"))
+            Assert.Equal("S,S,N", Righe(frm.grvOrd, "xx_osel"))
         End Using
     End Sub
 
@@ -230,7 +222,7 @@ Public Class DocumentiTests
             Impegni(6, 2)
             frm.OrdCaricaGriglia("td_tipork = 'H'", False)
             Clic(AddressOf frm.tlbOrdProdVisImpegni_ItemClick)
-            Assert.Equal("Y,Y", Valori(frm.dsOrd, "td_tipork"))
+            Assert.Equal("Y,Y", Righe(frm.grvOrd, "td_tipork"))
             Assert.Equal("mo_tiporkor='H'§mo_annoor=" & A & "§mo_serieor='A'§mo_numordor='5'§mo_rigaor='1'", frm.arOrd(frm.nOrdQueryCorrente))
         End Using
     End Sub
@@ -243,7 +235,7 @@ Public Class DocumentiTests
             Lavorazione(2)
             frm.OrdCaricaGriglia("1 = 1", False)
             Clic(AddressOf frm.tlbOrdProdVisLavor_ItemClick)
-            Assert.Equal("1,2", Valori(frm.dsLav, "at_fase"))
+            Assert.Equal("1,2", Righe(frm.grvLav, "at_fase"))
         End Using
     End Sub
 
@@ -255,7 +247,7 @@ Public Class DocumentiTests
             frm.OrdCaricaGriglia("1 = 1", False)
             Clic(AddressOf frm.tlbOrdProdVisFlusso_ItemClick)
             Assert.Equal("BS__FLDO/CLS__FLDO|APRI;R;" & A & ";A;000000008;000000055;" & DataFlusso & ";000000000;0000;0000; ;000000000;0000;1|" &
-                         CStr(Not frm.tlbNoModal.Checked), Ultima(frm))
+                         CStr(Not frm.tlbNoModal.Checked), Programma(frm))
         End Using
     End Sub
 
@@ -273,7 +265,7 @@ Public Class DocumentiTests
             Clic(AddressOf frm.tlbOrdProdVisFlusso_ItemClick)
             Dim t As String = "Posizionarsi prima su una riga della griglia ordini/impegni di tipo 'Ordine di produzione'"
             Assert.Equal({t, t, "Funzione non disponibile per questo tipo di documento"}, CLE__APP.Messaggi.Skip(CLE__APP.Messaggi.Count - 3))
-            Assert.Equal("H,R", Valori(frm.dsOrd, "td_tipork"))
+            Assert.Equal("H,R", Righe(frm.grvOrd, "td_tipork"))
             Assert.Null(frm.dsLav)
             Assert.Empty(Richieste(frm))
         End Using
@@ -290,7 +282,7 @@ Public Class DocumentiTests
                DITTA, A)
             frm.OrdCaricaGriglia("1 = 1", False)
             Clic(AddressOf frm.tlbOrdProdDettEvasione_ItemClick)
-            Assert.Equal("3,3", Valori(frm.dsMag, "tm_numdoc"))
+            Assert.Equal("3,3", Righe(frm.grvMag, "tm_numdoc"))
             Assert.Equal("1/1", frm.lbMagPosiz.Text)
         End Using
     End Sub
@@ -304,7 +296,8 @@ Public Class DocumentiTests
             Documento("B", 3, 2)
             Documento("W", 4)
             Seleziona(Sub() frm.cmdMagSelez_Click(Nothing, EventArgs.Empty))
-            Assert.Equal("B,B", Valori(frm.dsMag, "tm_tipork"))
+            Assert.Equal("tm_datdoc >= '" & A & "-01-01'§mm_causale <= 999", frm.arMag(frm.nMagQueryCorrente))
+            Assert.Equal("B,B", Righe(frm.grvMag, "tm_tipork"))
             Assert.Equal("1/1", frm.lbMagPosiz.Text)
         End Using
     End Sub
@@ -319,15 +312,15 @@ Public Class DocumentiTests
             frm.MagCaricaGriglia("1 = 1", False)
             frm.grvMag.FocusedRowHandle = 2
             Clic(AddressOf frm.tlbMagApriDoc_ItemClick)
-            Dim r As NTSRichiestaProgramma = Richieste(frm).Last
-            Assert.Equal("BSVEBOLL/CLSVEBOLL||" & CStr(Not frm.tlbNoModal.Checked), Ultima(frm))
+            Dim r As NTSRichiestaProgramma = Ultima(frm)
+            Assert.Equal("BSVEBOLL/CLSVEBOLL||" & CStr(Not frm.tlbNoModal.Checked), Programma(frm))
             Dim dt As DataTable = CType(r.oPar.ctlPar1, DataTable)
             Assert.Equal("B;" & A & ";A;4|T;" & A & ";A;3", String.Join("|", dt.Rows.Cast(Of DataRow).Select(Function(x) String.Join(";", x.ItemArray))))
             Assert.Equal("T;" & A & ";A;3", r.oPar.strPar5)
-            Assert.Equal("B,T,T", Valori(frm.dsMag, "tm_tipork"))
+            Assert.Equal("B,T,T", Righe(frm.grvMag, "tm_tipork"))
             Clic(AddressOf frm.tlbMagNuovoDoc_ItemClick)
-            Assert.Null(Richieste(frm).Last.oPar)
-            Assert.Equal("BSVEBOLL/CLSVEBOLL||" & CStr(Not frm.tlbNoModal.Checked), Ultima(frm))
+            Assert.Null(Ultima(frm).oPar)
+            Assert.Equal("BSVEBOLL/CLSVEBOLL||" & CStr(Not frm.tlbNoModal.Checked), Programma(frm))
         End Using
     End Sub
 
@@ -336,8 +329,8 @@ Public Class DocumentiTests
     Public Sub J56_NuovaFatturaDifferita()
         Using frm As FRMDKKONS = Nuova()
             Clic(AddressOf frm.tlbMagNuovaFattDiff_ItemClick)
-            Assert.Equal("BSVEFDIN/CLSVEFDIN||" & CStr(Not frm.tlbNoModal.Checked), Ultima(frm))
-            Assert.Equal("Fatturazione differita interattiva", Richieste(frm).Last.strTitle)
+            Assert.Equal("BSVEFDIN/CLSVEFDIN||" & CStr(Not frm.tlbNoModal.Checked), Programma(frm))
+            Assert.Equal("Fatturazione differita interattiva", Ultima(frm).strTitle)
         End Using
     End Sub
 
@@ -349,7 +342,7 @@ Public Class DocumentiTests
             Documento("B", 4)
             frm.MagCaricaGriglia("1 = 1", False)
             Clic(AddressOf frm.tlbMagStessoDoc_ItemClick)
-            Assert.Equal("S,S,N", Valori(frm.dsMag, "xx_sel"))
+            Assert.Equal("S,S,N", Righe(frm.grvMag, "xx_sel"))
         End Using
     End Sub
 
@@ -361,7 +354,7 @@ Public Class DocumentiTests
             frm.MagCaricaGriglia("1 = 1", False)
             Clic(AddressOf frm.tlbMagVisFlusso_ItemClick)
             Assert.Equal("BS__FLDO/CLS__FLDO|APRI;B;" & A & ";A;000000003;000000055;" & DataFlusso & ";000000000;0000;0000; ;000000000;0000;1|" &
-                         CStr(Not frm.tlbNoModal.Checked), Ultima(frm))
+                         CStr(Not frm.tlbNoModal.Checked), Programma(frm))
         End Using
     End Sub
 
@@ -375,10 +368,10 @@ Public Class DocumentiTests
             Proposta("H", 6, " ")
             Proposta("O", 7, "T")
             Dim strTitolo As String = ""
-            Seleziona(Sub() frm.cmdPropSelez_Click(Nothing, EventArgs.Empty), Sub(d) strTitolo = d.Text)
-            Assert.Equal("SELEZIONE PROPOSTE D'ORDINE", strTitolo)
+            Seleziona(Sub() frm.cmdPropSelez_Click(Nothing, EventArgs.Empty), Sub(d) strTitolo = d.Text & "|" & CampiSeor(d))
+            Assert.Equal("SELEZIONE PROPOSTE D'ORDINE|cbStato edDatConsDa", strTitolo)
             Assert.Equal("ol_stato <> 'T'", frm.arProp(frm.nPropQueryCorrente))
-            Assert.Equal("6,5", Valori(frm.dsProp, "ol_progr"))
+            Assert.Equal("6,5", Righe(frm.grvProp, "ol_progr"))
         End Using
     End Sub
 
@@ -391,12 +384,12 @@ Public Class DocumentiTests
             frm.PropCaricaGriglia("1 = 1", False)
             Dim m As String = CStr(Not frm.tlbNoModal.Checked)
             Clic(AddressOf frm.tlbPropApriProp_ItemClick)
-            Assert.Equal("BSORGSOL/CLSORGSOL|APRI;O;000000005;|" & m, Ultima(frm))
+            Assert.Equal("BSORGSOL/CLSORGSOL|APRI;O;000000005;|" & m, Programma(frm))
             frm.grvProp.FocusedRowHandle = 1
             Clic(AddressOf frm.tlbPropApriProp_ItemClick)
-            Assert.Equal("BSORGSOL/CLSORGSOL|APRI;H;000000003;|" & m, Ultima(frm))
+            Assert.Equal("BSORGSOL/CLSORGSOL|APRI;H;000000003;|" & m, Programma(frm))
             Clic(AddressOf frm.tlbPropNuovoProp_ItemClick)
-            Assert.Equal("BSORGSOL/CLSORGSOL||" & m, Ultima(frm))
+            Assert.Equal("BSORGSOL/CLSORGSOL||" & m, Programma(frm))
         End Using
     End Sub
 
@@ -412,8 +405,8 @@ Public Class DocumentiTests
             Spunta(frm, 1)
             Assert.True(frm.grvProp.EditCell(2, "xx_psel", "S"))
             Clic(AddressOf frm.tlbPropEvadiProp_ItemClick)
-            Assert.Equal("BSORGNOR/CLSORGNOR|ELAB;O;5,6;|True", Ultima(frm))
-            Assert.Equal("N,N,N", Valori(frm.dsProp, "xx_psel"))
+            Assert.Equal("BSORGNOR/CLSORGNOR|ELAB;O;5,6;|True", Programma(frm))
+            Assert.Equal("N,N,N", Righe(frm.grvProp, "xx_psel"))
         End Using
     End Sub
 
@@ -450,7 +443,7 @@ Public Class DocumentiTests
             Scadenza(2, Oggi, "S")
             Seleziona(Sub() frm.cmdScadSelez_Click(Nothing, EventArgs.Empty))
             Assert.Equal("sc_flsaldato = 'N'§sc_codincdiff = 0", frm.arScad(frm.nScadQueryCorrente))
-            Assert.Equal("1", Valori(frm.dsScad, "sc_numrata"))
+            Assert.Equal("1", Righe(frm.grvScad, "sc_numrata"))
         End Using
     End Sub
 
@@ -464,11 +457,11 @@ Public Class DocumentiTests
             Assert.Null(frm.dsScad)
             frm.ckRbEmesseNoScad.Checked = False
             frm.ScadCaricaGriglia("sc_flsaldato = 'N'", False, False)
-            Assert.Equal("1", Valori(frm.dsScad, "sc_numrata"))
+            Assert.Equal("1", Righe(frm.grvScad, "sc_numrata"))
             frm.ckRbEmesseNoScad.Checked = True
-            Assert.Equal("1,2", Valori(frm.dsScad, "sc_numrata"))
+            Assert.Equal("1,2", Righe(frm.grvScad, "sc_numrata"))
             frm.ckRbEmesseNoScad.Checked = False
-            Assert.Equal("1", Valori(frm.dsScad, "sc_numrata"))
+            Assert.Equal("1", Righe(frm.grvScad, "sc_numrata"))
         End Using
     End Sub
 
@@ -482,16 +475,16 @@ Public Class DocumentiTests
             Dim m As String = CStr(Not frm.tlbNoModal.Checked)
             Dim d As String = Oggi.ToShortDateString
             Clic(AddressOf frm.tlbScadApriCG_ItemClick)
-            Assert.Equal("BSCGPRIN/CLSCGPRIN|APRI;" & d & ";000042|" & m, Ultima(frm))
+            Assert.Equal("BSCGPRIN/CLSCGPRIN|APRI;" & d & ";000042|" & m, Programma(frm))
             Clic(AddressOf frm.tlbScadApriCGpag_ItemClick)
             Assert.Equal("La scadenza non è sadata", CLE__APP.Messaggi.Last)
             frm.grvScad.FocusedRowHandle = 1
             Clic(AddressOf frm.tlbScadApriCGpag_ItemClick)
-            Assert.Equal("BSCGPRIN/CLSCGPRIN|APRI;" & d & ";000007|" & m, Ultima(frm))
+            Assert.Equal("BSCGPRIN/CLSCGPRIN|APRI;" & d & ";000007|" & m, Programma(frm))
             Clic(AddressOf frm.tlbScadApriCG_ItemClick)
             Assert.Equal("La scadenza non è stata generata da prima nota", CLE__APP.Messaggi.Last)
             Clic(AddressOf frm.tlbScadApriNuovaCG_ItemClick)
-            Assert.Equal("BSCGPRIN/CLSCGPRIN||" & m, Ultima(frm))
+            Assert.Equal("BSCGPRIN/CLSCGPRIN||" & m, Programma(frm))
             Assert.Equal(3, Richieste(frm).Count)
         End Using
     End Sub
@@ -504,7 +497,7 @@ Public Class DocumentiTests
             frm.ScadCaricaGriglia("1 = 1", False, False)
             Clic(AddressOf frm.tlbScadVisFlusso_ItemClick)
             Assert.Equal("BS__FLDO/CLS__FLDO|APRI; ;0000; ;999999999;000000055;          ;000000000;0000;" & A & ";P;000000009;0003;6|" &
-                         CStr(Not frm.tlbNoModal.Checked), Ultima(frm))
+                         CStr(Not frm.tlbNoModal.Checked), Programma(frm))
         End Using
     End Sub
 
@@ -517,8 +510,8 @@ Public Class DocumentiTests
             Lavorazione(2)
             Db("UPDATE lavoraz SET at_flevas = 'S' WHERE codditt = @p0 AND at_fase = 2", DITTA)
             Seleziona(Sub() frm.cmdLavSelez_Click(Nothing, EventArgs.Empty))
-            Assert.Equal("1", Valori(frm.dsLav, "at_fase"))
-            Assert.StartsWith("at_flevas = 'C'", CStr(frm.arLav(frm.nLavQueryCorrente)))
+            Assert.Equal("1", Righe(frm.grvLav, "at_fase"))
+            Assert.Equal("at_flevas = 'C'§at_dtminima >= '" & A & "-01-01'§at_datcons >= '" & A & "-01-01'", frm.arLav(frm.nLavQueryCorrente))
         End Using
     End Sub
 
@@ -529,7 +522,7 @@ Public Class DocumentiTests
             Lavorazione(1)
             frm.LavCaricaGriglia("1 = 1", False)
             Clic(AddressOf frm.tlbLavApriDoc_ItemClick)
-            Assert.Equal("BSORGSOR/CLSORGSOR|APRI;H;" & A & ";A;000000005;|" & CStr(Not frm.tlbNoModal.Checked), Ultima(frm))
+            Assert.Equal("BSORGSOR/CLSORGSOR|APRI;H;" & A & ";A;000000005;|" & CStr(Not frm.tlbNoModal.Checked), Programma(frm))
         End Using
     End Sub
 
@@ -542,7 +535,7 @@ Public Class DocumentiTests
             Impegni(6, 2)
             frm.LavCaricaGriglia("1 = 1", False)
             Clic(AddressOf frm.tlbLavImpegni_ItemClick)
-            Assert.Equal("Y,Y", Valori(frm.dsOrd, "td_tipork"))
+            Assert.Equal("Y,Y", Righe(frm.grvOrd, "td_tipork"))
         End Using
     End Sub
 
@@ -555,7 +548,7 @@ Public Class DocumentiTests
             Db("INSERT INTO listini (codditt, lc_codart, lc_listino, lc_datagg, lc_datscad) VALUES (@p0, 'ART', 1, @p1, @p2), (@p0, 'ART', 2, @p1, @p1)",
                DITTA, Oggi.AddDays(-5), Oggi.AddDays(5))
             Seleziona(Sub() frm.cmdListSelez_Click(Nothing, EventArgs.Empty))
-            Assert.Equal("1", Valori(frm.dsList, "lc_listino"))
+            Assert.Equal("1", Righe(frm.grvList, "lc_listino"))
             Assert.Equal("1/1", frm.lbListPosiz.Text)
         End Using
     End Sub

@@ -1,8 +1,7 @@
 ' Tests of the entity CLEDKKONS against the database (src/schema.sql loaded by .ci/db), with rows of their own
-' company ENTTEST, written again before each test.
+' company ENTTEST, written again before each test: the rules and branches the console's tests do not reach.
 Public Class EntityTests
     Private Const D As String = "ENTTEST"
-    Private ReadOnly oApp As CLE__APP
     Private ReadOnly oKons As New CLEDKKONS
 
     Private Shared ReadOnly strDati As String = "
@@ -42,19 +41,11 @@ INSERT INTO listini (codditt, lc_conto, lc_listino, lc_codart, lc_prezzo, lc_dat
 INSERT INTO sconti (codditt, so_conto, so_codart, so_scont1, so_datagg, so_datscad) VALUES ('ENTTEST', 1001, 'ART1', 5, '2024-01-01', '2099-12-31');"
 
     Public Sub New()
-        Dim strPulizia As String = "DELETE FROM operat WHERE ut_nome LIKE 'enttest%';"
-        For Each strTab As String In ("anagra artico testmag movmag testord movord leads ordlist scaden lavoraz lavcent listini sconti " &
-                                      "tabagen tabzone tabmaga tabcaum tabcent tablavo").Split(" "c)
-            strPulizia &= "DELETE FROM " & strTab & " WHERE codditt = '" & D & "';"
-        Next
-        Using conn As New Npgsql.NpgsqlConnection(System.Configuration.ConfigurationManager.AppSettings("Database"))
-            conn.Open()
-            Using cmd As New Npgsql.NpgsqlCommand(strPulizia & strDati, conn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-        oApp = NuovaApp("enttest_crm")
-        Assert.True(oKons.Init(oApp, Nothing, Nothing, "TABZONE", False, "", ""))
+        Db("DELETE FROM operat WHERE ut_nome LIKE 'enttest%'")
+        SvuotaDitta(D, "anagra", "artico", "testmag", "movmag", "testord", "movord", "leads", "ordlist", "scaden", "lavoraz", "lavcent",
+                    "listini", "sconti", "tabagen", "tabzone", "tabmaga", "tabcaum", "tabcent", "tablavo")
+        Db(strDati)
+        Assert.True(oKons.Init(NuovaApp("enttest_crm"), Nothing, Nothing, "TABZONE", False, "", ""))
     End Sub
 
     Private Function NuovaApp(ByVal strUtente As String) As CLE__APP
@@ -70,10 +61,7 @@ INSERT INTO sconti (codditt, so_conto, so_codart, so_scont1, so_datagg, so_datsc
         Return ds.Tables(strTabella)
     End Function
 
-    Private Function Valore(ByVal strSQL As String) As Object
-        Return oKons.EseguiQuery(strSQL, New Dictionary(Of String, Object) From {{"ditta", D}}).Rows(0)(0)
-    End Function
-
+    ' The lists' descriptions and the VAT number / tax code check (a valid pair, a wrong VAT number); quoted text.
     <Fact>
     Public Sub Conto_DescrizioniControlloCodiciETestoQuotato()
         Dim dt As DataTable = Lista("CONTO", "an_conto = 1001", "ANAGRA")
@@ -111,6 +99,7 @@ INSERT INTO sconti (codditt, so_conto, so_codart, so_scont1, so_datagg, so_datsc
         Assert.False(b)
     End Sub
 
+    ' The stock figures of all warehouses; per warehouse with the test "below minimum stock"; "below availability".
     <Fact>
     Public Sub Articoli_ModiMagazziniETestEsistenza()
         Dim dt As DataTable = Lista("ARTICOLI", "-1§§ §ar_codart = 'ART1'", "ARTICO")
@@ -124,53 +113,44 @@ INSERT INTO sconti (codditt, so_conto, so_codart, so_scont1, so_datagg, so_datsc
         Assert.Equal(1, dt.Rows.Count)
         Assert.Equal(2, dt.Rows(0)("xx_magaz"))
         Assert.Equal("Deposito", dt.Rows(0)("xx_desmaga"))
-        dt = Lista("ARTICOLI", "1§1, 2§ §artico.ar_codart IN ('ART1', 'COMP')", "ARTICO")
-        Assert.Equal(4, dt.Rows.Count)
         Assert.Equal(1, Lista("ARTICOLI", "1§1§3§", "ARTICO").Rows.Count)   ' stock < availability: ART1 only
     End Sub
 
+    ' Offers only (with their lead's name); an account without a lead has lead 0.
     <Fact>
     Public Sub Offerte_SoloOfferteConLead()
         Dim dt As DataTable = Lista("OFFERTE", "td_tipork='!'§mo_abband='N'§td_annull='N'§td_chiuso='N'§mo_flevas='C'§mo_datcons <= " & CDataSQL(Date.Today.AddDays(5).ToShortDateString), "MOVOFF")
         Assert.Equal(1, dt.Rows.Count)
         Assert.Equal("Lead Rossi", dt.Rows(0)("oxx_codlead"))
         Assert.Equal(9, dt.Rows(0)("otd_numord"))
-        Assert.Equal(1, Lista("OFFERTE", "td_datord>" & CDataSQL(Date.Today.AddDays(-90).ToShortDateString) & "§td_codlead=" & oKons.CercaLeadDaConto("C", 1001, 0, 0, 0, 0), "MOVOFF").Rows.Count)
         Assert.Equal(0, oKons.CercaLeadDaConto("F", 2001, 0, 0, 0, 0))
     End Sub
 
+    ' An order row's residual quantity, stock, net availability and account name.
     <Fact>
-    Public Sub Ordini_FiltriAlternativeEGiacenze()
+    Public Sub Ordini_Giacenze()
         Dim dt As DataTable = Lista("ORDINI", "td_tipork<>'Q'§td_tipork<>'$'§td_tipork<>'V'§td_tipork<>'Y'§td_conto=1001§mo_flevas='C'", "MOVORD")
         Assert.Equal(1, dt.Rows.Count)
         Assert.Equal(New Object() {"R", 8D, 15D, 7D, "Rossi O'Hara"}, {"td_tipork", "xx_ordqtares", "xx_ordesist", "xx_orddispnetta", "xx_conto"}.Select(Function(c) dt.Rows(0)(c)).ToArray)
-        Assert.Equal(2, Lista("ORDINI", "td_tipork|='O'|='H'§mo_flevas='C'§mo_codart=" & CStrSQL("ART1") & "§mo_flevas='C'", "MOVORD").Rows.Count)
-        Assert.Equal(2, Lista("ORDINI", "mo_tiporkor='H'§mo_annoor=2024§mo_serieor=''§mo_numordor='3'§mo_rigaor='1'", "MOVORD").Rows.Count)
-        Assert.Equal(5, Lista("ORDINI", "1 = 1", "MOVORD").Rows.Count)   ' never the offer
     End Sub
 
+    ' The warehouse columns: the known ones asked for plus the fixed ones; net price; causal's name.
     <Fact>
-    Public Sub Magazzino_AlternativeDateEColonne()
+    Public Sub Magazzino_ColonneEDescrizioni()
         oKons.strCampiSelectMag = "tm_tipork,mm_codart,mm_quant,mm_valore,tm_inesistente,"
         Dim dt As DataTable = Lista("MAGAZZINO", "tm_tipork|='J'|='L'|='M'|='B'§mm_codart='ART1'§tm_datdoc>" & CDataSQL("01/01/2024"), "MOVMAG")
         Assert.Equal(2, dt.Rows.Count)
         Assert.True(dt.Columns.Contains("mm_valore") AndAlso dt.Columns.Contains("tm_flfatt") AndAlso Not dt.Columns.Contains("mm_causale"))
         Assert.Equal(9D, CDec(dt.Select("tm_tipork = 'B'")(0)("xx_magprznet")))
         Assert.Equal("Carico", Lista("MAGAZZINO", "tm_tipork='M'§mm_riga=1", "MOVMAG").Rows(0)("xx_magcausale"))
-        Assert.Equal(3, Lista("MAGAZZINO", "1 = 1", "MOVMAG").Rows.Count)   ' picking notes only when asked for
-        Assert.Equal(1, Lista("MAGAZZINO", "tm_tipork='W'§tm_conto=1001§mm_nprflevas='C'", "MOVMAG").Rows.Count)
-        Assert.Equal(1, Lista("MAGAZZINO", "tm_conto='1001'§tm_datdoc>" & CDataSQL(Date.Today.AddDays(-3650).ToShortDateString), "MOVMAG").Rows.Count)
     End Sub
 
+    ' Stock of a proposal's article; processing centre, processing and article names; price list article name.
     <Fact>
-    Public Sub Proposte_Scadenze_Lavorazioni_Listini_Sconti()
+    Public Sub Proposte_Lavorazioni_Listini_Descrizioni()
         Dim dt As DataTable = Lista("PROPOSTE", "ol_tipork<>'Y'§ol_stato='S'", "ORDLIST")
         Assert.Equal(1, dt.Rows.Count)
         Assert.Equal(15D, CDec(dt.Rows(0)("xx_propesist")))
-        Assert.Equal(1, Lista("SCADENZE", "N§sc_conto=1001§sc_flsaldato='N'", "SCADEN").Rows.Count)
-        dt = Lista("SCADENZE", "S§sc_conto=1001§sc_flsaldato='N'", "SCADEN")   ' also the issued RB not yet due
-        Assert.Equal(2, dt.Rows.Count)
-        Assert.Equal(3, Lista("SCADENZE", "N§sc_conto >= 1001§sc_datsca >= " & CDataSQL("01/01/2024") & "§1 = 1", "SCADEN").Rows.Count)
         dt = Lista("LAVORAZIONI", "at_flevas='C'§at_terzista|='N'|='I'§mo_datcons <= " & CDataSQL(Date.Today.ToShortDateString), "LAVORAZ")
         Assert.Equal(1, dt.Rows.Count)
         Assert.Equal(New Object() {"Reparto", "Taglio", "ART1"}, {"xx_codcent", "xx_codlavo", "xx_lavcodart"}.Select(Function(c) dt.Rows(0)(c)).ToArray)
@@ -178,17 +158,13 @@ INSERT INTO sconti (codditt, so_conto, so_codart, so_scont1, so_datagg, so_datsc
         dt = Lista("LISTINI", "lc_conto='1001'§lc_datagg<=" & strOggi & "§lc_datscad>=" & strOggi, "LISTINI")
         Assert.Equal(1, dt.Rows.Count)
         Assert.Equal("Articolo uno", dt.Rows(0)("xx_listcodart"))
-        Assert.Equal(1, Lista("SCONTI", "so_codart='ART1'§so_datagg<=" & strOggi & "§so_datscad>=" & strOggi, "SCONTI").Rows.Count)
     End Sub
 
+    ' Rows of two types and accounts can't be fulfilled together.
     <Fact>
-    Public Sub EvadiOrdini_CondizioneDelleRighe()
-        Dim dt As DataTable = Lista("ORDINI", "td_tipork|='R'|='O'", "MOVORD")
+    Public Sub EvadiOrdini_RigheDiversi()
         Dim strCond As String = ""
-        Assert.False(oKons.OrdPreparaQueryRigheEvadi(New DataRow() {}, strCond))
-        Assert.False(oKons.OrdPreparaQueryRigheEvadi(dt.Select(""), strCond))   ' two types, two accounts
-        Assert.True(oKons.OrdPreparaQueryRigheEvadi(dt.Select("td_tipork = 'R'"), strCond))
-        Assert.Equal(1, Lista("ORDINI", strCond, "MOVORD").Rows.Count)
+        Assert.False(oKons.OrdPreparaQueryRigheEvadi(Lista("ORDINI", "td_tipork|='R'|='O'", "MOVORD").Select(""), strCond))
     End Sub
 
     <Fact>
@@ -202,42 +178,34 @@ INSERT INTO sconti (codditt, so_conto, so_codart, so_scont1, so_datagg, so_datsc
         Assert.Equal(2, dtMat.Rows.Count)
     End Sub
 
+    ' Documents of two types are refused; a document invoiced since it was read is not invoiced again.
     <Fact>
-    Public Sub FatturaDocumenti_ScriveFattureESegnaIDocumenti()
+    Public Sub FatturaDocumenti_TipiDiversiEGiaFatturati()
         Dim dt As DataTable = Lista("MAGAZZINO", "tm_tipork|='M'|='B'", "MOVMAG")
         Dim dtDocu As DataTable = Nothing, dtFatture As DataTable = Nothing
         Assert.False(oKons.MagDocuPerFatturazione(dt.Select(""), dtDocu))   ' two types
         Assert.True(oKons.MagDocuPerFatturazione(dt.Select("tm_tipork = 'B'"), dtDocu))
-        Assert.Equal(1, dtDocu.Rows.Count)
         Assert.True(oKons.MagFatturaDocumenti(dtDocu, "D", 2024, "", New Date(2024, 4, 30), dtFatture))
-        Assert.Equal(New Object() {"D", 2024, 1, 1001}, {"tm_tipork", "tm_anno", "tm_numdoc", "tm_conto"}.Select(Function(c) dtFatture.Rows(0)(c)).ToArray)
-        Assert.Equal("S", Valore("SELECT tm_flfatt FROM testmag WHERE codditt = @ditta AND tm_tipork = 'B' AND tm_numdoc = 5"))
-        Assert.Equal(5D, CDec(Valore("SELECT SUM(mm_quant) FROM movmag WHERE codditt = @ditta AND mm_tipork = 'D' AND mm_numdoc = 1 AND mm_riga = 1")))
         Assert.False(oKons.MagFatturaDocumenti(dtDocu, "D", 2024, "", New Date(2024, 4, 30), dtFatture))   ' already invoiced
-        Assert.False(oKons.MagDocuPerFatturazione(dt.Select("tm_tipork = 'B'"), dtDocu))
+        Assert.Equal(1L, Valore("SELECT COUNT(*) FROM testmag WHERE codditt = @p0 AND tm_tipork = 'D'", D))
     End Sub
 
+    ' Rows that are not open picking notes are not fulfilled.
     <Fact>
-    Public Sub NotePrelievo_DaEvadere()
-        Dim dt As DataTable = Lista("MAGAZZINO", "tm_tipork='W'§mm_codart='ART1'§mm_nprflevas='C'", "MOVMAG")
+    Public Sub NotePrelievo_NonDaEvadere()
         Dim dtNote As DataTable = Nothing
-        Assert.True(oKons.MagNotePrelPerEvasione(dt.Select(""), dtNote))
-        Assert.Equal(New Object() {"W", 7, 1, 1001, "ART1"}, {"tm_tipork", "tm_numdoc", "mm_riga", "tm_conto", "mm_codart"}.Select(Function(c) dtNote.Rows(0)(c)).ToArray)
         Assert.False(oKons.MagNotePrelPerEvasione(Lista("MAGAZZINO", "tm_tipork='B'", "MOVMAG").Select(""), dtNote))
+        Assert.Null(dtNote)
     End Sub
 
+    ' The value of an edited row is recomputed with its discounts.
     <Fact>
-    Public Sub ModificaRigaVeboll_SalvaERifiuta()
+    Public Sub ModificaRigaVeboll_ValoreConSconti()
         oKons.strCampiSelectMag = ""
-        Dim dt As DataTable = Lista("MAGAZZINO", "tm_tipork|='M'|='B'§mm_riga=1", "MOVMAG")
-        Dim dr As DataRow = dt.Select("tm_tipork = 'B'")(0)
+        Dim dr As DataRow = Lista("MAGAZZINO", "tm_tipork='B'§mm_riga=1", "MOVMAG").Rows(0)
         dr("mm_prezzo") = 20D
         Assert.True(oKons.ModificaRigaVeboll(dr))
         Assert.Equal(90D, CDec(dr("mm_valore")))
-        Assert.Equal(90D, CDec(Valore("SELECT mm_valore FROM movmag WHERE codditt = @ditta AND mm_tipork = 'B' AND mm_riga = 1")))
-        dr = dt.Select("tm_tipork = 'M'")(0)   ' VAT-inclusive document: the price stays
-        dr("mm_prezzo") = 9D
-        Assert.False(oKons.ModificaRigaVeboll(dr))
-        Assert.Equal(8D, CDec(Valore("SELECT mm_prezzo FROM movmag WHERE codditt = @ditta AND mm_tipork = 'M' AND mm_riga = 1")))
+        Assert.Equal(90D, CDec(Valore("SELECT mm_valore FROM movmag WHERE codditt = @p0 AND mm_tipork = 'B' AND mm_riga = 1", D)))
     End Sub
 End Class

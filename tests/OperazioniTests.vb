@@ -1,5 +1,3 @@
-Imports Npgsql
-
 ' Order and warehouse operations of FRMDKKONS (J47, J49, J57, J58, J60, J83): the console's handlers, its dialogs
 ' answered as a user would, the database and the grids read back.
 Public Class OperazioniTests
@@ -30,19 +28,17 @@ Public Class OperazioniTests
            " mm_causale) VALUES (@p0, @p1, 2024, @p2, 1, @p3, @p4, 10, @p4 * 10, 1, 1)", DITTA, strTipo, lNum, strArt, dQta)
     End Sub
 
-    Private Function Valore(ByVal strSQL As String) As Object
-        Using cn As New NpgsqlConnection(Configuration.ConfigurationManager.AppSettings("Database"))
-            cn.Open()
-            Using cmd As New NpgsqlCommand(strSQL.Replace("@ditta", "'" & DITTA & "'"), cn)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
+    ' The console with its order / warehouse grid loaded on strWhere.
+    Private Function ConOrdini(ByVal strWhere As String) As FRMDKKONS
+        Dim frm As FRMDKKONS = Console()
+        Assert.True(frm.OrdCaricaGriglia(strWhere, False))
+        Return frm
     End Function
 
-    ' Row handle of the first grid row where strCond holds.
-    Private Function Riga(ByVal grv As NTSGridView, ByVal strCond As String) As Integer
-        Dim dr As DataRow = grv.GetDataRow(0).Table.Select(strCond)(0)
-        Return Enumerable.Range(0, grv.RowCount).First(Function(i) grv.GetDataRow(i) Is dr)
+    Private Function ConMagazzino(ByVal strWhere As String) As FRMDKKONS
+        Dim frm As FRMDKKONS = Console()
+        Assert.True(frm.MagCaricaGriglia(strWhere, False))
+        Return frm
     End Function
 
     ' Ticks in the grid, as the user does, the rows where strCond holds.
@@ -53,10 +49,6 @@ Public Class OperazioniTests
             If aRighe.Contains(grv.GetDataRow(i)) Then Assert.True(grv.EditCell(i, strCol, "S"))
         Next
     End Sub
-
-    Private Function Ultimo() As String
-        Return CLE__APP.Messaggi.Last
-    End Function
 
     ' Answers the invoicing dialog (year 2024, date 31/05/2024) and runs "FATTURA documenti".
     Private Sub Fattura(ByVal frm As FRMDKKONS, ByVal bStampa As Boolean)
@@ -74,8 +66,7 @@ Public Class OperazioniTests
     <Fact>
     Public Sub J47_EvadiOrdini()
         Ordine("R", 1, 1, 1001, "ART1", 10) : Ordine("R", 1, 2, 1001, "ART2", 3) : Ordine("R", 2, 1, 1001, "ART1", 4)
-        Using frm As FRMDKKONS = Console()
-            Assert.True(frm.OrdCaricaGriglia("td_tipork='R'", False))
+        Using frm As FRMDKKONS = ConOrdini("td_tipork='R'")
             Spunta(frm.grvOrd, "xx_osel", "mo_numord = 1")
             NTSZOOM.strTestAnswer = "B;2024;A"
             frm.tlbOrdEvadi_ItemClick(Nothing, Nothing)
@@ -91,13 +82,12 @@ Public Class OperazioniTests
     <Fact>
     Public Sub J47_Rifiuti()
         Ordine("R", 1, 1, 1001, "ART1", 10) : Ordine("Q", 3, 1, 1001, "ART1", 2)
-        Using frm As FRMDKKONS = Console()
-            Assert.True(frm.OrdCaricaGriglia("td_tipork|='R'|='Q'", False))
+        Using frm As FRMDKKONS = ConOrdini("td_tipork|='R'|='Q'")
             frm.tlbOrdEvadi_ItemClick(Nothing, Nothing)
-            Assert.Equal("Selezionare almeno una riga da evadere.", Ultimo())
+            Assert.Equal("Selezionare almeno una riga da evadere.", UltimoMessaggio())
             Spunta(frm.grvOrd, "xx_osel", "mo_tipork = 'Q'")
             frm.tlbOrdEvadi_ItemClick(Nothing, Nothing)
-            Assert.StartsWith("Con questa funzione è possibile evadere solo", Ultimo())
+            Assert.StartsWith("Con questa funzione è possibile evadere solo", UltimoMessaggio())
             Assert.True(frm.OrdCaricaGriglia("td_tipork='R'", False))
             Spunta(frm.grvOrd, "xx_osel", "mo_numord = 1")
             NTSZOOM.strTestAnswer = ""
@@ -115,8 +105,7 @@ Public Class OperazioniTests
         Ordine("H", 1, 1, 0, "PROD", 2) : Ordine("Y", 1, 1, 0, "ART1", 4, 1)
         Ordine("H", 2, 1, 0, "PROD", 2) : Ordine("Y", 2, 1, 0, "ART2", 4, 2)
         Ordine("R", 5, 1, 1001, "ART1", 1)
-        Using frm As FRMDKKONS = Console()
-            Assert.True(frm.OrdCaricaGriglia("td_tipork='H'", False))
+        Using frm As FRMDKKONS = ConOrdini("td_tipork='H'")
             frm.tlbOrdProdFattibili_ItemClick(Nothing, Nothing)
             Dim dt As DataTable = frm.dsOrd.Tables("MOVORD")
             Assert.Equal(1, CInt(dt.Select("mo_numord = 1")(0)("xx_opfattibile")))
@@ -124,7 +113,7 @@ Public Class OperazioniTests
             Assert.Empty(CLE__APP.Messaggi)
             Assert.True(frm.OrdCaricaGriglia("td_tipork='R'", False))
             frm.tlbOrdProdFattibili_ItemClick(Nothing, Nothing)
-            Assert.StartsWith("Nella griglia degli ordini/impegni non sono presenti righe di tipo 'ordini di produzione'", Ultimo())
+            Assert.StartsWith("Nella griglia degli ordini/impegni non sono presenti righe di tipo 'ordini di produzione'", UltimoMessaggio())
         End Using
     End Sub
 
@@ -133,40 +122,47 @@ Public Class OperazioniTests
     <Fact>
     Public Sub J57_FatturaDocumenti()
         Documento("B", 1, 1001) : Documento("B", 2, 1001) : Documento("B", 3, 1002)
-        Using frm As FRMDKKONS = Console()
-            Assert.True(frm.MagCaricaGriglia("tm_tipork='B'", False))
+        Using frm As FRMDKKONS = ConMagazzino("tm_tipork='B'")
             Spunta(frm.grvMag, "xx_sel", "")
             Fattura(frm, False)
             Assert.Equal({"Elaborazione completata"}, CLE__APP.Messaggi)
-            Assert.Equal(2L, Valore("SELECT COUNT(*) FROM testmag WHERE codditt = @ditta AND tm_tipork = 'D' AND tm_datdoc = '2024-05-31'"))
-            Assert.Equal(2L, Valore("SELECT COUNT(*) FROM movmag WHERE codditt = @ditta AND mm_tipork = 'D' AND mm_numdoc = 1"))
-            Assert.Equal(0L, Valore("SELECT COUNT(*) FROM testmag WHERE codditt = @ditta AND tm_tipork = 'B' AND tm_flfatt <> 'S'"))
+            Assert.Equal(2L, Valore("SELECT COUNT(*) FROM testmag WHERE codditt = @p0 AND tm_tipork = 'D' AND tm_datdoc = '2024-05-31'", DITTA))
+            Assert.Equal(2L, Valore("SELECT COUNT(*) FROM movmag WHERE codditt = @p0 AND mm_tipork = 'D' AND mm_numdoc = 1", DITTA))
+            Assert.Equal(0L, Valore("SELECT COUNT(*) FROM testmag WHERE codditt = @p0 AND tm_tipork = 'B' AND tm_flfatt <> 'S'", DITTA))
             Assert.Equal(3, frm.dsMag.Tables("MOVMAG").Select("tm_flfatt = 'S' AND xx_sel = 'N'").Length)
             Assert.Empty(frm.oMenu.Stampe)
         End Using
     End Sub
 
-    ' J57 checks: nothing ticked, a kind of document that is not invoiced here, a note invoiced meanwhile (entity),
-    ' the dialog cancelled: nothing written.
+    ' J57 checks: nothing ticked, a kind of document that is not invoiced here, the dialog (production loads: type K
+    ' offered) refusing a date out of the invoice year and then cancelled, a document invoiced meanwhile (entity):
+    ' nothing written.
     <Fact>
     Public Sub J57_Rifiuti()
-        Documento("B", 1, 1001) : Documento("A", 2, 1001)
-        Using frm As FRMDKKONS = Console()
-            Assert.True(frm.MagCaricaGriglia("tm_tipork|='A'|='B'", False))
+        Documento("M", 1, 1001) : Documento("A", 2, 1001)
+        Using frm As FRMDKKONS = ConMagazzino("tm_tipork|='A'|='M'")
             frm.tlbMagFattura_ItemClick(Nothing, Nothing)
-            Assert.Equal("Selezionare almeno una riga.", Ultimo())
+            Assert.Equal("Selezionare almeno una riga.", UltimoMessaggio())
             Spunta(frm.grvMag, "xx_sel", "tm_tipork = 'A'")
             frm.tlbMagFattura_ItemClick(Nothing, Nothing)
-            Assert.StartsWith("La selezione corrente non è valida.", Ultimo())
-            Assert.True(frm.MagCaricaGriglia("tm_tipork='B'", False))
+            Assert.StartsWith("La selezione corrente non è valida.", UltimoMessaggio())
+            Assert.True(frm.MagCaricaGriglia("tm_tipork='M'", False))
             Spunta(frm.grvMag, "xx_sel", "")
-            AlDialogo(Sub(d) CType(d, FRMDKNEFA).cmdAnnulla_Click(Nothing, EventArgs.Empty))
+            Dim strTipo As String = ""
+            AlDialogo(Sub(d)
+                          Dim f As FRMDKNEFA = CType(d, FRMDKNEFA)
+                          strTipo = CStr(f.cbTipork.SelectedValue)
+                          f.edData.Text = New Date(2000, 1, 1).ToShortDateString
+                          f.cmdOk_Click(Nothing, EventArgs.Empty)
+                          f.cmdAnnulla_Click(Nothing, EventArgs.Empty)
+                      End Sub)
             frm.tlbMagFattura_ItemClick(Nothing, Nothing)
-            Assert.Equal("N", Valore("SELECT tm_flfatt FROM testmag WHERE codditt = @ditta AND tm_tipork = 'B'"))
+            Assert.Equal("K|Indicare una data fattura dell'anno indicato.", strTipo & "|" & UltimoMessaggio())
+            Assert.Equal("N", Valore("SELECT tm_flfatt FROM testmag WHERE codditt = @p0 AND tm_tipork = 'M'", DITTA))
             Db("UPDATE testmag SET tm_flfatt = 'S' WHERE codditt = @p0", DITTA)
             frm.tlbMagFattura_ItemClick(Nothing, Nothing)
-            Assert.Equal("I documenti selezionati sono già stati fatturati.", Ultimo())
-            Assert.Equal(0L, Valore("SELECT COUNT(*) FROM testmag WHERE codditt = @ditta AND tm_tipork = 'D'"))
+            Assert.Equal("I documenti selezionati sono già stati fatturati.", UltimoMessaggio())
+            Assert.Equal(0L, Valore("SELECT COUNT(*) FROM testmag WHERE codditt = @p0 AND tm_tipork = 'D'", DITTA))
         End Using
     End Sub
 
@@ -175,8 +171,7 @@ Public Class OperazioniTests
     <Fact>
     Public Sub J83_StampaFatture()
         Documento("B", 1, 1001) : Documento("B", 2, 1002, "tm_scorpo = 'S'")
-        Using frm As FRMDKKONS = Console()
-            Assert.True(frm.MagCaricaGriglia("tm_tipork='B'", False))
+        Using frm As FRMDKKONS = ConMagazzino("tm_tipork='B'")
             Spunta(frm.grvMag, "xx_sel", "")
             Fattura(frm, True)
             Dim s As List(Of NTSStampaReport) = frm.oMenu.Stampe
@@ -193,8 +188,7 @@ Public Class OperazioniTests
     <Fact>
     Public Sub J58_EvadiNotePrelievo()
         Documento("W", 1, 1001) : Documento("W", 2, 1001)
-        Using frm As FRMDKKONS = Console()
-            Assert.True(frm.MagCaricaGriglia("tm_tipork='W'", False))
+        Using frm As FRMDKKONS = ConMagazzino("tm_tipork='W'")
             Spunta(frm.grvMag, "xx_sel", "")
             AlDialogo(Sub(d)
                           Dim f As FRMDKNEDO = CType(d, FRMDKNEDO)
@@ -213,21 +207,29 @@ Public Class OperazioniTests
         End Using
     End Sub
 
-    ' J58 checks: a note already fulfilled, notes of two accounts (entity), the dialog cancelled: nothing opened.
+    ' J58 checks: a note already fulfilled, notes of two accounts (entity), the dialog (type B offered) refusing year 0
+    ' and then cancelled: nothing opened.
     <Fact>
     Public Sub J58_Rifiuti()
         Documento("W", 1, 1001, "tm_flevas = 'S'") : Documento("W", 2, 1001) : Documento("W", 3, 1002)
-        Using frm As FRMDKKONS = Console()
-            Assert.True(frm.MagCaricaGriglia("tm_tipork='W'", False))
+        Using frm As FRMDKKONS = ConMagazzino("tm_tipork='W'")
             Spunta(frm.grvMag, "xx_sel", "tm_numdoc = 1")
             frm.tlbMagEvadi_ItemClick(Nothing, Nothing)
-            Assert.StartsWith("La selezione corrente non è valida.", Ultimo())
+            Assert.StartsWith("La selezione corrente non è valida.", UltimoMessaggio())
             Spunta(frm.grvMag, "xx_sel", "tm_numdoc > 1")
             frm.tlbMagEvadi_ItemClick(Nothing, Nothing)
-            Assert.Equal("Le note di prelievo selezionate devono essere dello stesso cliente/fornitore.", Ultimo())
+            Assert.Equal("Le note di prelievo selezionate devono essere dello stesso cliente/fornitore.", UltimoMessaggio())
             Assert.True(frm.grvMag.EditCell(Riga(frm.grvMag, "tm_numdoc = 3"), "xx_sel", "N"))
-            AlDialogo(Sub(d) CType(d, FRMDKNEDO).cmdAnnulla_Click(Nothing, EventArgs.Empty))
+            Dim strTipo As String = ""
+            AlDialogo(Sub(d)
+                          Dim f As FRMDKNEDO = CType(d, FRMDKNEDO)
+                          strTipo = CStr(f.cbTipork.SelectedValue)
+                          f.edAnno.Text = "0"
+                          f.cmdOk_Click(Nothing, EventArgs.Empty)
+                          f.cmdAnnulla_Click(Nothing, EventArgs.Empty)
+                      End Sub)
             frm.tlbMagEvadi_ItemClick(Nothing, Nothing)
+            Assert.Equal("B|Indicare un anno valido.", strTipo & "|" & UltimoMessaggio())
             Assert.Empty(Richieste(frm))
         End Using
     End Sub
@@ -236,12 +238,11 @@ Public Class OperazioniTests
     <Fact>
     Public Sub J60_ModificaRiga()
         Documento("B", 1, 1001)
-        Using frm As FRMDKKONS = Console()
-            Assert.True(frm.MagCaricaGriglia("tm_tipork='B'", False))
+        Using frm As FRMDKKONS = ConMagazzino("tm_tipork='B'")
             frm.tlbMagAbilitaModificheDoc.PerformClick()
             Assert.True(frm.grvMag.EditCell(0, "mm_prezzo", 20D))
-            Assert.Equal(20D, CDec(Valore("SELECT mm_prezzo FROM movmag WHERE codditt = @ditta")))
-            Assert.Equal(100D, CDec(Valore("SELECT mm_valore FROM movmag WHERE codditt = @ditta")))
+            Assert.Equal(20D, CDec(Valore("SELECT mm_prezzo FROM movmag WHERE codditt = @p0", DITTA)))
+            Assert.Equal(100D, CDec(Valore("SELECT mm_valore FROM movmag WHERE codditt = @p0", DITTA)))
             Dim dr As DataRow = frm.grvMag.GetDataRow(0)
             Assert.True(dr.RowState = DataRowState.Unchanged AndAlso CDec(dr("mm_valore")) = 100D)
             Assert.Empty(CLE__APP.Messaggi)
@@ -253,20 +254,19 @@ Public Class OperazioniTests
     <Fact>
     Public Sub J60_Rifiuti()
         Documento("B", 1, 1001) : Documento("B", 2, 1001, "tm_scorpo = 'S'") : Documento("B", 3, 1001, "tm_flfatt = 'S'") : Documento("D", 4, 1001)
-        Using frm As FRMDKKONS = Console()
-            Assert.True(frm.MagCaricaGriglia("tm_tipork|='B'|='D'", False))
+        Using frm As FRMDKKONS = ConMagazzino("tm_tipork|='B'|='D'")
             Dim g As NTSGridView = frm.grvMag
             Assert.False(g.EditCell(Riga(g, "tm_numdoc = 1"), "mm_prezzo", 20D))
             frm.tlbMagAbilitaModificheDoc.PerformClick()
             Assert.True(g.EditCell(Riga(g, "tm_numdoc = 2"), "mm_prezzo", 20D))
-            Assert.Equal("Nei documenti IVA compresa e/o in valuta diversa da 0 il prezzo non può essere modificato", Ultimo())
+            Assert.Equal("Nei documenti IVA compresa e/o in valuta diversa da 0 il prezzo non può essere modificato", UltimoMessaggio())
             Assert.True(g.EditCell(Riga(g, "tm_numdoc = 3"), "mm_scont1", 5D))
-            Assert.Equal("Il documento è già stato fatturato: la riga non può essere modificata.", Ultimo())
+            Assert.Equal("Il documento è già stato fatturato: la riga non può essere modificata.", UltimoMessaggio())
             Assert.Equal({10D, 0D}, {CDec(g.GetDataRow(Riga(g, "tm_numdoc = 2"))("mm_prezzo")), CDec(g.GetDataRow(Riga(g, "tm_numdoc = 3"))("mm_scont1"))})
             Assert.True(g.EditCell(Riga(g, "tm_numdoc = 4"), "mm_prezzo", 20D))
-            Assert.StartsWith("Non è possibile modificare dati in documenti di tipo 'Scarico a produzione'", Ultimo())
+            Assert.StartsWith("Non è possibile modificare dati in documenti di tipo 'Scarico a produzione'", UltimoMessaggio())
             Assert.Equal(20D, CDec(g.GetDataRow(Riga(g, "tm_numdoc = 4"))("mm_prezzo")))
-            Assert.Equal(40D, CDec(Valore("SELECT SUM(mm_prezzo + mm_scont1) FROM movmag WHERE codditt = @ditta")))
+            Assert.Equal(40D, CDec(Valore("SELECT SUM(mm_prezzo + mm_scont1) FROM movmag WHERE codditt = @p0", DITTA)))
         End Using
     End Sub
 
