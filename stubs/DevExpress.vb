@@ -890,8 +890,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
     End Class
 
     ''' <summary>
-    ''' A view of rows in columns. The rows are those of the grid's data source, a row handle is the
-    ''' row's index in it; the focused row is the data source's current position.
+    ''' A view of rows in columns. The rows are those of the grid's data source in the view's own order
+    ''' (a sort by a column header sorts the view, not the data source); a row handle is the row's index in
+    ''' the view; the focused row is the data source's current row.
     ''' </summary>
     Public Class GridView
         Inherits DevExpress.XtraGrid.Views.Base.BaseView
@@ -968,39 +969,34 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Public ReadOnly Property RowCount As Integer
             Get
-                If GridControl Is Nothing OrElse GridControl.List Is Nothing Then Return 0
-                Return GridControl.List.Count
+                If GridControl Is Nothing OrElse GridControl.Shown Is Nothing Then Return 0
+                Return GridControl.Shown.Count
             End Get
         End Property
 
-        ''' <summary>Index of the focused row in the data source, -1 when there is none.</summary>
+        ''' <summary>Row handle of the data source's current row, -1 when there is none.</summary>
         Public Property FocusedRowHandle As Integer
             Get
                 If RowCount = 0 Then Return -1
-                Return GridControl.List.Position
+                Return DevExpress.XtraGrid.GridControl.IndexOf(GridControl.Shown, TryCast(GridControl.List.Current, DataRowView))
             End Get
             Set(ByVal value As Integer)
-                If value >= 0 AndAlso value < RowCount Then GridControl.List.Position = value
+                If value >= 0 AndAlso value < RowCount Then GridControl.List.Position = DevExpress.XtraGrid.GridControl.IndexOf(GridControl.List, GridControl.Shown(value))
             End Set
         End Property
 
         ''' <summary>The DataRow shown at this row handle, Nothing if none.</summary>
         Public Function GetDataRow(ByVal rowHandle As Integer) As DataRow
             If rowHandle < 0 OrElse rowHandle >= RowCount Then Return Nothing
-            Dim drv As DataRowView = TryCast(GridControl.List(rowHandle), DataRowView)
-            If drv Is Nothing Then Return Nothing
-            Return drv.Row
+            Return GridControl.Shown(rowHandle).Row
         End Function
 
-        ''' <summary>The columns the rows are sorted by (the data source's sort).</summary>
+        ''' <summary>The columns the view's rows are sorted by.</summary>
         Public ReadOnly Property SortedColumns As System.Collections.ObjectModel.ReadOnlyCollection(Of DevExpress.XtraGrid.Columns.GridColumn)
             Get
                 Dim res As New List(Of DevExpress.XtraGrid.Columns.GridColumn)
                 Dim sort As String = ""
-                If GridControl IsNot Nothing AndAlso GridControl.List IsNot Nothing Then
-                    Dim dv As DataView = TryCast(GridControl.List.List, DataView)
-                    sort = If(dv IsNot Nothing, dv.Sort, GridControl.List.Sort)
-                End If
+                If GridControl IsNot Nothing AndAlso GridControl.Shown IsNot Nothing Then sort = GridControl.Shown.Sort
                 For Each part As String In If(sort, "").Split(","c)
                     Dim field As String = part.Trim.Split(" "c)(0).Trim("["c, "]"c)
                     If field = "" Then Continue For
@@ -1034,8 +1030,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         ''' <summary>Commits an edited row and raises the update for it when it changed.</summary>
         Friend Sub RowEdited(ByVal rowHandle As Integer)
             If rowHandle < 0 OrElse rowHandle >= RowCount Then Return
-            Dim drv As DataRowView = TryCast(GridControl.List(rowHandle), DataRowView)
-            If drv Is Nothing Then Return
+            Dim drv As DataRowView = GridControl.Shown(rowHandle)
             If drv.IsEdit Then drv.EndEdit()
             If drv.Row.RowState = DataRowState.Unchanged OrElse drv.Row.RowState = DataRowState.Detached Then Return
             mRowInUpdate = drv.Row
@@ -1057,17 +1052,19 @@ Namespace DevExpress.XtraGrid
 
     ''' <summary>
     ''' Grid control: shows the rows of its DataSource (a DataTable, DataView or BindingSource) in
-    ''' the columns of its MainView, on a hosted DataGridView (InnerGrid). Cells are coloured from
+    ''' the columns of its MainView, on a hosted DataGridView (InnerGrid) bound to a view of its own
+    ''' over the same rows (Shown), which a column header sorts. Cells are coloured from
     ''' the view's backcolor_* columns; edits are committed to the DataRow and raise the view's row
     ''' update.
     ''' </summary>
     Public Class GridControl
         Inherits Control
         Implements ISupportInitialize
-        Private ReadOnly mGrid As New DataGridView
+        Private ReadOnly mGrid As New Griglia With {.Owner = Me}
         Private mMainView As DevExpress.XtraGrid.Views.Base.BaseView
         Private mDataSource As Object
         Private mList As BindingSource
+        Private mShown As DataView
         Private mInit As Integer
         Private mSyncing As Boolean
         Private mMenuOwner As DevExpress.XtraBars.BarSubItem
@@ -1122,7 +1119,10 @@ Namespace DevExpress.XtraGrid
             End Get
             Set(ByVal value As Object)
                 mDataSource = value
-                If mList IsNot Nothing Then RemoveHandler mList.DataSourceChanged, AddressOf ListSourceChanged
+                If mList IsNot Nothing Then
+                    RemoveHandler mList.DataSourceChanged, AddressOf ListSourceChanged
+                    RemoveHandler mList.PositionChanged, AddressOf ListPositionChanged
+                End If
                 If value Is Nothing Then
                     mList = Nothing
                 ElseIf TypeOf value Is BindingSource Then
@@ -1130,7 +1130,10 @@ Namespace DevExpress.XtraGrid
                 Else
                     mList = New BindingSource(value, "")
                 End If
-                If mList IsNot Nothing Then AddHandler mList.DataSourceChanged, AddressOf ListSourceChanged
+                If mList IsNot Nothing Then
+                    AddHandler mList.DataSourceChanged, AddressOf ListSourceChanged
+                    AddHandler mList.PositionChanged, AddressOf ListPositionChanged
+                End If
                 mGrid.DataSource = Nothing
                 SyncColumns()
             End Set
@@ -1141,12 +1144,31 @@ Namespace DevExpress.XtraGrid
             SyncColumns()
         End Sub
 
-        ''' <summary>The list of rows shown; its Position is the focused row.</summary>
+        Private Sub ListPositionChanged(ByVal sender As Object, ByVal e As EventArgs)
+            ShowFocusedCell()
+        End Sub
+
+        ''' <summary>The data source; its current row is the focused row.</summary>
         Friend ReadOnly Property List As BindingSource
             Get
                 Return mList
             End Get
         End Property
+
+        ''' <summary>The rows of the data source in the order the view shows them (Nothing when it lists no DataRows).</summary>
+        Friend ReadOnly Property Shown As DataView
+            Get
+                Return mShown
+            End Get
+        End Property
+
+        ''' <summary>Index in the list of the item that holds the row of drv, -1 if none.</summary>
+        Friend Shared Function IndexOf(ByVal list As IList, ByVal drv As DataRowView) As Integer
+            For i As Integer = 0 To list.Count - 1
+                If drv IsNot Nothing AndAlso TryCast(list(i), DataRowView)?.Row Is drv.Row Then Return i
+            Next
+            Return -1
+        End Function
 
         Friend ReadOnly Property Initializing As Boolean
             Get
@@ -1186,7 +1208,19 @@ Namespace DevExpress.XtraGrid
                         If Not shown.Contains(c) Then mGrid.Columns.Add(MakeColumn(c))
                     Next
                 End If
-                If mList IsNot Nothing Then mGrid.DataSource = mList
+                ' The view of a new table keeps the sort where the table has its fields.
+                Dim src As DataView = If(mList Is Nothing, Nothing, TryCast(mList.List, DataView))
+                If src Is Nothing Then
+                    mShown = Nothing
+                ElseIf mShown Is Nothing OrElse mShown.Table IsNot src.Table Then
+                    Dim sort As String = If(mShown Is Nothing, "", mShown.Sort)
+                    mShown = New DataView(src.Table, src.RowFilter, "", src.RowStateFilter)
+                    Try
+                        mShown.Sort = sort
+                    Catch ex As IndexOutOfRangeException
+                    End Try
+                End If
+                mGrid.DataSource = mShown
             Finally
                 mSyncing = False
             End Try
@@ -1204,9 +1238,8 @@ Namespace DevExpress.XtraGrid
         ''' <summary>Whether the cell of a check column shows a tick.</summary>
         Private Function IsCellChecked(ByVal rowHandle As Integer, ByVal column As DevExpress.XtraGrid.Columns.GridColumn) As Boolean
             Dim cv As Object() = CheckValues(column)
-            If cv Is Nothing OrElse mList Is Nothing OrElse rowHandle < 0 OrElse rowHandle >= mList.Count Then Return False
-            Dim drv As DataRowView = TryCast(mList(rowHandle), DataRowView)
-            Return drv IsNot Nothing AndAlso drv(column.FieldName).ToString = cv(0).ToString
+            If cv Is Nothing OrElse mShown Is Nothing OrElse rowHandle < 0 OrElse rowHandle >= mShown.Count Then Return False
+            Return mShown(rowHandle)(column.FieldName).ToString = cv(0).ToString
         End Function
 
         Private Function MakeColumn(ByVal c As DevExpress.XtraGrid.Columns.GridColumn) As DataGridViewColumn
@@ -1249,9 +1282,9 @@ Namespace DevExpress.XtraGrid
 
         ''' <summary>Moves the grid's current cell to the view's focused row and column.</summary>
         Friend Sub ShowFocusedCell()
-            If View Is Nothing OrElse mList Is Nothing OrElse mGrid.Rows.Count = 0 Then Return
+            If View Is Nothing OrElse mShown Is Nothing OrElse mGrid.Rows.Count = 0 Then Return
             Dim fc As DevExpress.XtraGrid.Columns.GridColumn = View.FocusedColumn
-            Dim pos As Integer = mList.Position
+            Dim pos As Integer = View.FocusedRowHandle
             If fc Is Nothing OrElse pos < 0 OrElse pos >= mGrid.Rows.Count Then Return
             For Each dc As DataGridViewColumn In mGrid.Columns
                 If dc.Tag Is fc AndAlso dc.Visible Then
@@ -1269,6 +1302,7 @@ Namespace DevExpress.XtraGrid
 
         Private Sub GridCurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs)
             If mSyncing OrElse View Is Nothing OrElse mGrid.CurrentCell Is Nothing Then Return
+            View.FocusedRowHandle = mGrid.CurrentCell.RowIndex
             Dim c As DevExpress.XtraGrid.Columns.GridColumn = ColumnOf(mGrid.CurrentCell.ColumnIndex)
             If c IsNot Nothing Then View.ChangeFocusedColumn(c)
         End Sub
@@ -1295,9 +1329,8 @@ Namespace DevExpress.XtraGrid
         ''' <summary>Back colour of a cell from the view's backcolor_&lt;field&gt; column (-1 = none).</summary>
         Private Function GetCellBackColor(ByVal rowHandle As Integer, ByVal column As DevExpress.XtraGrid.Columns.GridColumn) As Color
             Dim v As DevExpress.XtraGrid.Views.Grid.GridView = View
-            If v Is Nothing OrElse column Is Nothing OrElse mList Is Nothing OrElse rowHandle < 0 OrElse rowHandle >= mList.Count Then Return Color.Empty
-            Dim drv As DataRowView = TryCast(mList(rowHandle), DataRowView)
-            If drv Is Nothing Then Return Color.Empty
+            If v Is Nothing OrElse column Is Nothing OrElse mShown Is Nothing OrElse rowHandle < 0 OrElse rowHandle >= mShown.Count Then Return Color.Empty
+            Dim drv As DataRowView = mShown(rowHandle)
             Dim name As String = "backcolor_" & column.FieldName
             If Not v.BackColorColumns.Contains(name) OrElse Not drv.Row.Table.Columns.Contains(name) Then Return Color.Empty
             Dim o As Object = drv(name)
@@ -1364,6 +1397,21 @@ Namespace DevExpress.XtraGrid
             End If
             mMenu.Show(mGrid, e.Location)
         End Sub
+
+        ' The hosted grid: a sort moves the shown rows under the focused one, which stays the data source's current row.
+        Private Class Griglia
+            Inherits DataGridView
+            Friend Owner As GridControl
+            Public Overrides Sub Sort(ByVal dataGridViewColumn As DataGridViewColumn, ByVal direction As ListSortDirection)
+                Owner.mSyncing = True
+                Try
+                    MyBase.Sort(dataGridViewColumn, direction)
+                Finally
+                    Owner.mSyncing = False
+                End Try
+                Owner.ShowFocusedCell()
+            End Sub
+        End Class
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             mInit += 1

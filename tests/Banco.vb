@@ -127,6 +127,12 @@ Public Module Banco
         Return String.Join(",", Enumerable.Range(0, grv.RowCount).Select(Function(i) CLN__STD.NTSCStr(grv.GetDataRow(i)(strCol))))
     End Function
 
+    ' Sorts the grid's rows by the field, ascending, as a click on the column's header does.
+    Public Sub Ordina(ByVal grv As NTSGridView, ByVal strCampo As String)
+        Dim g As DataGridView = grv.GridControl.Controls.OfType(Of DataGridView).First
+        g.Sort(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = strCampo), System.ComponentModel.ListSortDirection.Ascending)
+    End Sub
+
     ' Row handle of the first grid row where strCond holds.
     Public Function Riga(ByVal grv As NTSGridView, ByVal strCond As String) As Integer
         Dim dr As DataRow = grv.GetDataRow(0).Table.Select(strCond)(0)

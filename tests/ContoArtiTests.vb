@@ -84,6 +84,20 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
+    ' J12 with a shorter list: the third row focused, a new choice of one account replaces the rows and is recorded;
+    ' "Precedente" gives the three back.
+    <Fact>
+    Public Sub J12_ListaPiuCorta()
+        Using frm As FRMDKKONS = ConConti()
+            frm.grvConto.FocusedRowHandle = 2
+            NTSZOOM.strTestAnswer = "anagra.an_conto IN (1001)"
+            frm.cmdContoSelez_Click(frm.cmdContoSelez, EventArgs.Empty)
+            Assert.Equal("1001|2/2|", Righe(frm.grvConto, "an_conto") & "|" & frm.lbContoPosiz.Text & "|" & UltimoMessaggio())
+            frm.cmdContoPrec_Click(frm.cmdContoPrec, EventArgs.Empty)
+            Assert.Equal("1001,1002,2001|1/2", Righe(frm.grvConto, "an_conto") & "|" & frm.lbContoPosiz.Text)
+        End Using
+    End Sub
+
     ' J13: the customer/supplier master opens on the loaded accounts of the focused row's type.
     <Fact>
     Public Sub J13_ApriAnagrafica()
@@ -328,6 +342,28 @@ Public Class ContoArtiTests
                 Assert.Equal(s(1) & "|" & s(2), r.strProg & "/" & r.strClass & "|" & r.strParam)
                 Assert.Null(r.oPar)
             Next
+        End Using
+    End Sub
+
+    ' J33 on the articles sorted by description: the focused row of the view is the article opened, and the sorted
+    ' column is the master's order; the data source keeps its order (J13 the same for the accounts).
+    <Fact>
+    Public Sub J33_ArticoliOrdinati()
+        Using frm As FRMDKKONS = ConArticoli()
+            Ordina(frm.grvArti, "ar_descr")
+            Assert.Equal("A2,A3,A1|A1", Righe(frm.grvArti, "ar_codart") & "|" & frm.grvArti.NTSGetCurrentDataRow()("ar_codart").ToString)
+            frm.grvArti.FocusedRowHandle = 0
+            frm.tlbArtiApriArtico_ItemClick(Nothing, Nothing)
+            Assert.Equal("BSMGARTV|APRI;A2", Ultima(frm).strProg & "|" & Ultima(frm).strParam)
+            frm.grvArti.FocusedRowHandle = 2
+            frm.tlbArtiApriArtico_ItemClick(Nothing, Nothing)
+            Assert.Equal("ar_descr|A1", Ultima(frm).oPar.strPar2 & "|" & Ultima(frm).oPar.strPar3)
+            Assert.Null(frm.dcArti.Sort)
+            NTSZOOM.strTestAnswer = TUTTI_CONTI
+            frm.cmdContoSelez_Click(frm.cmdContoSelez, EventArgs.Empty)
+            Ordina(frm.grvConto, "an_descr1")
+            frm.tlbContoApriAnagra_ItemClick(Nothing, Nothing)
+            Assert.Equal("an_descr1", Ultima(frm).oPar.strPar2)
         End Using
     End Sub
 
