@@ -179,6 +179,7 @@ Partial Public Class FRMDKKONS
                     End If
                 Next
                 If fattibile Then righeMovOrd(i)("xx_opfattibile") = 1
+                AssegnaColoriGrigliaOrd(righeMovOrd(i))
             Next
             grvOrd.RefreshData()
         Catch ex As Exception

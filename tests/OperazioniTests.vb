@@ -97,7 +97,7 @@ Public Class OperazioniTests
         End Using
     End Sub
 
-    ' J49: a production order whose materials are available is marked feasible, one short of stock is not;
+    ' J49: a production order whose materials are available is marked feasible (its type cell red), one short of stock is not;
     ' without open production orders the console says so.
     <Fact>
     Public Sub J49_OrdiniFattibili()
@@ -110,6 +110,8 @@ Public Class OperazioniTests
             Dim dt As DataTable = frm.dsOrd.Tables("MOVORD")
             Assert.Equal(1, CInt(dt.Select("mo_numord = 1")(0)("xx_opfattibile")))
             Assert.Equal(0, CInt(dt.Select("mo_numord = 2")(0)("xx_opfattibile")))
+            ' the type cell of the feasible order turns red, the other keeps no colour
+            Assert.Equal({Drawing.Color.FromArgb(255, 80, 90).ToArgb(), -1}, {1, 2}.Select(Function(n) CInt(dt.Select("mo_numord = " & n)(0)("backcolor_td_tipork"))))
             Assert.Empty(CLE__APP.Messaggi)
             Assert.True(frm.OrdCaricaGriglia("td_tipork='R'", False))
             frm.tlbOrdProdFattibili_ItemClick(Nothing, Nothing)
