@@ -466,7 +466,7 @@ Namespace SytaVan
             Return c
         End Function
 
-        Public Function NTSFindControlFocused(ByVal oForm As Control) As Control
+        Public Shared Function NTSFindControlFocused(ByVal oForm As Control) As Control
             Dim c As Control = ControlloAttivo(oForm)
             If c Is Nothing OrElse Not c.ContainsFocus Then Return Nothing
             Return c
@@ -670,15 +670,21 @@ Namespace SytaVan
                 aRisposta = strTestAnswer.Split(";"c)
                 dtScelte = CLE__APP.Query(strSql, p)
             ElseIf CLE__APP.bInterattivo Then
-                Using f As New FRMZOOM(strZoom, CLE__APP.Query(strSql, p), bMovord, Not oPar.bVisGriglia, strKey, strIn)
-                    If bMovord Then f.edTipo.Text = TipoDaGenerare(oPar.strTipo)
-                    If f.ShowDialog() <> DialogResult.OK Then
-                        If bMovord Then oPar.oParam = Nothing
-                        Exit Sub
-                    End If
-                    dtScelte = f.RigheScelte
-                    aRisposta = New String() {f.edTipo.Text, f.edAnno.Text, f.edSerie.Text}
-                End Using
+                ' Once the window closes, the control that had the focus gets it back (Windows does so for a modal window).
+                Dim ctlFocus As Control = Application.OpenForms.Cast(Of Form).Select(AddressOf FRM__CHIL.NTSFindControlFocused).FirstOrDefault(Function(c) c IsNot Nothing)
+                Try
+                    Using f As New FRMZOOM(strZoom, CLE__APP.Query(strSql, p), bMovord, Not oPar.bVisGriglia, strKey, strIn)
+                        If bMovord Then f.edTipo.Text = TipoDaGenerare(oPar.strTipo)
+                        If f.ShowDialog() <> DialogResult.OK Then
+                            If bMovord Then oPar.oParam = Nothing
+                            Exit Sub
+                        End If
+                        dtScelte = f.RigheScelte
+                        aRisposta = New String() {f.edTipo.Text, f.edAnno.Text, f.edSerie.Text}
+                    End Using
+                Finally
+                    ctlFocus?.Focus()
+                End Try
             Else
                 Exit Sub
             End If

@@ -62,18 +62,16 @@ Public Module Banco
         Return CType(Avvia(strArg, strImpostazioni), FRMDKKONS)
     End Function
 
-    ' Answers the next modal dialog the console opens (ShowDialog): a timer of the test finds it among the open forms
-    ' once its modal loop runs and hands it to the action, which fills its fields and presses one of its buttons.
+    ' Answers the next modal dialog the console (or an open dialog) opens (ShowDialog): a timer of the test finds it,
+    ' the newest modal form, once its modal loop runs and hands it to the action, which fills its fields and presses
+    ' one of its buttons.
     Public Sub AlDialogo(ByVal azione As Action(Of Object))
         Dim t As New Timer With {.Interval = 30}
         AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms
-                                   If f.Modal Then
-                                       t.Dispose()
-                                       azione(f)
-                                       Exit For
-                                   End If
-                               Next
+                               Dim f As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal)
+                               If f Is Nothing Then Exit Sub
+                               t.Dispose()
+                               azione(f)
                            End Sub
         t.Start()
     End Sub

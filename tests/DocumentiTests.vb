@@ -1,3 +1,5 @@
+Imports System.Windows.Forms
+
 ' Jobs of the console FRMDKKONS on offers, orders, warehouse documents, proposals, deadlines, processing, price lists
 ' and discounts (shared/gaps/jobs.md §4-§10), through the console made by the start, with rows the tests insert.
 Public Class DocumentiTests
@@ -550,6 +552,39 @@ Public Class DocumentiTests
             Seleziona(Sub() frm.cmdListSelez_Click(Nothing, EventArgs.Empty))
             Assert.Equal("1", Righe(frm.grvList, "lc_listino"))
             Assert.Equal("1/1", frm.lbListPosiz.Text)
+        End Using
+    End Sub
+
+    ' J72 with F5 on "Da destinazione" (account 1001 in both account fields): the destination picked in the zoom window
+    ' goes into that field, "A destinazione" keeps its default, and the grid gets the lists from that destination on.
+    <Fact>
+    Public Sub J72_ZoomDestinazione()
+        Using frm As FRMDKKONS = Nuova()
+            Svuota("destdiv")
+            Db("INSERT INTO destdiv VALUES (@p0, 1001, 1, 'Nord'), (@p0, 1001, 2, 'Sud'); INSERT INTO listini (codditt, lc_codart, lc_listino," &
+               " lc_conto, lc_coddest, lc_datagg, lc_datscad) VALUES (@p0, 'ART', 1, 1001, 0, @p1, @p2), (@p0, 'ART', 2, 1001, 1, @p1, @p2)," &
+               " (@p0, 'ART', 3, 1001, 2, @p1, @p2)", DITTA, Oggi.AddDays(-5), Oggi.AddDays(5))
+            Dim strCampi As String = ""
+            Seleziona(Sub() frm.cmdListSelez_Click(Nothing, EventArgs.Empty),
+                      Sub(d)
+                          d.edContoDa.Text = "1001" : d.edContoA.Text = "1001"
+                          d.edCoddestIni.Focus()
+                          AlDialogo(Sub(z)
+                                        Dim g As DataGridView = CType(z, Form).Controls.OfType(Of DataGridView).First
+                                        g.CurrentCell = g.Rows(0).Cells(0)
+                                        z.DialogResult = DialogResult.OK
+                                    End Sub)
+                          CLE__APP.bInterattivo = True
+                          Try
+                              d.FRMDKSELI_KeyDown(d, New KeyEventArgs(Keys.F5))
+                          Finally
+                              CLE__APP.bInterattivo = False
+                          End Try
+                          strCampi = d.edCoddestIni.Text & "|" & d.edCoddestFin.Text
+                      End Sub)
+            Assert.Equal("1|999999999", strCampi)
+            Assert.EndsWith("§lc_coddest >= 1§lc_coddest <= 999999999", frm.arList(frm.nListQueryCorrente).ToString)
+            Assert.Equal("2,3", Righe(frm.grvList, "lc_listino"))
         End Using
     End Sub
 
