@@ -1300,11 +1300,13 @@ Namespace DevExpress.XtraGrid
             Next
         End Sub
 
+        ' A click on a cell focuses its column first, so moving the focused row shows that column's cell.
         Private Sub GridCurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs)
             If mSyncing OrElse View Is Nothing OrElse mGrid.CurrentCell Is Nothing Then Return
-            View.FocusedRowHandle = mGrid.CurrentCell.RowIndex
+            Dim row As Integer = mGrid.CurrentCell.RowIndex
             Dim c As DevExpress.XtraGrid.Columns.GridColumn = ColumnOf(mGrid.CurrentCell.ColumnIndex)
             If c IsNot Nothing Then View.ChangeFocusedColumn(c)
+            View.FocusedRowHandle = row
         End Sub
 
         ' A click on a check cell the view lets edit flips its value and commits the row.

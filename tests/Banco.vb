@@ -131,6 +131,21 @@ Public Module Banco
         g.Sort(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = strCampo), System.ComponentModel.ListSortDirection.Ascending)
     End Sub
 
+    ' Clicks the cell of the field in the grid's row as the mouse does, once the tab pages that hold the grid are shown.
+    Public Sub Clicca(ByVal grv As NTSGridView, ByVal nRiga As Integer, ByVal strCampo As String)
+        Dim c As Control = grv.GridControl
+        Do While c IsNot Nothing
+            If TypeOf c Is NTSTabPage Then CType(c.Parent, NTSTabControl).SelectedTabPage = CType(c, NTSTabPage)
+            c = c.Parent
+        Loop
+        Dim g As DataGridView = grv.GridControl.Controls.OfType(Of DataGridView).First
+        Dim r As Drawing.Rectangle = g.GetCellDisplayRectangle(g.Columns.Cast(Of DataGridViewColumn).First(Function(x) x.DataPropertyName = strCampo).Index, nRiga, False)
+        Dim ea As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        For Each strEvento As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(strEvento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {ea})
+        Next
+    End Sub
+
     ' Row handle of the first grid row where strCond holds.
     Public Function Riga(ByVal grv As NTSGridView, ByVal strCond As String) As Integer
         Dim dr As DataRow = grv.GetDataRow(0).Table.Select(strCond)(0)

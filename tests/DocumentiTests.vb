@@ -429,6 +429,21 @@ Public Class DocumentiTests
         End Using
     End Sub
 
+    ' J64: from the product cell of one proposal, one click on the tick cell of another focuses that column and ticks it.
+    <Fact>
+    Public Sub J64_SpuntaAlClic()
+        Using frm As FRMDKKONS = Nuova()
+            Proposta("O", 1)
+            Proposta("O", 2)
+            frm.PropCaricaGriglia("1 = 1", False)
+            Clicca(frm.grvProp, 0, "ol_codart")
+            Assert.False(frm.grvProp.Enabled)
+            Clicca(frm.grvProp, 1, "xx_psel")
+            Assert.Equal("xx_psel", frm.grvProp.FocusedColumn.Name)
+            Assert.Equal("N,S", Righe(frm.grvProp, "xx_psel"))
+        End Using
+    End Sub
+
     ' Ticks a proposal as the user does: the grid is editable only once the focus moves onto the tick column.
     Private Shared Sub Spunta(ByVal frm As FRMDKKONS, ByVal nRiga As Integer)
         frm.grvProp.FocusedColumn = frm.ol_tipork
