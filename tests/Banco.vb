@@ -127,22 +127,23 @@ Public Module Banco
 
     ' Sorts the grid's rows by the field, ascending, as a click on the column's header does.
     Public Sub Ordina(ByVal grv As NTSGridView, ByVal strCampo As String)
-        Dim g As DataGridView = grv.GridControl.Controls.OfType(Of DataGridView).First
-        g.Sort(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = strCampo), System.ComponentModel.ListSortDirection.Ascending)
+        Dim dc As DataGridViewColumn = Colonna(grv, strCampo)
+        dc.DataGridView.Sort(dc, System.ComponentModel.ListSortDirection.Ascending)
     End Sub
 
-    ' Clicks the cell of the field in the grid's row as the mouse does, once the tab pages that hold the grid are shown.
-    Public Sub Clicca(ByVal grv As NTSGridView, ByVal nRiga As Integer, ByVal strCampo As String)
-        Dim c As Control = grv.GridControl
-        Do While c IsNot Nothing
-            If TypeOf c Is NTSTabPage Then CType(c.Parent, NTSTabControl).SelectedTabPage = CType(c, NTSTabPage)
-            c = c.Parent
-        Loop
-        Dim g As DataGridView = grv.GridControl.Controls.OfType(Of DataGridView).First
-        Dim r As Drawing.Rectangle = g.GetCellDisplayRectangle(g.Columns.Cast(Of DataGridViewColumn).First(Function(x) x.DataPropertyName = strCampo).Index, nRiga, False)
+    ' The column of the field in the grid stand-in's inner DataGridView.
+    Private Function Colonna(ByVal grv As NTSGridView, ByVal strCampo As String) As DataGridViewColumn
+        Return grv.GridControl.Controls.OfType(Of DataGridView).First.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = strCampo)
+    End Function
+
+    ' Clicks the cell of the field in the grid's row of the console as the mouse does, once the console shows the grid's tab.
+    Public Sub Clicca(ByVal frm As FRMDKKONS, ByVal grv As NTSGridView, ByVal nRiga As Integer, ByVal strCampo As String)
+        frm.VisualizzaOggetto(grv.GridControl)
+        Dim dc As DataGridViewColumn = Colonna(grv, strCampo)
+        Dim r As Drawing.Rectangle = dc.DataGridView.GetCellDisplayRectangle(dc.Index, nRiga, False)
         Dim ea As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
         For Each strEvento As String In {"OnMouseDown", "OnMouseUp"}
-            GetType(DataGridView).GetMethod(strEvento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {ea})
+            GetType(DataGridView).GetMethod(strEvento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dc.DataGridView, {ea})
         Next
     End Sub
 

@@ -436,9 +436,9 @@ Public Class DocumentiTests
             Proposta("O", 1)
             Proposta("O", 2)
             frm.PropCaricaGriglia("1 = 1", False)
-            Clicca(frm.grvProp, 0, "ol_codart")
+            Clicca(frm, frm.grvProp, 0, "ol_codart")
             Assert.False(frm.grvProp.Enabled)
-            Clicca(frm.grvProp, 1, "xx_psel")
+            Clicca(frm, frm.grvProp, 1, "xx_psel")
             Assert.Equal("xx_psel", frm.grvProp.FocusedColumn.Name)
             Assert.Equal("N,S", Righe(frm.grvProp, "xx_psel"))
         End Using
