@@ -225,7 +225,7 @@ Partial Public Class CLEDKKONS
                             "mo_datcons,mo_consggconf,mo_unmis,mo_colli,mo_ump,mo_quant,mo_confermato,mo_flevas,mo_abband,td_chiuso," &
                             "td_annull,td_tipobf,td_datord,mo_valore,mo_datconf,mo_prezzo,mo_scont1,mo_scont2,mo_scont3," &
                             "td_opnomeinc,td_note,td_flevas,td_abband,td_rilasciato,td_codagen") &
-                        ", mo_datconf AS oomo_datconf, COALESCE(le_descr1, '') AS oxx_codlead, " & Fase("mo_", "movord.codditt") &
+                        ", COALESCE(le_descr1, '') AS oxx_codlead, " & Fase("mo_", "movord.codditt") &
                         " AS oxx_ordfase, " & PrzNet("mo_") & " AS oxx_ordprznet, " & Tab("tpbf", "td_tipobf", "testord.codditt") &
                         " AS oxx_tipobf, " & Tab("agen", "td_codagen", "testord.codditt") & " AS oxx_agente" & JOIN_ORD &
                         JoinArtico("mo_codart", "movord.codditt") &

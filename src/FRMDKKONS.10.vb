@@ -551,7 +551,7 @@ Partial Public Class FRMDKKONS
         Me.omo_datconf.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
         Me.omo_datconf.Caption = "Data conferma"
         Me.omo_datconf.Enabled = True
-        Me.omo_datconf.FieldName = "oomo_datconf"
+        Me.omo_datconf.FieldName = "omo_datconf"
         Me.omo_datconf.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.omo_datconf.Name = "omo_datconf"
         Me.omo_datconf.NTSRepositoryComboBox = Nothing

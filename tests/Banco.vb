@@ -125,6 +125,11 @@ Public Module Banco
         Return String.Join(",", Enumerable.Range(0, grv.RowCount).Select(Function(i) CLN__STD.NTSCStr(grv.GetDataRow(i)(strCol))))
     End Function
 
+    ' What the grid shows in its column of that name on the row (Nothing where the column is bound to no field).
+    Public Function Cella(ByVal grv As NTSGridView, ByVal strColonna As String, ByVal nRiga As Integer) As Object
+        Return grv.GridControl.Controls.OfType(Of DataGridView).First.Rows(nRiga).Cells(strColonna).Value
+    End Function
+
     ' Sorts the grid's rows by the field, ascending, as a click on the column's header does.
     Public Sub Ordina(ByVal grv As NTSGridView, ByVal strCampo As String)
         Dim dc As DataGridViewColumn = Colonna(grv, strCampo)
