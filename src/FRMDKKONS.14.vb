@@ -269,8 +269,8 @@ Partial Public Class FRMDKKONS
       Me.mo_magaz.NTSSetParamNUMTabe(Me.oMenu, oApp.Tr(Me, 129187520398378907, "Magaz."), 200)
       Me.xx_ordmagaz.NTSSetParamSTR(Me.oMenu, oApp.Tr(Me, 129187520398388672, "Descr. magaz."), 30, True)
       Me.mo_magaz2.NTSSetParamNUMTabe(Me.oMenu, oApp.Tr(Me, 129187520398398438, "Magaz. 2"), 200)
-      Me.xx_orddispnetta.NTSSetParamNUM(Me.oMenu, oApp.Tr(Me, 129187547146582032, "Esistenza"), oApp.FormatQta, 15)
-      Me.xx_ordesist.NTSSetParamNUM(Me.oMenu, oApp.Tr(Me, 129187547160507813, "Disponib. netta"), oApp.FormatQta, 15)
+      Me.xx_ordesist.NTSSetParamNUM(Me.oMenu, oApp.Tr(Me, 129187547146582032, "Esistenza"), oApp.FormatQta, 15)
+      Me.xx_orddispnetta.NTSSetParamNUM(Me.oMenu, oApp.Tr(Me, 129187547160507813, "Disponib. netta"), oApp.FormatQta, 15)
 
       Me.grvOrd.NTSAllowInsert = False
       Me.grvOrd.NTSMenuContext = Me.tlbOrdini
