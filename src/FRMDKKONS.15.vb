@@ -44,7 +44,7 @@ Partial Public Class FRMDKKONS
       For i = 0 To astr.Length - 1
         ' Each "|"-separated part is matched on its first 10 characters, and "FOCUSCRUS:" is
         ' exactly 10. The argument passed is always the second part, astr(1), whatever i is.
-        Select Case astr(i).Substring(0, 10)
+        Select Case astr(i).PadRight(10).Substring(0, 10)
 
 #If Debug Then
           Case "FOCUSCRUS:" : FocusCruscottoCorrente(astr(1))

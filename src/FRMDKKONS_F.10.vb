@@ -20,14 +20,14 @@ Partial Public Class FRMDKKONS_F
         End If
         MyBase.GestisciEventiEntity(sender, e)
         Try
-            ' Each piece after splitting on "|" is cut to its first 10 characters, the length of a
-            ' tag such as "FOCUSCRUS:"; this check only covers the whole string.
+            ' Each piece after splitting on "|" is padded or cut to 10 characters, the length of a
+            ' tag such as "FOCUSCRUS:".
             If e.TipoEvento.Trim().Length < 10 Then
                 Exit Sub
             End If
             Dim spleventi As String() = e.TipoEvento.Split("|"c)
             For i = 0 To spleventi.Length - 1
-                Select Case spleventi(i).Substring(0, 10)
+                Select Case spleventi(i).PadRight(10).Substring(0, 10)
                     Case "FOCUSCRUS:"
 
                 End Select
