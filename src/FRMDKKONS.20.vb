@@ -339,7 +339,8 @@ Partial Public Class FRMDKKONS
 	Public Overridable Sub splitterMain_SplitterMoved(ByVal sender As System.Object, ByVal e As System.Windows.Forms.SplitterEventArgs) Handles splitterMain.SplitterMoved
 		Try
 			' Sizes are recalculated only when a dashboards panel is shown in either tab strip.
-			If tsKonsBottom.SelectedTabPage.Controls(0).Controls(0).Name <> "pnCruscotti" AndAlso _
+			If (tsKonsBottom.SelectedTabPage.Controls(0).Controls.Count = 0 OrElse _
+			 tsKonsBottom.SelectedTabPage.Controls(0).Controls(0).Name <> "pnCruscotti") AndAlso _
 			 tsKonsTop.SelectedTabPage.Controls(0).Controls(0).Name <> "pnCruscotti" Then
 				Return
 			End If

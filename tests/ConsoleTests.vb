@@ -80,6 +80,7 @@ Public Class ConsoleTests
             Assert.Empty(CLE__APP.Messaggi)
             frm.tsKonsBottom.SelectedTabPageIndex = 1
             frm.tsKonsBottom.SelectedTabPageIndex = 0
+            frm.splitterMain_SplitterMoved(frm.splitterMain, New SplitterEventArgs(0, 0, 0, 0))
             Assert.Equal({"Il pannello non è stato configurato per contenere informzioni"}, CLE__APP.Messaggi)
         End Using
     End Sub
