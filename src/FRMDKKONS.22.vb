@@ -147,8 +147,8 @@ Partial Public Class FRMDKKONS
       OrdBloccasbloccaPrecSucc()
 
       ' Enables the view only when the selection column has focus, matching the focus-change
-      ' handler.
-      grvOrd.Enabled = CType(grvOrd.FocusedColumn.Name = "xx_osel", Boolean)
+      ' handler, where the drag-and-drop toggle decides when no column has focus.
+      grvOrd.Enabled = If(grvOrd.FocusedColumn Is Nothing, CType(tlbOrdAbilitadragDrop, BarCheckItem).Checked, grvOrd.FocusedColumn.Name = "xx_osel")
 
       Return True
 
@@ -307,6 +307,11 @@ Partial Public Class FRMDKKONS
       ' type is checked against R, O, H and X.
       For nKey = 0 To rwPerData.Length - 1
 
+        If NTSCStr(rwPerData(nKey).Item("mo_flevas")) = "S" Then
+          oApp.MsgBoxErr(oApp.Tr(Me, 129684116986274545, "ATTENZIONE: sono state selezionate delle righe già evase. Operazione interrotta."))
+          Exit Sub
+        End If
+
         If nKey = 0 Then
 
           If NTSCStr(rwPerData(nKey).Item("mo_tipork")) <> "R" And _
@@ -320,11 +325,6 @@ Partial Public Class FRMDKKONS
 
 
         Else
-
-          If NTSCStr(rwPerData(nKey).Item("mo_flevas")) = "S" Then
-            oApp.MsgBoxErr(oApp.Tr(Me, 129684116986274545, "ATTENZIONE: sono state selezionate delle righe già evase. Operazione interrotta."))
-            Exit Sub
-          End If
 
           If NTSCStr(rwPerData(nKey).Item("mo_tipork")) <> NTSCStr(rwPerData(nKey - 1).Item("mo_tipork")) Then
             oApp.MsgBoxErr(oApp.Tr(Me, 129684117227010974, "ATTENZIONE: sono state selezionate delle righe con tipo documento diverso. Operazione interrotta."))

@@ -336,6 +336,11 @@ Partial Public Class FRMDKKONS_F
             'Controllo che siano state selezionate delle righe confrontabili
             '--------------------------------------------------------------------
             For n = 0 To r.Length - 1
+                If NTSCStr(r(n)("mo_flevas")) = "S" Then
+                    oApp.MsgBoxErr(oApp.Tr(Me, 129684116986274545, "ATTENZIONE: sono state selezionate delle righe già evase. Operazione interrotta."))
+                    Return
+
+                End If
                 ' Only the first row's type is checked against R, O, H and X. Each later row must
                 ' equal the previous one in type, account, agents and destinations, so all rows
                 ' end up matching the first.
@@ -352,13 +357,6 @@ Partial Public Class FRMDKKONS_F
 
                     End If
                 Else
-                    ' The already-fulfilled check applies from the second selected row onward.
-                    If NTSCStr(r(n)("mo_flevas")) = "S" Then
-                        oApp.MsgBoxErr(oApp.Tr(Me, 129684116986274545, "ATTENZIONE: sono state selezionate delle righe già evase. Operazione interrotta."))
-                        Return
-
-                    End If
-
                     If Not NTSCStr(r(n)("mo_tipork")) = NTSCStr(r(n - 1)("mo_tipork")) Then
                         oApp.MsgBoxErr(oApp.Tr(Me, 129684117227010974, "ATTENZIONE: sono state selezionate delle righe con tipo documento diverso. Operazione interrotta."))
                         Return

@@ -482,7 +482,7 @@ Public Class ConsoleFTests
     End Sub
 
     ' J86: the drag toggle unlocks only the tick column of the orders grid; dragging ticked rows checks their type and
-    ' account, then drags them; off again, the ticks are cleared and the grid locked.
+    ' account, then drags them, and refuses a fulfilled row; off again, the ticks are cleared and the grid locked.
     <Fact>
     Public Sub J86_TrascinaOrdini()
         Using frm As FRMDKKONS_F = Nuova()
@@ -502,6 +502,11 @@ Public Class ConsoleFTests
             frm.grOrd_MouseMove(frm.grOrd, Sx)
             Assert.Empty(CLE__APP.Messaggi)
             Assert.Equal("BNDKKONS:Ordini|R;1001;" & A & ";A;1;1;" & 10D.ToString(frm.oApp.FormatQta), frm.grOrd.NTSDatiTrascinati)
+            Db("UPDATE movord SET mo_flevas = 'S' WHERE codditt = @p0 AND mo_numord = 1", DITTA)
+            frm.OrdCaricaGriglia("td_tipork|='R'|='Q'", False)
+            frm.grvOrd.EditCell(1, "xx_osel", "S")
+            frm.grOrd_MouseMove(frm.grOrd, Sx)
+            Assert.Contains("già evase", UltimoMessaggio())
             frm.tlbOrdAbilitadragDrop.PerformClick()
             Assert.False(frm.xx_osel.Visible Or frm.grvOrd.Enabled)
             Assert.Empty(frm.dsOrd.Tables("MOVORD").Select("xx_osel = 'S'"))

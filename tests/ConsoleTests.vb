@@ -353,7 +353,7 @@ Public Class ConsoleTests
     End Sub
 
     ' J86 branches: toggle off drags nothing; a first row of a type that can't be fulfilled, rows of other accounts
-    ' or agents stop the drag.
+    ' or agents, a fulfilled row stop the drag.
     <Fact>
     Public Sub J86_Controlli()
         Pulisci()
@@ -367,12 +367,17 @@ Public Class ConsoleTests
             Trascina(frm.grOrd, frm)
             Riga(3)("xx_osel") = "N" : Riga(4)("xx_osel") = "S"
             Trascina(frm.grOrd, frm)
+            Db("UPDATE movord SET mo_flevas = 'S' WHERE codditt = @p0 AND mo_numord = 2", DITTA)
+            frm.OrdCaricaGriglia("mo_numord = 2", False)
+            Riga(2)("xx_osel") = "S"
+            Trascina(frm.grOrd, frm)
             frm.tlbOrdAbilitadragDrop.PerformClick()
             Trascina(frm.grOrd, frm)
             Assert.Null(frm.grOrd.NTSDatiTrascinati)
             Assert.Equal({"ATTENZIONE: Con questa funzione è possibile evasere solo Impegni clienti, Ordini fornitori, Ordini di produzione, Impegni di trasferimento. Operazione interrotta.",
                           "ATTENZIONE: sono state selezionate delle righe con cliente/fornitore diverso. Operazione interrotta.",
-                          "ATTENZIONE: sono state selezionate delle righe con agente o agente 2 diverso. Operazione interrotta."}, CLE__APP.Messaggi)
+                          "ATTENZIONE: sono state selezionate delle righe con agente o agente 2 diverso. Operazione interrotta.",
+                          "ATTENZIONE: sono state selezionate delle righe già evase. Operazione interrotta."}, CLE__APP.Messaggi)
         End Using
     End Sub
 
