@@ -163,7 +163,7 @@ Partial Public Class FRMDKKONS
                 oPen = New Pen(Color.Green, 2)
                 ' Inset keeps the 2-pixel border inside the drawn rectangle.
                 oPen.Alignment = Drawing2D.PenAlignment.Inset
-                e.Graphics.DrawRectangle(oPen, e.ClipRectangle)
+                e.Graphics.DrawRectangle(oPen, pnCruscottiSxUp.ClientRectangle)
                 oPen.Dispose()
             End If
 
@@ -179,7 +179,7 @@ Partial Public Class FRMDKKONS
             If oCleKons.bceCrusDxUp Then
                 oPen = New Pen(Color.Green, 2)
                 oPen.Alignment = Drawing2D.PenAlignment.Inset
-                e.Graphics.DrawRectangle(oPen, e.ClipRectangle)
+                e.Graphics.DrawRectangle(oPen, pnCruscottiDxUp.ClientRectangle)
                 oPen.Dispose()
             End If
 
@@ -194,7 +194,7 @@ Partial Public Class FRMDKKONS
             If oCleKons.bceCrusSxDw Then
                 oPen = New Pen(Color.Green, 2)
                 oPen.Alignment = Drawing2D.PenAlignment.Inset
-                e.Graphics.DrawRectangle(oPen, e.ClipRectangle)
+                e.Graphics.DrawRectangle(oPen, pnCruscottiSxDw.ClientRectangle)
                 oPen.Dispose()
             End If
 
@@ -210,7 +210,7 @@ Partial Public Class FRMDKKONS
             If oCleKons.bceCrusDxDw Then
                 oPen = New Pen(Color.Green, 2)
                 oPen.Alignment = Drawing2D.PenAlignment.Inset
-                e.Graphics.DrawRectangle(oPen, e.ClipRectangle)
+                e.Graphics.DrawRectangle(oPen, pnCruscottiDxDw.ClientRectangle)
                 oPen.Dispose()
             End If
 
