@@ -645,6 +645,7 @@ Partial Class FRMDKKONS
         Me.so_coddest.Caption = "Destinaz."
         Me.so_coddest.CustomizationCaption = "so_coddest"
         Me.so_coddest.Enabled = True
+        Me.so_coddest.FieldName = "so_coddest"
         Me.so_coddest.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.so_coddest.Name = "so_coddest"
         Me.so_coddest.NTSRepositoryComboBox = Nothing

@@ -609,13 +609,14 @@ Public Class DocumentiTests
     <Fact>
     Public Sub J73_SelezioneSconti()
         Using frm As FRMDKKONS = Nuova()
-            Db("INSERT INTO sconti (codditt, so_codart, so_scont1, so_datagg, so_datscad) VALUES (@p0, 'ART', 5, @p1, @p2), (@p0, 'ART', 9, @p1, @p1)",
+            Db("INSERT INTO sconti (codditt, so_codart, so_scont1, so_datagg, so_datscad, so_coddest) VALUES (@p0, 'ART', 5, @p1, @p2, 3), (@p0, 'ART', 9, @p1, @p1, 0)",
                DITTA, Oggi.AddDays(-5), Oggi.AddDays(5))
             Dim strTitolo As String = ""
             Seleziona(Sub() frm.cmdScoSelez_Click(Nothing, EventArgs.Empty), Sub(d) strTitolo = d.Text)
             Assert.Equal("SELEZIONE SCONTI", strTitolo)
             Assert.Equal(1, frm.dsSco.Tables(0).Rows.Count)
             Assert.Equal(5D, CDec(frm.dsSco.Tables(0).Rows(0)("so_scont1")))
+            Assert.Equal(3, Cella(frm.grvSco, "so_coddest", 0))
         End Using
     End Sub
 
