@@ -241,8 +241,8 @@ Partial Public Class FRMDKKONS_F
             xx_ordmagaz.NTSSetParamSTR(oMenu, oApp.Tr(Me, 129187520398388672, "Descr. magaz."), 30, True)
             mo_magaz2.NTSSetParamNUMTabe(oMenu, oApp.Tr(Me, 129187520398398438, "Magaz. 2"), TAB_TABELLE.CODICI_DI_MAGAZZINI)
 
-            xx_orddispnetta.NTSSetParamNUM(oMenu, oApp.Tr(Me, 129187547146582032, "Esistenza"), oApp.FormatQta, 15)
-            xx_ordesist.NTSSetParamNUM(oMenu, oApp.Tr(Me, 129187547160507813, "Disponib. netta"), oApp.FormatQta, 15)
+            xx_orddispnetta.NTSSetParamNUM(oMenu, oApp.Tr(Me, 129187547160507813, "Disponib. netta"), oApp.FormatQta, 15)
+            xx_ordesist.NTSSetParamNUM(oMenu, oApp.Tr(Me, 129187547146582032, "Esistenza"), oApp.FormatQta, 15)
 
             grvOrd.NTSAllowInsert = False
             ' grvOrd is the only grid in this method that is not set to Enabled = False here.
