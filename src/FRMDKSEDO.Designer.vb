@@ -231,7 +231,7 @@ Partial Class FRMDKSEDO
         '
         'edCaumA
         '
-        Me.edCaumA.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.edCaumA.Cursor = System.Windows.Forms.Cursors.Default
         Me.edCaumA.EditValue = "999"
         Me.edCaumA.Location = New System.Drawing.Point(249, 137)
         Me.edCaumA.Name = "edCaumA"
