@@ -258,7 +258,7 @@ Public Class FRMDKSEDO
                 oPar.strParam &= "mm_causale >= " & edCaumDa.Text & "§"
             End If
 
-            If edCaumA.Text <> "9999" Then
+            If edCaumA.Text <> "999" Then
                 oPar.strParam &= "mm_causale <= " & edCaumA.Text & "§"
             End If
 

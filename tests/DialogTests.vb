@@ -47,7 +47,7 @@ Public Class DialogTests
         f = Apri("FRMDKSEDO", p)
         f.cbTipodoc.SelectedValue = "+"
         f.edDataDa.Text = D("01/01/1900")
-        Assert.Equal("tm_tipork|='J'|='K'|='L'|='M'|='T'|='Z'§mm_causale <= 999", Ok(f, p))
+        Assert.Equal("tm_tipork|='J'|='K'|='L'|='M'|='T'|='Z'", Ok(f, p))
     End Sub
 
     ' J69 FRMDKSELA -> LavCaricaGriglia

@@ -300,7 +300,7 @@ Public Class DocumentiTests
             Documento("B", 3, 2)
             Documento("W", 4)
             Seleziona(Sub() frm.cmdMagSelez_Click(Nothing, EventArgs.Empty))
-            Assert.Equal("tm_datdoc >= '" & A & "-01-01'§mm_causale <= 999", frm.arMag(frm.nMagQueryCorrente))
+            Assert.Equal("tm_datdoc >= '" & A & "-01-01'", frm.arMag(frm.nMagQueryCorrente))
             Assert.Equal("B,B", Righe(frm.grvMag, "tm_tipork"))
             Assert.Equal("1/1", frm.lbMagPosiz.Text)
         End Using
