@@ -258,7 +258,7 @@ Partial Class FRMDKSELI
         '
         'edClscarDa
         '
-        Me.edClscarDa.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.edClscarDa.Cursor = System.Windows.Forms.Cursors.Default
         Me.edClscarDa.EditValue = "0"
         Me.edClscarDa.Location = New System.Drawing.Point(137, 120)
         Me.edClscarDa.Name = "edClscarDa"
