@@ -243,7 +243,7 @@ Partial Public Class FRMDKSELI
                 If edCoddestIni.Text <> "0" Then
                     oPar.strParam &= "lc_coddest >= " & CLN__STD.NTSCInt(edCoddestIni.Text).ToString & "§"
                 End If
-                If edCoddestFin.Text <> "0" Then
+                If edCoddestFin.Text <> "".PadLeft(9, "9"c) Then
                     oPar.strParam &= "lc_coddest <= " & CLN__STD.NTSCInt(edCoddestFin.Text).ToString & "§"
                 End If
             Else
@@ -289,7 +289,7 @@ Partial Public Class FRMDKSELI
                 If edCoddestIni.Text <> "0" Then
                     oPar.strParam &= "so_coddest >= " & CLN__STD.NTSCInt(edCoddestIni.Text).ToString & "§"
                 End If
-                If edCoddestFin.Text <> "0" Then
+                If edCoddestFin.Text <> "".PadLeft(9, "9"c) Then
                     oPar.strParam &= "so_coddest <= " & CLN__STD.NTSCInt(edCoddestFin.Text).ToString & "§"
                 End If
 

@@ -74,7 +74,7 @@ Public Class DialogTests
         f.edListinoDa.Text = "2" : f.edListinoA.Text = "2"
         f.edDataDa.Text = D("01/03/2024") : f.edDataA.Text = D("31/03/2024")
         Assert.Equal("lc_codart >= 'A1'§lc_conto >= 1001§lc_conto <= 1001§lc_listino >= 2§lc_listino <= 2§" &
-                     "(lc_datagg <= '2024-03-01' AND lc_datscad >= '2024-03-01') OR (lc_datagg <= '2024-03-31' AND lc_datscad >= '2024-03-31')§lc_coddest <= 999999999", Ok(f, p))
+                     "(lc_datagg <= '2024-03-01' AND lc_datscad >= '2024-03-01') OR (lc_datagg <= '2024-03-31' AND lc_datscad >= '2024-03-31')", Ok(f, p))
     End Sub
 
     ' J73 FRMDKSELI (bSconti = True) -> ScoCaricaGriglia
@@ -87,7 +87,7 @@ Public Class DialogTests
         f.edClscanA.Text = "8"
         f.edDataDa.Text = D("01/01/1900") : f.edDataA.Text = D("31/12/2099")
         f.edCoddestIni.Text = "5"
-        Assert.Equal("so_codtpro >= 4§so_clscar >= 1§so_clscar <= 3§so_clscan <= 8§so_coddest >= 5§so_coddest <= 999999999", Ok(f, p))
+        Assert.Equal("so_codtpro >= 4§so_clscar >= 1§so_clscar <= 3§so_clscan <= 8§so_coddest >= 5", Ok(f, p))
     End Sub
 
     ' J41 FRMDKSEOF -> OffCaricaGriglia

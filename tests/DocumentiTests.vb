@@ -600,7 +600,7 @@ Public Class DocumentiTests
                           strCampi = d.edCoddestIni.Text & "|" & d.edCoddestFin.Text
                       End Sub)
             Assert.Equal("1|999999999", strCampi)
-            Assert.EndsWith("§lc_coddest >= 1§lc_coddest <= 999999999", frm.arList(frm.nListQueryCorrente).ToString)
+            Assert.EndsWith("§lc_coddest >= 1", frm.arList(frm.nListQueryCorrente).ToString)
             Assert.Equal("2,3", Righe(frm.grvList, "lc_listino"))
         End Using
     End Sub
