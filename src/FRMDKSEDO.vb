@@ -274,11 +274,11 @@ Public Class FRMDKSEDO
             If oPar.strParam.Length <> 0 Then oPar.strParam = oPar.strParam.Substring(0, oPar.strParam.Length - 1)
 
             If strWhereFxar.Trim <> "" Then
-                oPar.strParam &= "§" & strWhereFxar
+                oPar.strParam &= If(oPar.strParam = "", "", "§") & strWhereFxar
             End If
 
             If strWhereFxan.Trim <> "" Then
-                oPar.strParam &= "§" & strWhereFxan
+                oPar.strParam &= If(oPar.strParam = "", "", "§") & strWhereFxan
             End If
 
             ' Cancel leaves strParam empty, so "1 = 1" marks a confirmed selection with no filters

@@ -302,10 +302,10 @@ Partial Public Class FRMDKSELI
             End If
 
             If strWhereFxar.Trim <> "" Then
-                oPar.strParam &= "§" & strWhereFxar
+                oPar.strParam &= If(oPar.strParam = "", "", "§") & strWhereFxar
             End If
             If strWhereFxan.Trim <> "" Then
-                oPar.strParam &= "§" & strWhereFxan
+                oPar.strParam &= If(oPar.strParam = "", "", "§") & strWhereFxan
             End If
 
             ' An empty result here means the user confirmed with no filters. "1 = 1" keeps it

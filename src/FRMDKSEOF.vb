@@ -264,13 +264,13 @@ Public Class FRMDKSEOF
             If oPar.strParam.Length <> 0 Then
                 oPar.strParam = oPar.strParam.Substring(0, oPar.strParam.Length - 1)
             End If
-            ' The zoom expressions are added only after the strip, each with a leading "§", so
-            ' they never leave a trailing separator.
+            ' The zoom expressions are added only after the strip, each with a leading "§" when
+            ' something precedes it, so they never leave an empty condition or trailing separator.
             If strWhereFxar.Trim <> "" Then
-                oPar.strParam &= "§" & strWhereFxar
+                oPar.strParam &= If(oPar.strParam = "", "", "§") & strWhereFxar
             End If
             If strWhereFxle.Trim <> "" Then
-                oPar.strParam &= "§" & strWhereFxle
+                oPar.strParam &= If(oPar.strParam = "", "", "§") & strWhereFxle
             End If
 
             ' With no condition at all, the caller still gets an expression that is always true,
