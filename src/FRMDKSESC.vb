@@ -236,7 +236,7 @@ Public Class FRMDKSESC
             End If
 
             If Me.strWhereFxan.Trim <> "" Then
-                Me.oPar.strParam &= "§" & Me.strWhereFxan
+                Me.oPar.strParam &= If(Me.oPar.strParam <> "", "§", "") & Me.strWhereFxan
             End If
 
             If Me.oPar.strParam = "" Then Me.oPar.strParam = "1 = 1"
