@@ -91,10 +91,10 @@ Public Class ConsoleFTests
     ' A move of the mouse with the left button held.
     Private Shared ReadOnly Sx As New MouseEventArgs(MouseButtons.Left, 0, 5, 5, 0)
 
-    ' J1, J10: the start opens FRMDKKONS_F: one strip of seven tabs, empty grids, its images, children forced non-modal,
+    ' The start opens FRMDKKONS_F: one strip of seven tabs, empty grids, its images, children forced non-modal,
     ' stock test "Tutto", the warehouse fields without tm_flevas/mm_nprflevas, order and warehouse grids locked.
     <Fact>
-    Public Sub J1_Apertura()
+    Public Sub Apertura()
         Using frm As FRMDKKONS_F = Nuova(False)
             Assert.True(frm.Visible)
             Assert.Equal(DITTA, frm.DittaCorrente)
@@ -116,9 +116,9 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J3: at Load a panel goes to the tab its setting names (1, 2, 5-9 -> &1-&7); other values leave it where it is.
+    ' At Load a panel goes to the tab its setting names (1, 2, 5-9 -> &1-&7); other values leave it where it is.
     <Fact>
-    Public Sub J3_DisponiOggetti()
+    Public Sub DisponiOggetti()
         Using frm As FRMDKKONS_F = Nuova(False, {"BSDKKONS|OPZIONIUT|.|pnListini=5", "BSDKKONS|OPZIONIUT|.|pnSconti=3"})
             Assert.Same(frm.pnDati5, frm.pnListini.Parent)
             Assert.Equal("&3 - Listini", frm.pnDati5.Parent.Text)
@@ -126,11 +126,11 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J4: a tab's first visit loads its default (orders: open, to deliver within 5 days, not Q $ V Y; deadlines: unsettled,
+    ' A tab's first visit loads its default (orders: open, to deliver within 5 days, not Q $ V Y; deadlines: unsettled,
     ' due within 15 days; articles: all); later visits don't reload; the accounts tab loads nothing.
     ' In the reduced edition only the tab's own menu is shown.
     <Fact>
-    Public Sub J4_CambioScheda()
+    Public Sub CambioScheda()
         Using frm As FRMDKKONS_F = Nuova()
             Ordine("R", 3, 1001, "A1", 30) : Ordine("Q", 4, 1001, "A1") : Ordine("R", 5, 1001, "A1", 0, "S")
             Scadenza(1001, 3, 30) : Scadenza(1001, 4, 1, "S")
@@ -156,10 +156,10 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J6: each panel's reload button, and "Refresh griglia" (F7) on the articles tab, reload the current query of the grid
+    ' Each panel's reload button, and "Refresh griglia" (F7) on the articles tab, reload the current query of the grid
     ' that has focus (new rows appear, history unchanged); without focus on the strip: message; empty history: nothing.
     <Fact>
-    Public Sub J6_Ricarica()
+    Public Sub Ricarica()
         Using frm As FRMDKKONS_F = Nuova()
             Assert.True(frm.barDockControlTop.Focus())   ' focus out of the tab strip
             frm.tlbRicaricaGriglia.PerformClick()
@@ -184,10 +184,10 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J7, J8: on each of the seven grids two queries make a history: "Precedente"/"Successivo" step through it (n/m,
+    ' On each of the seven grids two queries make a history: "Precedente"/"Successivo" step through it (n/m,
     ' buttons enabled only towards a neighbour), "Filtro corr." shows the current query, "§" as " e" + new line.
     <Fact>
-    Public Sub J7_J8_StoriaFiltro()
+    Public Sub StoriaFiltro()
         Using frm As FRMDKKONS_F = Nuova()
             For i As Integer = 0 To 6
                 Dim g As String = Griglie(i)
@@ -210,9 +210,9 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J10, J11: "Esci" closes the console, which saves the forced non-modal choice (-1); "Guida" sends F1.
+    ' "Esci" closes the console, which saves the forced non-modal choice (-1); "Guida" sends F1.
     <Fact>
-    Public Sub J10_J11_GuidaEsci()
+    Public Sub GuidaEsci()
         Dim frm As FRMDKKONS_F = Nuova(False)
         frm.tlbGuida.PerformClick()
         frm.tlbEsci.PerformClick()
@@ -222,9 +222,9 @@ Public Class ConsoleFTests
         Assert.Empty(CLE__APP.Messaggi)
     End Sub
 
-    ' J12: "Seleziona" of the accounts: the zoom's choice fills the grid; a cancelled zoom leaves it.
+    ' "Seleziona" of the accounts: the zoom's choice fills the grid; a cancelled zoom leaves it.
     <Fact>
-    Public Sub J12_SelezioneConti()
+    Public Sub SelezioneConti()
         Using frm As FRMDKKONS_F = Nuova()
             NTSZOOM.strTestAnswer = "anagra.an_conto IN (1001, 1002)"
             frm.cmdContoSelez_Click(Nothing, EventArgs.Empty)
@@ -235,9 +235,9 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J13, J14, J18: the account master opened on the focused account (APRI;type;account), a new account, its destinations zoom.
+    ' The account master opened on the focused account (APRI;type;account), a new account, its destinations zoom.
     <Fact>
-    Public Sub J13_J14_J18_Anagrafica()
+    Public Sub Anagrafica()
         Using frm As FRMDKKONS_F = Nuova()
             frm.ContoCaricaGriglia("an_conto > 0", False)
             frm.grvConto.FocusedRowHandle = Riga(frm.grvConto, "an_conto = 1002")
@@ -253,9 +253,9 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J15: summary and statistics of the focused account in the current accounting year.
+    ' Summary and statistics of the focused account in the current accounting year.
     <Fact>
-    Public Sub J15_SintesiStatistiche()
+    Public Sub SintesiStatistiche()
         Using frm As FRMDKKONS_F = Nuova()
             Ins("tabanaz", "tb_escomp", A)
             frm.ContoCaricaGriglia("an_conto = 1001", False)
@@ -268,10 +268,10 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J16 (J22, J25, J26, J27, J19): the global situation of the focused account fills warehouse (last 90 days), deadlines
+    ' The global situation of the focused account fills warehouse (last 90 days), deadlines
     ' (unsettled), price lists and discounts (in force) and orders (open, not Q) and ends on the orders tab.
     <Fact>
-    Public Sub J16_SituazioneGlobale()
+    Public Sub SituazioneGlobale()
         Using frm As FRMDKKONS_F = Nuova()
             Documento("B", 3, 1001, "A1", -100) : Scadenza(1001, 3, 1, "S") : Listino(1001, "A2", 1, 5) : Sconto(1001, "A2", -9, -1)
             Ordine("Q", 3, 1001, "A1") : Ordine("R", 4, 1001, "A1", 0, "S")
@@ -286,9 +286,9 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J21: the account's orders of the last 90 days (not Q $ V Y), evaded or not.
+    ' The account's orders of the last 90 days (not Q $ V Y), evaded or not.
     <Fact>
-    Public Sub J21_OrdiniRecenti()
+    Public Sub OrdiniRecenti()
         Using frm As FRMDKKONS_F = Nuova()
             Ordine("R", 3, 1001, "A1", 0, "S", -10) : Ordine("R", 4, 1001, "A1", 0, "C", -100) : Ordine("V", 5, 1001, "A1")
             frm.ContoCaricaGriglia("an_conto = 1001", False)
@@ -315,10 +315,10 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J30: "Localizza" of accounts (every loaded account) and of orders (each account/destination once), modal; rows are
+    ' "Localizza" of accounts (every loaded account) and of orders (each account/destination once), modal; rows are
     ' (selected, order, type, account, destination).
     <Fact>
-    Public Sub J30_Localizza()
+    Public Sub Localizza()
         Using frm As FRMDKKONS_F = Nuova()
             Ordine("R", 3, 1001, "A1") : Ordine("R", 4, 1001, "A1", nDest:=7)
             frm.ContoCaricaGriglia("an_conto > 0", False)
@@ -334,10 +334,10 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J31: "Seleziona" of the articles with the panel's options: warehouses ignored (one row an article), all warehouses,
+    ' "Seleziona" of the articles with the panel's options: warehouses ignored (one row an article), all warehouses,
     ' only some (list checked), stock test; the history keeps the options in front of the zoom's filter.
     <Fact>
-    Public Sub J31_SelezioneArticoli()
+    Public Sub SelezioneArticoli()
         Using frm As FRMDKKONS_F = Nuova()
             Const Z As String = "artico.ar_codart IN ('A1', 'A2')"
             NTSZOOM.strTestAnswer = Z
@@ -359,10 +359,10 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J32: "Ricarica griglia" of the articles runs the current query again with the options now set, as a new query;
+    ' "Ricarica griglia" of the articles runs the current query again with the options now set, as a new query;
     ' before any search it refuses.
     <Fact>
-    Public Sub J32_AggiornaArticoli()
+    Public Sub AggiornaArticoli()
         Using frm As FRMDKKONS_F = Nuova()
             frm.cmdArticoAggiorna_Click(Nothing, EventArgs.Empty)
             Assert.Equal("Ancora non è stata fatta nessuna ricerca di articoli. Operazione annullata", UltimoMessaggio())
@@ -378,9 +378,9 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J33, J34: the article master opened on the focused article (APRI;code) by kind of article; a new article.
+    ' The article master opened on the focused article (APRI;code) by kind of article; a new article.
     <Fact>
-    Public Sub J33_J34_AnagraficaArticoli()
+    Public Sub AnagraficaArticoli()
         Using frm As FRMDKKONS_F = Nuova()
             frm.tlbArtiApriArtico.PerformClick()
             Assert.Equal("Posizionarsi prima su una riga della griglia articoli", UltimoMessaggio())
@@ -398,10 +398,10 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J35, J37, J39, J40: the focused article's open orders (O H) and commitments (R # Y X), recent loads and sales
+    ' The focused article's open orders (O H) and commitments (R # Y X), recent loads and sales
     ' (GGMagazRecenti days), price lists and discounts in force.
     <Fact>
-    Public Sub J35_J40_ListeArticolo()
+    Public Sub ListeArticolo()
         Using frm As FRMDKKONS_F = Nuova()
             Ordine("H", 3, 0, "A1") : Ordine("Y", 4, 0, "A1") : Ordine("O", 5, 1002, "A1", 0, "S")
             Documento("T", 3, 0, "A1") : Documento("B", 4, 1001, "A1", -100) : Documento("U", 5, 0, "A1", -5)
@@ -424,10 +424,10 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J85 (no toggle in this console: rows ticked in the data): dragging articles checks quantity, supplier,
+    ' No toggle in this console (rows ticked in the data): dragging articles checks quantity, supplier,
     ' warehouse, then starts the drag of the rows for the order program.
     <Fact>
-    Public Sub J85_TrascinaArticoli()
+    Public Sub TrascinaArticoli()
         Using frm As FRMDKKONS_F = Nuova()
             frm.ArtiCaricaGriglia("ar_codart = 'A1'", False)
             Dim dr As DataRow = frm.dsArti.Tables("ARTICO").Rows(0)
@@ -445,9 +445,9 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J45: "Seleziona" of the orders: FRMDKSEOR's default (open rows) fills the grid; cancelled: grid unchanged.
+    ' "Seleziona" of the orders: FRMDKSEOR's default (open rows) fills the grid; cancelled: grid unchanged.
     <Fact>
-    Public Sub J45_SelezioneOrdini()
+    Public Sub SelezioneOrdini()
         Using frm As FRMDKKONS_F = Nuova()
             Ordine("R", 3, 1001, "A1", 0, "S")
             Seleziona(Sub() frm.cmdOrdSelez_Click(Nothing, EventArgs.Empty))
@@ -457,10 +457,10 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J46, J52, J53: the focused order opened (APRI;type, Y as H;year;series;number;), a new order, its document flow
+    ' The focused order opened (APRI;type, Y as H;year;series;number;), a new order, its document flow
     ' (not for H), the warehouse rows that fulfilled it.
     <Fact>
-    Public Sub J46_J52_J53_Ordine()
+    Public Sub AzioniOrdine()
         Using frm As FRMDKKONS_F = Nuova()
             Ordine("Y", 123, 0, "A1")
             Ins("movmag", "mm_tipork, mm_anno, mm_serie, mm_numdoc, mm_riga, mm_ortipo, mm_oranno, mm_orserie, mm_ornum, mm_orriga", "B", A, "A", 1, 2, "R", A, "A", 1, 1)
@@ -481,10 +481,10 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J86: the drag toggle unlocks only the tick column of the orders grid; dragging ticked rows checks their type and
+    ' The drag toggle unlocks only the tick column of the orders grid; dragging ticked rows checks their type and
     ' account, then drags them, and refuses a fulfilled row; off again, the ticks are cleared and the grid locked.
     <Fact>
-    Public Sub J86_TrascinaOrdini()
+    Public Sub TrascinaOrdini()
         Using frm As FRMDKKONS_F = Nuova()
             Ordine("R", 3, 1002, "A1") : Ordine("Q", 4, 1001, "A1")
             frm.OrdCaricaGriglia("td_tipork|='R'|='Q'", False)
@@ -513,9 +513,9 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J54: "Seleziona" of the warehouse: FRMDKSEDO's default (this year's documents) fills the grid.
+    ' "Seleziona" of the warehouse: FRMDKSEDO's default (this year's documents) fills the grid.
     <Fact>
-    Public Sub J54_SelezioneDocumenti()
+    Public Sub SelezioneDocumenti()
         Using frm As FRMDKKONS_F = Nuova()
             Documento("B", 3, 1001, "A1", -400)
             Seleziona(Sub() frm.cmdMagSelez_Click(Nothing, EventArgs.Empty))
@@ -523,10 +523,10 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J55, J56, J61: the focused document opened (APRI;type, T as U;year;series;number;), a new document, a deferred
+    ' The focused document opened (APRI;type, T as U;year;series;number;), a new document, a deferred
     ' invoice, its document flow; no row: message.
     <Fact>
-    Public Sub J55_J56_J61_Documento()
+    Public Sub AzioniDocumento()
         Using frm As FRMDKKONS_F = Nuova()
             frm.tlbMagApriDoc.PerformClick()
             Assert.Equal("Posizionarsi prima su una riga della griglia magazzino", UltimoMessaggio())
@@ -543,10 +543,10 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J60: with "Abilita modifica righe documento" price and discounts of a row can be edited and are saved; a price in a
+    ' With "Abilita modifica righe documento" price and discounts of a row can be edited and are saved; a price in a
     ' VAT-inclusive document is refused and restored; production unloads refuse; off, the grid is locked.
     <Fact>
-    Public Sub J60_ModificaRighe()
+    Public Sub ModificaRighe()
         Using frm As FRMDKKONS_F = Nuova()
             Documento("B", 3, 1001, "A1") : Documento("U", 4, 0, "A1")
             Db("UPDATE testmag SET tm_scorpo = 'S' WHERE codditt = @p0 AND tm_numdoc = 3", DITTA)
@@ -567,10 +567,10 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J65, J66: "Seleziona" of the deadlines (FRMDKSESC's default: unsettled); the RB box reloads the current query
+    ' "Seleziona" of the deadlines (FRMDKSESC's default: unsettled); the RB box reloads the current query
     ' adding the bank receipts issued and not yet due, with the warning the dialog's filter text gives.
     <Fact>
-    Public Sub J65_J66_Scadenze()
+    Public Sub Scadenze()
         Using frm As FRMDKKONS_F = Nuova()
             Scadenza(1001, 3, 1, "S") : Scadenza(1001, 4, 20, "S", 2)
             Seleziona(Sub() frm.cmdScadSelez_Click(Nothing, EventArgs.Empty))
@@ -584,10 +584,10 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J67, J68: the journal entry of the focused deadline and of its payment (refused when there is none), a new entry,
+    ' The journal entry of the focused deadline and of its payment (refused when there is none), a new entry,
     ' the deadline's document flow.
     <Fact>
-    Public Sub J67_J68_PrimaNotaFlusso()
+    Public Sub PrimaNotaFlusso()
         Using frm As FRMDKKONS_F = Nuova()
             Db("UPDATE scaden SET sc_numreg = 42, sc_datreg = @p1 WHERE codditt = @p0 AND sc_numpar = 1", DITTA, New Date(2024, 3, 5))
             frm.ScadCaricaGriglia("sc_flsaldato='N'", False, False)
@@ -606,9 +606,9 @@ Public Class ConsoleFTests
         End Using
     End Sub
 
-    ' J72, J73: "Seleziona" of price lists and of discounts (FRMDKSELI's defaults: in force today).
+    ' "Seleziona" of price lists and of discounts (FRMDKSELI's defaults: in force today).
     <Fact>
-    Public Sub J72_J73_ListiniSconti()
+    Public Sub ListiniSconti()
         Using frm As FRMDKKONS_F = Nuova()
             Listino(1001, "A2", -9, -1) : Sconto(1002, "A1", 1, 9)
             Seleziona(Sub() frm.cmdListSelez_Click(Nothing, EventArgs.Empty))

@@ -4,10 +4,10 @@ Imports System.Drawing
 ' Jobs of the console FRMDKKONS (shared/gaps/jobs.md), through the form as the start makes it.
 Public Class ConsoleTests
 
-    ' J1: the console opens from the start with its entity, on an empty company and on one with rows: every tab of
+    ' The console opens from the start with its entity, on an empty company and on one with rows: every tab of
     ' both strips is visited (default loads) without a message; with rows the default lists are filled.
     <Fact>
-    Public Sub J1_Apertura()
+    Public Sub Apertura()
         For Each bRighe As Boolean In {False, True}
             Pulisci()
             If bRighe Then
@@ -32,9 +32,9 @@ Public Class ConsoleTests
         Next
     End Sub
 
-    ' J2: SITUAZ:<account> on the command line opens the console on the account's global situation.
+    ' SITUAZ:<account> on the command line opens the console on the account's global situation.
     <Fact>
-    Public Sub J2_SituazioneGlobale()
+    Public Sub SituazioneGlobale()
         Pulisci()
         Conto(1001) : Conto(1002)
         Ordine("R", 1, 1, 1001) : Ordine("R", 2, 1, 1002)
@@ -50,9 +50,9 @@ Public Class ConsoleTests
         End Using
     End Sub
 
-    ' J2 branches: another parameter is ignored; an account that is not there leaves no row for the situation.
+    ' Branches of the job above: another parameter is ignored; an account that is not there leaves no row for the situation.
     <Fact>
-    Public Sub J2_ParametriNonValidi()
+    Public Sub ParametriNonValidi()
         Pulisci()
         Conto(1001)
         Using frm As FRMDKKONS = Console("ALTRO:1001")
@@ -65,10 +65,10 @@ Public Class ConsoleTests
         End Using
     End Sub
 
-    ' J3: the panels go to the tabs the settings name; an unknown value leaves the panel where it is; a tab left
-    ' without its panel is told when shown (J4).
+    ' The panels go to the tabs the settings name; an unknown value leaves the panel where it is; a tab left
+    ' without its panel is told when shown.
     <Fact>
-    Public Sub J3_PannelliDaImpostazioni()
+    Public Sub PannelliDaImpostazioni()
         Pulisci()
         Using frm As FRMDKKONS = Console(strImpostazioni:={POS & "pnConto=7", POS & "pnScadenze=1", POS & "pnArticoli=Z", POS & "pnMagaz=C"})
             Assert.Same(frm.pnDati7, frm.pnConto.Parent)
@@ -85,9 +85,9 @@ Public Class ConsoleTests
         End Using
     End Sub
 
-    ' J4: the first visit of a tab loads its default list (open orders delivered by today + nDays); later visits don't.
+    ' The first visit of a tab loads its default list (open orders delivered by today + nDays); later visits don't.
     <Fact>
-    Public Sub J4_CambioScheda()
+    Public Sub CambioScheda()
         Pulisci()
         Conto(1001)
         Ordine("R", 1, 1, 1001)
@@ -109,9 +109,9 @@ Public Class ConsoleTests
         End Using
     End Sub
 
-    ' J5: resizing the console gives each of the 4 dashboard and 4 chart panels a quarter of its parent.
+    ' Resizing the console gives each of the 4 dashboard and 4 chart panels a quarter of its parent.
     <Fact>
-    Public Sub J5_Ridimensiona()
+    Public Sub Ridimensiona()
         Pulisci()
         Using frm As FRMDKKONS = Console()
             frm.Size = New Size(frm.Width + 200, frm.Height + 120)
@@ -126,9 +126,9 @@ Public Class ConsoleTests
         End Using
     End Sub
 
-    ' J6: "Refresh griglia" reloads the current query of the grid that has the focus, history unchanged.
+    ' "Refresh griglia" reloads the current query of the grid that has the focus, history unchanged.
     <Fact>
-    Public Sub J6_RicaricaGriglia()
+    Public Sub RicaricaGriglia()
         Pulisci()
         Conto(1001)
         Using frm As FRMDKKONS = Console()
@@ -143,9 +143,9 @@ Public Class ConsoleTests
         End Using
     End Sub
 
-    ' J6 branches: an empty history reloads nothing; without a grid's strip focused the console asks for one.
+    ' Branches of the job above: an empty history reloads nothing; without a grid's strip focused the console asks for one.
     <Fact>
-    Public Sub J6_NessunaGrigliaOStoria()
+    Public Sub NessunaGrigliaOStoria()
         Pulisci()
         Conto(1001)
         Using frm As FRMDKKONS = Console()
@@ -161,9 +161,9 @@ Public Class ConsoleTests
         End Using
     End Sub
 
-    ' J7: Prec/Succ step through the grid's earlier queries without changing the history.
+    ' Prec/Succ step through the grid's earlier queries without changing the history.
     <Fact>
-    Public Sub J7_PrecSucc()
+    Public Sub PrecSucc()
         Pulisci()
         Conto(1001) : Conto(1002)
         Using frm As FRMDKKONS = Console()
@@ -184,10 +184,10 @@ Public Class ConsoleTests
         End Using
     End Sub
 
-    ' J7 branches: an empty history (buttons off), a query without rows is not kept, the ends of the history hold,
+    ' Branches of the job above: an empty history (buttons off), a query without rows is not kept, the ends of the history hold,
     ' a new query after stepping back drops the later ones, at most 20 queries are kept.
     <Fact>
-    Public Sub J7_LimitiStoria()
+    Public Sub LimitiStoria()
         Pulisci()
         For n As Integer = 1 To 22
             Conto(n)
@@ -217,9 +217,9 @@ Public Class ConsoleTests
         End Using
     End Sub
 
-    ' J8: "Filtro corr." shows the current query, one condition a line; for articles the options are decoded.
+    ' "Filtro corr." shows the current query, one condition a line; for articles the options are decoded.
     <Fact>
-    Public Sub J8_FiltroCorrente()
+    Public Sub FiltroCorrente()
         Pulisci()
         Conto(1001)
         Articolo("ART1", 2001)
@@ -234,9 +234,9 @@ Public Class ConsoleTests
         End Using
     End Sub
 
-    ' J9: F5 opens the selection of the grid that has the focus (here the accounts' zoom); elsewhere it is swallowed.
+    ' F5 opens the selection of the grid that has the focus (here the accounts' zoom); elsewhere it is swallowed.
     <Fact>
-    Public Sub J9_F5()
+    Public Sub F5()
         Pulisci()
         Conto(1001)
         Using frm As FRMDKKONS = Console()
@@ -255,9 +255,9 @@ Public Class ConsoleTests
         End Using
     End Sub
 
-    ' J10: "Apri progr. in modalità 'non modale'" opens the other programs non-modal; saved at close, read at start.
+    ' "Apri progr. in modalità 'non modale'" opens the other programs non-modal; saved at close, read at start.
     <Fact>
-    Public Sub J10_NonModale()
+    Public Sub NonModale()
         Pulisci()
         Dim strFile As String
         Using frm As FRMDKKONS = Console()
@@ -275,9 +275,9 @@ Public Class ConsoleTests
         End Using
     End Sub
 
-    ' J11: "Guida" sends F1 (no help system here: nothing fails); "Esci" closes the console and saves its setting.
+    ' "Guida" sends F1 (no help system here: nothing fails); "Esci" closes the console and saves its setting.
     <Fact>
-    Public Sub J11_GuidaEsci()
+    Public Sub GuidaEsci()
         Pulisci()
         Dim frm As FRMDKKONS = Console()
         frm.tlbGuida.PerformClick()
@@ -289,9 +289,9 @@ Public Class ConsoleTests
         Assert.Empty(CLE__APP.Messaggi)
     End Sub
 
-    ' J85: with "Crea ordine con drag/drop" on, the ticked articles (quantity, supplier, warehouse) are dragged.
+    ' With "Crea ordine con drag/drop" on, the ticked articles (quantity, supplier, warehouse) are dragged.
     <Fact>
-    Public Sub J85_OrdineDaArticoli()
+    Public Sub OrdineDaArticoli()
         Pulisci()
         Articolo("ART1", 2001) : Articolo("ART2", 2001) : Articolo("ART3", 2001)
         Using frm As FRMDKKONS = ArticoliTrascinabili()
@@ -310,9 +310,9 @@ Public Class ConsoleTests
         End Using
     End Sub
 
-    ' J85 branches: toggle off or no ticked row drag nothing; quantity 0, warehouse 0, another supplier stop it.
+    ' Branches of the job above: toggle off or no ticked row drag nothing; quantity 0, warehouse 0, another supplier stop it.
     <Fact>
-    Public Sub J85_Controlli()
+    Public Sub OrdineDaArticoli_Controlli()
         Pulisci()
         Articolo("ART1", 2001) : Articolo("ART2", 2002)
         Using frm As FRMDKKONS = ArticoliTrascinabili()
@@ -335,9 +335,9 @@ Public Class ConsoleTests
         End Using
     End Sub
 
-    ' J86: with "Abilita evasione con drag/drop" on, the ticked order rows are dragged with their residual quantity.
+    ' With "Abilita evasione con drag/drop" on, the ticked order rows are dragged with their residual quantity.
     <Fact>
-    Public Sub J86_EvasioneDaOrdini()
+    Public Sub EvasioneDaOrdini()
         Pulisci()
         Conto(1001)
         Ordine("R", 1, 1, 1001) : Ordine("R", 1, 2, 1001) : Ordine("R", 2, 1, 1001)
@@ -352,10 +352,10 @@ Public Class ConsoleTests
         End Using
     End Sub
 
-    ' J86 branches: toggle off drags nothing; a first row of a type that can't be fulfilled, rows of other accounts
+    ' Branches of the job above: toggle off drags nothing; a first row of a type that can't be fulfilled, rows of other accounts
     ' or agents, a fulfilled row stop the drag.
     <Fact>
-    Public Sub J86_Controlli()
+    Public Sub EvasioneDaOrdini_Controlli()
         Pulisci()
         Conto(1001) : Conto(1002)
         Ordine("#", 1, 1, 1001) : Ordine("R", 2, 1, 1001) : Ordine("R", 3, 1, 1002) : Ordine("R", 4, 1, 1001, 7)

@@ -1,4 +1,4 @@
-' Jobs J12-J40 of the console FRMDKKONS (shared/gaps/jobs.md §2 accounts, §3 articles), through the console made by
+' The accounts and articles jobs of the console FRMDKKONS, through the console made by
 ' the start: its handlers invoked, the grids' rows and the programs asked of the menu read back.
 Public Class ContoArtiTests
 
@@ -72,9 +72,9 @@ Public Class ContoArtiTests
         Return frm
     End Function
 
-    ' J12: the zoom's choice fills the account grid (wrong VAT number flagged and coloured) and starts its history.
+    ' The zoom's choice fills the account grid (wrong VAT number flagged and coloured) and starts its history.
     <Fact>
-    Public Sub J12_SelezioneConti()
+    Public Sub SelezioneConti()
         Using frm As FRMDKKONS = ConConti()
             Assert.Equal("1001,1002,2001", Righe(frm.grvConto, "an_conto"))
             Assert.Equal("S,N,N", Righe(frm.grvConto, "xx_errorecfpi"))
@@ -84,10 +84,10 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J12 with a shorter list: the third row focused, a new choice of one account replaces the rows and is recorded;
+    ' The same with a shorter list: the third row focused, a new choice of one account replaces the rows and is recorded;
     ' "Precedente" gives the three back.
     <Fact>
-    Public Sub J12_ListaPiuCorta()
+    Public Sub ListaPiuCorta()
         Using frm As FRMDKKONS = ConConti()
             frm.grvConto.FocusedRowHandle = 2
             NTSZOOM.strTestAnswer = "anagra.an_conto IN (1001)"
@@ -98,9 +98,9 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J13: the customer/supplier master opens on the loaded accounts of the focused row's type.
+    ' The customer/supplier master opens on the loaded accounts of the focused row's type.
     <Fact>
-    Public Sub J13_ApriAnagrafica()
+    Public Sub ApriAnagrafica()
         Using frm As FRMDKKONS = ConConti()
             frm.tlbContoApriAnagra_ItemClick(Nothing, Nothing)
             Dim r As NTSRichiestaProgramma = Ultima(frm)
@@ -111,9 +111,9 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J14: the customer/supplier master opens empty.
+    ' The customer/supplier master opens empty.
     <Fact>
-    Public Sub J14_NuovaAnagrafica()
+    Public Sub NuovaAnagrafica()
         Using frm As FRMDKKONS = Console()
             frm.tlbContoNuovaAnagra_ItemClick(Nothing, Nothing)
             Dim r As NTSRichiestaProgramma = Ultima(frm)
@@ -122,9 +122,9 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J15: the summary program gets the company's accounting year (TABANAZ) and the account.
+    ' The summary program gets the company's accounting year (TABANAZ) and the account.
     <Fact>
-    Public Sub J15_SintesiStatistiche()
+    Public Sub SintesiStatistiche()
         Using frm As FRMDKKONS = ConConti()
             Db("INSERT INTO tabanaz (codditt, tb_escomp) VALUES (@p0, 2024)", DITTA)
             frm.tlbContoDcst_ItemClick(Nothing, Nothing)
@@ -137,10 +137,10 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J16: the global situation fills the account's offers, sales, proposals, deadlines, price lists, discounts and
+    ' The global situation fills the account's offers, sales, proposals, deadlines, price lists, discounts and
     ' open orders (not the recent orders), orders last.
     <Fact>
-    Public Sub J16_SituazioneGlobale()
+    Public Sub SituazioneGlobale()
         Using frm As FRMDKKONS = ConConti()
             frm.tlbContoGlobale_ItemClick(Nothing, Nothing)
             Assert.Equal("6", Righe(frm.grvOff, "otd_numord"))
@@ -154,9 +154,9 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J17: the organisation zoom lists the people of the focused account.
+    ' The organisation zoom lists the people of the focused account.
     <Fact>
-    Public Sub J17_Organizzazione()
+    Public Sub Organizzazione()
         Using frm As FRMDKKONS = ConConti()
             Db("INSERT INTO organig (codditt, og_conto, og_progr, og_descr) VALUES (@p0, 1001, 1, 'Anna'), (@p0, 1001, 2, 'Bruno')," &
                " (@p0, 1002, 1, 'Carla')", DITTA)
@@ -164,9 +164,9 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J18: the destinations zoom lists the alternative destinations of the focused account.
+    ' The destinations zoom lists the alternative destinations of the focused account.
     <Fact>
-    Public Sub J18_Destinazioni()
+    Public Sub Destinazioni()
         Using frm As FRMDKKONS = ConConti()
             Db("INSERT INTO destdiv (codditt, de_conto, de_coddest, de_descr) VALUES (@p0, 1001, 1, 'Magazzino Nord')," &
                " (@p0, 1002, 1, 'Altro')", DITTA)
@@ -174,9 +174,9 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J19: the account's open orders/commitments, old ones too, not the fulfilled ones nor other accounts'.
+    ' The account's open orders/commitments, old ones too, not the fulfilled ones nor other accounts'.
     <Fact>
-    Public Sub J19_OrdiniDaEvadere()
+    Public Sub OrdiniDaEvadere()
         Using frm As FRMDKKONS = ConConti()
             frm.tlbContoOrdDaEva_ItemClick(Nothing, Nothing)
             Assert.Equal("1,2", Righe(frm.grvOrd, "mo_numord"))
@@ -184,36 +184,36 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J20: the account's picking notes still to fulfil.
+    ' The account's picking notes still to fulfil.
     <Fact>
-    Public Sub J20_NoteDaEvadere()
+    Public Sub NoteDaEvadere()
         Using frm As FRMDKKONS = ConConti()
             frm.tlbContoNoteDaEva_ItemClick(Nothing, Nothing)
             Assert.Equal("W1", Righe(frm.grvMag, "tm_tipork") & Righe(frm.grvMag, "tm_numdoc"))
         End Using
     End Sub
 
-    ' J21: the account's recent orders, fulfilled or not, not the old ones.
+    ' The account's recent orders, fulfilled or not, not the old ones.
     <Fact>
-    Public Sub J21_OrdiniRecenti()
+    Public Sub OrdiniRecenti()
         Using frm As FRMDKKONS = ConConti()
             frm.tlbContoOrdRecent_ItemClick(Nothing, Nothing)
             Assert.Equal("1,3", Righe(frm.grvOrd, "mo_numord"))
         End Using
     End Sub
 
-    ' J22: the account's recent warehouse documents, no picking notes, not the old ones.
+    ' The account's recent warehouse documents, no picking notes, not the old ones.
     <Fact>
-    Public Sub J22_VenditeAcquistiRecenti()
+    Public Sub VenditeAcquistiRecenti()
         Using frm As FRMDKKONS = ConConti()
             frm.tlbContoVendAcqRecent_ItemClick(Nothing, Nothing)
             Assert.Equal("3", Righe(frm.grvMag, "tm_numdoc"))
         End Using
     End Sub
 
-    ' J23: the recent offers of the account's lead.
+    ' The recent offers of the account's lead.
     <Fact>
-    Public Sub J23_OfferteRecenti()
+    Public Sub OfferteRecenti()
         Using frm As FRMDKKONS = ConConti()
             frm.tlbContoOffRecent_ItemClick(Nothing, Nothing)
             Assert.Equal("6", Righe(frm.grvOff, "otd_numord"))
@@ -221,9 +221,9 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J24: the account's order proposals that are not in state T.
+    ' The account's order proposals that are not in state T.
     <Fact>
-    Public Sub J24_Proposte()
+    Public Sub Proposte()
         Using frm As FRMDKKONS = ConConti()
             frm.grvConto.FocusedRowHandle = 2
             frm.tlbContoProposte_ItemClick(Nothing, Nothing)
@@ -231,18 +231,18 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J25: the account's open deadlines.
+    ' The account's open deadlines.
     <Fact>
-    Public Sub J25_Scadenze()
+    Public Sub Scadenze()
         Using frm As FRMDKKONS = ConConti()
             frm.tlbContoScadenze_ItemClick(Nothing, Nothing)
             Assert.Equal("1", Righe(frm.grvScad, "sc_numpar"))
         End Using
     End Sub
 
-    ' J26: the account's price lists in force today.
+    ' The account's price lists in force today.
     <Fact>
-    Public Sub J26_Listini()
+    Public Sub Listini()
         Using frm As FRMDKKONS = ConConti()
             frm.grvConto.FocusedRowHandle = 1
             frm.tlbContoListini_ItemClick(Nothing, Nothing)
@@ -250,18 +250,18 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J27: the account's discounts in force today.
+    ' The account's discounts in force today.
     <Fact>
-    Public Sub J27_Sconti()
+    Public Sub Sconti()
         Using frm As FRMDKKONS = ConConti()
             frm.tlbContoSconti_ItemClick(Nothing, Nothing)
             Assert.Equal("1", Righe(frm.grvSco, "so_codtpro"))
         End Using
     End Sub
 
-    ' J28: without the contracts licence bit the item is hidden; behind that check it opens the contracts program.
+    ' Without the contracts licence bit the item is hidden; behind that check it opens the contracts program.
     <Fact>
-    Public Sub J28_Contratti()
+    Public Sub Contratti()
         Using frm As FRMDKKONS = ConConti()
             Assert.False(frm.tlbContoVisContratti.Visible)
             frm.tlbContoVisContratti_ItemClick(Nothing, Nothing)
@@ -272,9 +272,9 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J29: the VoIP program is asked to call the account.
+    ' The VoIP program is asked to call the account.
     <Fact>
-    Public Sub J29_Chiama()
+    Public Sub Chiama()
         Using frm As FRMDKKONS = ConConti()
             frm.tlbSkype_ItemClick(Nothing, Nothing)
             Dim r As NTSRichiestaProgramma = Ultima(frm)
@@ -284,9 +284,9 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J30: the map program gets every loaded account, numbered in the grid's order.
+    ' The map program gets every loaded account, numbered in the grid's order.
     <Fact>
-    Public Sub J30_LocalizzaConti()
+    Public Sub LocalizzaConti()
         Using frm As FRMDKKONS = ConConti()
             frm.tlbContoLocalizza_ItemClick(Nothing, Nothing)
             Dim r As NTSRichiestaProgramma = Ultima(frm)
@@ -296,10 +296,10 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J31: the article zoom's choice, only warehouse 2 (trailing comma dropped), no stock test: one row per article and
-    ' warehouse with its stock; the options are kept in the history entry (after the tab's first-visit load, J4).
+    ' The article zoom's choice, only warehouse 2 (trailing comma dropped), no stock test: one row per article and
+    ' warehouse with its stock; the options are kept in the history entry (after the tab's first-visit load).
     <Fact>
-    Public Sub J31_SelezioneArticoli()
+    Public Sub SelezioneArticoli()
         Using frm As FRMDKKONS = Apri()
             frm.opMagazSolo.Checked = True
             frm.edMagazSolo.Text = "2,"
@@ -314,9 +314,9 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J32: the last search again with the options now on screen (each warehouse) as a new history entry.
+    ' The last search again with the options now on screen (each warehouse) as a new history entry.
     <Fact>
-    Public Sub J32_RicaricaArticoli()
+    Public Sub RicaricaArticoli()
         Using frm As FRMDKKONS = ConArticoli()
             frm.opMagazTutti.Checked = True
             frm.cmdArticoAggiorna_Click(frm.cmdArticoAggiorna, EventArgs.Empty)
@@ -326,10 +326,10 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J33: the master of the focused article by its kind: plain -> BSMGARTI on all loaded codes; variants -> BSMGARTV;
+    ' The master of the focused article by its kind: plain -> BSMGARTI on all loaded codes; variants -> BSMGARTV;
     ' variants with sizes -> BSTCARTV, both with APRI;<code>.
     <Fact>
-    Public Sub J33_ApriArticolo()
+    Public Sub ApriArticolo()
         Using frm As FRMDKKONS = ConArticoli()
             frm.tlbArtiApriArtico_ItemClick(Nothing, Nothing)
             Dim r As NTSRichiestaProgramma = Ultima(frm)
@@ -345,10 +345,10 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J33 on the articles sorted by description: the focused row of the view is the article opened, and the sorted
-    ' column is the master's order; the data source keeps its order (J13 the same for the accounts).
+    ' The same on the articles sorted by description: the focused row of the view is the article opened, and the sorted
+    ' column is the master's order; the data source keeps its order (the same for the accounts).
     <Fact>
-    Public Sub J33_ArticoliOrdinati()
+    Public Sub ArticoliOrdinati()
         Using frm As FRMDKKONS = ConArticoli()
             Ordina(frm.grvArti, "ar_descr")
             Assert.Equal("A2,A3,A1|A1", Righe(frm.grvArti, "ar_codart") & "|" & frm.grvArti.NTSGetCurrentDataRow()("ar_codart").ToString)
@@ -367,9 +367,9 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J34: the article master opens empty.
+    ' The article master opens empty.
     <Fact>
-    Public Sub J34_NuovoArticolo()
+    Public Sub NuovoArticolo()
         Using frm As FRMDKKONS = Console()
             frm.tlbArtiNuovoArtico_ItemClick(Nothing, Nothing)
             Dim r As NTSRichiestaProgramma = Ultima(frm)
@@ -378,9 +378,9 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J35: the article's open supplier/production orders, then its open commitments.
+    ' The article's open supplier/production orders, then its open commitments.
     <Fact>
-    Public Sub J35_OrdiniImpegniArticolo()
+    Public Sub OrdiniImpegniArticolo()
         Using frm As FRMDKKONS = ConArticoli()
             frm.tlbArtiVisOrdDaEva_ItemClick(Nothing, Nothing)
             Assert.Equal("O4", Righe(frm.grvOrd, "mo_tipork") & Righe(frm.grvOrd, "mo_numord"))
@@ -389,18 +389,18 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J36: the article's picking notes still to fulfil.
+    ' The article's picking notes still to fulfil.
     <Fact>
-    Public Sub J36_NoteArticolo()
+    Public Sub NoteArticolo()
         Using frm As FRMDKKONS = ConArticoli()
             frm.tlbArtiNoteDaEva_ItemClick(Nothing, Nothing)
             Assert.Equal("W1", Righe(frm.grvMag, "tm_tipork") & Righe(frm.grvMag, "tm_numdoc"))
         End Using
     End Sub
 
-    ' J37: the article's recent purchases/loads, then its recent sales/unloads.
+    ' The article's recent purchases/loads, then its recent sales/unloads.
     <Fact>
-    Public Sub J37_AcquistiVenditeArticolo()
+    Public Sub AcquistiVenditeArticolo()
         Using frm As FRMDKKONS = ConArticoli()
             frm.tlbArtAcqRecent_ItemClick(Nothing, Nothing)
             Assert.Equal("L5", Righe(frm.grvMag, "tm_tipork") & Righe(frm.grvMag, "tm_numdoc"))
@@ -409,27 +409,27 @@ Public Class ContoArtiTests
         End Using
     End Sub
 
-    ' J38: the article's order proposals that are not in state T.
+    ' The article's order proposals that are not in state T.
     <Fact>
-    Public Sub J38_ProposteArticolo()
+    Public Sub ProposteArticolo()
         Using frm As FRMDKKONS = ConArticoli()
             frm.tlbArtProposte_ItemClick(Nothing, Nothing)
             Assert.Equal("1", Righe(frm.grvProp, "ol_progr"))
         End Using
     End Sub
 
-    ' J39: the article's price lists in force today, of every account.
+    ' The article's price lists in force today, of every account.
     <Fact>
-    Public Sub J39_ListiniArticolo()
+    Public Sub ListiniArticolo()
         Using frm As FRMDKKONS = ConArticoli()
             frm.tlbArtListini_ItemClick(Nothing, Nothing)
             Assert.Equal("1,3", Righe(frm.grvList, "lc_listino"))
         End Using
     End Sub
 
-    ' J40: the article's discounts in force today, of every account.
+    ' The article's discounts in force today, of every account.
     <Fact>
-    Public Sub J40_ScontiArticolo()
+    Public Sub ScontiArticolo()
         Using frm As FRMDKKONS = ConArticoli()
             frm.tlbArtSconti_ItemClick(Nothing, Nothing)
             Assert.Equal("1,3", Righe(frm.grvSco, "so_codtpro"))
@@ -477,7 +477,7 @@ Public Class ContoArtiTests
     End Sub
 
     ' The warehouse list of "Solo": empty, or not made of codes and commas, is refused and nothing is loaded (the
-    ' tab's first-visit load, J4, is refused too); the re-run with no search yet is refused.
+    ' tab's first-visit load is refused too); the re-run with no search yet is refused.
     <Fact>
     Public Sub ArticoliRifiuti()
         Using frm As FRMDKKONS = Apri()

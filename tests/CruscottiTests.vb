@@ -2,7 +2,7 @@ Imports DevExpress.XtraTab
 Imports System.Drawing
 Imports System.Windows.Forms
 
-' Jobs J74-J84 of FRMDKKONS (shared/gaps/jobs.md §11-16): dashboards, agenda, mail, charts, dashboard printing and
+' The jobs of FRMDKKONS on dashboards, agenda, mail, charts, dashboard printing and
 ' the timer. They are licensed (module flags, answered 0 by the menu stand-in): each test begins behind that check,
 ' setting the entity's bModSupDWE after Load as Load does with the flag, or building the tab's control as the
 ' licensed InitControls does.
@@ -58,10 +58,10 @@ Public Class CruscottiTests
         Application.DoEvents()
     End Sub
 
-    ' J74: the first visit of the dashboards tab shows the gauge set in the settings (caption, layout font size);
+    ' The first visit of the dashboards tab shows the gauge set in the settings (caption, layout font size);
     ' "Aggiorna cruscotti" reads the definitions again.
     <Fact>
-    Public Sub J74_MostraEAggiornaCruscotti()
+    Public Sub MostraEAggiornaCruscotti()
         Using frm As FRMDKKONS = Licenziata()
             Cruscotto(frm, "SxUp", "1", "1")
             Visita(frm.pnCruscotti)
@@ -77,7 +77,7 @@ Public Class CruscottiTests
         End Using
     End Sub
 
-    ' Branches of J74: a gauge without settings, one on a field that is no value, one on a missing statistic; the
+    ' Branches of the job above: a gauge without settings, one on a field that is no value, one on a missing statistic; the
     ' two errors ask for the data-warehouse analysis (APRI;statistic;field), which gives no value back.
     <Fact>
     Public Sub Cruscotti_NonImpostatoEErroreDiConfigurazione()
@@ -96,9 +96,9 @@ Public Class CruscottiTests
         End Using
     End Sub
 
-    ' J75: the entity's remote event FOCUSCRUS:|<gauge> makes that gauge the current one.
+    ' The entity's remote event FOCUSCRUS:|<gauge> makes that gauge the current one.
     <Fact>
-    Public Sub J75_CruscottoCorrente()
+    Public Sub CruscottoCorrente()
         Using frm As FRMDKKONS = Licenziata()
             Assert.True(frm.oCleKons.bceCrusSxUp)
             Dim e As New NTSEventArgs("FOCUSCRUS:|ceCrusDxDw", "")
@@ -109,10 +109,10 @@ Public Class CruscottiTests
         End Using
     End Sub
 
-    ' J76: "Impostazione cruscotto" on the current gauge: the zoom ZOOMDWCRUS answers "1|1", saved in its settings,
+    ' "Impostazione cruscotto" on the current gauge: the zoom ZOOMDWCRUS answers "1|1", saved in its settings,
     ' and the gauge shows it; a cancelled zoom changes nothing.
     <Fact>
-    Public Sub J76_ImpostaCruscotto()
+    Public Sub ImpostaCruscotto()
         Using frm As FRMDKKONS = Licenziata()
             Dim e As New NTSEventArgs("FOCUSCRUS:|ceCrusDxUp", "")
             frm.oCleKons.ThrowRemoteEvent(e)
@@ -130,9 +130,9 @@ Public Class CruscottiTests
         End Using
     End Sub
 
-    ' J77: "Resetta cruscotto" saves 0|0 for the current gauge, which is then not set.
+    ' "Resetta cruscotto" saves 0|0 for the current gauge, which is then not set.
     <Fact>
-    Public Sub J77_ResettaCruscotto()
+    Public Sub ResettaCruscotto()
         Using frm As FRMDKKONS = Licenziata()
             Cruscotto(frm, "SxUp", "1", "1")
             Visita(frm.pnCruscotti)
@@ -165,9 +165,9 @@ Public Class CruscottiTests
         Return frm
     End Function
 
-    ' J78: the agenda asks for the appointments of the month shown and gets the operator's ones, described.
+    ' The agenda asks for the appointments of the month shown and gets the operator's ones, described.
     <Fact>
-    Public Sub J78_Agenda()
+    Public Sub AppuntamentiAgenda()
         Using frm As FRMDKKONS = Agenda()
             Dim dt As DataTable = frm.cePlan.PlaningTable
             Assert.NotNull(dt)
@@ -185,10 +185,10 @@ Public Class CruscottiTests
         End Using
     End Sub
 
-    ' J79: opening an appointment of the agenda asks for the activity (no call) or the call; "new" for an activity
+    ' Opening an appointment of the agenda asks for the activity (no call) or the call; "new" for an activity
     ' on the day given.
     <Fact>
-    Public Sub J79_AttivitaEChiamateDallAgenda()
+    Public Sub AttivitaEChiamateDallAgenda()
         Using frm As FRMDKKONS = Agenda()
             Dim dt As DataTable = frm.cePlan.PlaningTable
             frm.cePlan_NTSEditAppointmentFormShow(frm.cePlan, New NTSEventArgs("EDIT", CStr(dt.Rows(1)("KEY"))))
@@ -208,9 +208,9 @@ Public Class CruscottiTests
         End Using
     End Sub
 
-    ' J80: with the integrated mail on, InitControls starts the mail console and hides its own exit and help.
+    ' With the integrated mail on, InitControls starts the mail console and hides its own exit and help.
     <Fact>
-    Public Sub J80_ConsolePosta()
+    Public Sub ConsolePosta()
         Using frm As FRMDKKONS = Console()
             Assert.Null(frm.ceXxcmai)
             frm.bUsaMailIntegrata = True
@@ -226,9 +226,9 @@ Public Class CruscottiTests
         End Using
     End Sub
 
-    ' J81: the first visit of the charts tab draws the chart set in the settings, titled with its statistic.
+    ' The first visit of the charts tab draws the chart set in the settings, titled with its statistic.
     <Fact>
-    Public Sub J81_Grafici()
+    Public Sub Grafici()
         Using frm As FRMDKKONS = Licenziata()
             Grafico(frm)
             Dim strTitolo As String = frm.lbGrafTopDx.Text
@@ -250,9 +250,9 @@ Public Class CruscottiTests
         End Using
     End Sub
 
-    ' J82: "Stampa cruscotto" prints the current gauge through the report stand-in.
+    ' "Stampa cruscotto" prints the current gauge through the report stand-in.
     <Fact>
-    Public Sub J82_StampaCruscotto()
+    Public Sub StampaCruscotto()
         Using frm As FRMDKKONS = Licenziata()
             Cruscotto(frm, "SxUp", "1", "1")
             Visita(frm.pnCruscotti)
@@ -267,9 +267,9 @@ Public Class CruscottiTests
         End Using
     End Sub
 
-    ' J84: the timer tick refreshes dashboards and charts, whatever tab is shown.
+    ' The timer tick refreshes dashboards and charts, whatever tab is shown.
     <Fact>
-    Public Sub J84_AggiornamentoATempo()
+    Public Sub AggiornamentoATempo()
         Using frm As FRMDKKONS = Licenziata()
             Cruscotto(frm, "SxUp", "1", "1")
             Grafico(frm)

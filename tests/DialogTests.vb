@@ -29,9 +29,9 @@ Public Class DialogTests
         Return oPar.strParam
     End Function
 
-    ' J54 FRMDKSEDO -> MagCaricaGriglia
+    ' FRMDKSEDO -> MagCaricaGriglia
     <Fact>
-    Public Sub J54_Documenti()
+    Public Sub Documenti()
         Dim p As New CLE__CLDP
         Dim f As Object = Apri("FRMDKSEDO", p)
         f.cbTipodoc.SelectedValue = "W"
@@ -50,9 +50,9 @@ Public Class DialogTests
         Assert.Equal("tm_tipork|='J'|='K'|='L'|='M'|='T'|='Z'", Ok(f, p))
     End Sub
 
-    ' J69 FRMDKSELA -> LavCaricaGriglia
+    ' FRMDKSELA -> LavCaricaGriglia
     <Fact>
-    Public Sub J69_Lavorazioni()
+    Public Sub Lavorazioni()
         Dim p As New CLE__CLDP
         Dim f As Object = Apri("FRMDKSELA", p)
         f.cbTipodoc.SelectedValue = "E"
@@ -64,9 +64,9 @@ Public Class DialogTests
         Assert.Equal("at_terzista|='S'|='E'§as_codcent >= 2§as_codcent <= 5§at_codlavo >= 7§at_codlavo <= 7§at_datcons >= '2024-06-15'§at_datcons <= '2024-06-30'", Ok(f, p))
     End Sub
 
-    ' J72 FRMDKSELI (bSconti = False) -> ListCaricaGriglia
+    ' FRMDKSELI (bSconti = False) -> ListCaricaGriglia
     <Fact>
-    Public Sub J72_Listini()
+    Public Sub Listini()
         Dim p As New CLE__CLDP
         Dim f As Object = Apri("FRMDKSELI", p, "bSconti", False)
         f.edArtDa.Text = "A1"
@@ -77,9 +77,9 @@ Public Class DialogTests
                      "(lc_datagg <= '2024-03-01' AND lc_datscad >= '2024-03-01') OR (lc_datagg <= '2024-03-31' AND lc_datscad >= '2024-03-31')", Ok(f, p))
     End Sub
 
-    ' J73 FRMDKSELI (bSconti = True) -> ScoCaricaGriglia
+    ' FRMDKSELI (bSconti = True) -> ScoCaricaGriglia
     <Fact>
-    Public Sub J73_Sconti()
+    Public Sub Sconti()
         Dim p As New CLE__CLDP
         Dim f As Object = Apri("FRMDKSELI", p, "bSconti", True)
         f.edPromoDa.Text = "4"
@@ -90,9 +90,9 @@ Public Class DialogTests
         Assert.Equal("so_codtpro >= 4§so_clscar >= 1§so_clscar <= 3§so_clscan <= 8§so_coddest >= 5", Ok(f, p))
     End Sub
 
-    ' J41 FRMDKSEOF -> OffCaricaGriglia
+    ' FRMDKSEOF -> OffCaricaGriglia
     <Fact>
-    Public Sub J41_Offerte()
+    Public Sub Offerte()
         Dim p As New CLE__CLDP
         Dim f As Object = Apri("FRMDKSEOF", p)
         f.cbEvaso.SelectedValue = " " : f.cbChiuso.SelectedValue = "S"
@@ -106,9 +106,9 @@ Public Class DialogTests
                      "td_datord <= '2024-12-31'§ar_codart LIKE 'A%'§le_citta = 'Roma'", Ok(f, p))
     End Sub
 
-    ' J65 FRMDKSESC -> ScadCaricaGriglia
+    ' FRMDKSESC -> ScadCaricaGriglia
     <Fact>
-    Public Sub J65_Scadenze()
+    Public Sub Scadenze()
         Dim p As New CLE__CLDP
         Dim f As Object = Apri("FRMDKSESC", p)
         f.cbTiposcad.SelectedValue = 2S
@@ -127,9 +127,9 @@ Public Class DialogTests
         Assert.Equal("1 = 1", Ok(f, p))
     End Sub
 
-    ' J45 FRMDKSEOR (bPropOrdini = False) -> OrdCaricaGriglia
+    ' FRMDKSEOR (bPropOrdini = False) -> OrdCaricaGriglia
     <Fact>
-    Public Sub J45_Ordini()
+    Public Sub Ordini()
         Dim p As New CLE__CLDP
         Dim f As Object = Apri("FRMDKSEOR", p, "bPropOrdini", False)
         f.cbTipork.SelectedValue = "-"
@@ -147,9 +147,9 @@ Public Class DialogTests
         Assert.Equal("1 = 1", Ok(f, p))
     End Sub
 
-    ' J62 FRMDKSEOR (bPropOrdini = True) -> PropCaricaGriglia
+    ' FRMDKSEOR (bPropOrdini = True) -> PropCaricaGriglia
     <Fact>
-    Public Sub J62_Proposte()
+    Public Sub Proposte()
         Dim p As New CLE__CLDP
         Dim f As Object = Apri("FRMDKSEOR", p, "bPropOrdini", True)
         f.cbTipork.SelectedValue = "O" : f.cbStato.SelectedValue = " "

@@ -79,9 +79,9 @@ Public Class DocumentiTests
 
     ' ---- Offers ----
 
-    ' J41: "Seleziona" opens FRMDKSEOF; its default filter loads the open offer rows (the tab's first visit loads its default too).
+    ' "Seleziona" opens FRMDKSEOF; its default filter loads the open offer rows (the tab's first visit loads its default too).
     <Fact>
-    Public Sub J41_SelezioneOfferte()
+    Public Sub SelezioneOfferte()
         Using frm As FRMDKKONS = Nuova()
             Ordine("!", 7, 2)
             Ordine("R", 8)
@@ -95,9 +95,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J42: "Apri offerta" opens the offer manager on the focused offer; "Nuova offerta" with no parameter.
+    ' "Apri offerta" opens the offer manager on the focused offer; "Nuova offerta" with no parameter.
     <Fact>
-    Public Sub J42_ApriNuovaOfferta()
+    Public Sub ApriNuovaOfferta()
         Using frm As FRMDKKONS = Nuova()
             Ordine("!", 7)
             frm.OffCaricaGriglia("1 = 1", False)
@@ -109,9 +109,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J43: a CRM operator generates the customer commitment from an open, released offer.
+    ' A CRM operator generates the customer commitment from an open, released offer.
     <Fact>
-    Public Sub J43_ImpegnoDaOfferta()
+    Public Sub ImpegnoDaOfferta()
         Db("DELETE FROM operat WHERE ut_nome = 'admin'")
         Db("INSERT INTO operat (ut_nome, ut_crm) VALUES ('admin', 'S')")
         Try
@@ -127,9 +127,9 @@ Public Class DocumentiTests
         End Try
     End Sub
 
-    ' J43 refusals, in the code's order: operator not CRM, no offer row, fulfilled, cancelled, refused, not released.
+    ' Refusals of the job above, in the code's order: operator not CRM, no offer row, fulfilled, cancelled, refused, not released.
     <Fact>
-    Public Sub J43_Rifiuti()
+    Public Sub ImpegnoDaOfferta_Rifiuti()
         Db("DELETE FROM operat WHERE ut_nome = 'admin'")
         Try
             Using frm As FRMDKKONS = Nuova()
@@ -155,9 +155,9 @@ Public Class DocumentiTests
         End Try
     End Sub
 
-    ' J44: the document flow of the focused offer.
+    ' The document flow of the focused offer.
     <Fact>
-    Public Sub J44_FlussoOfferta()
+    Public Sub FlussoOfferta()
         Using frm As FRMDKKONS = Nuova()
             Ordine("!", 7)
             frm.OffCaricaGriglia("1 = 1", False)
@@ -169,9 +169,9 @@ Public Class DocumentiTests
 
     ' ---- Orders ----
 
-    ' J45: "Seleziona" opens FRMDKSEOR in order mode; its default (open rows) loads the orders, not the offers.
+    ' "Seleziona" opens FRMDKSEOR in order mode; its default (open rows) loads the orders, not the offers.
     <Fact>
-    Public Sub J45_SelezioneOrdini()
+    Public Sub SelezioneOrdini()
         Using frm As FRMDKKONS = Nuova()
             Ordine("R", 8, 2)
             Ordine("!", 7)
@@ -186,9 +186,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J46: "Apri ordine" hands the grid's documents (Y as H) and the focused one; "Nuovo ordine" nothing.
+    ' "Apri ordine" hands the grid's documents (Y as H) and the focused one; "Nuovo ordine" nothing.
     <Fact>
-    Public Sub J46_ApriNuovoOrdine()
+    Public Sub ApriNuovoOrdine()
         Using frm As FRMDKKONS = Nuova()
             Ordine("R", 8, 2)
             Impegni(9, 1)
@@ -206,9 +206,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J48: ticks every row of the focused order only.
+    ' Ticks every row of the focused order only.
     <Fact>
-    Public Sub J48_TuttoLOrdine()
+    Public Sub TuttoLOrdine()
         Using frm As FRMDKKONS = Nuova()
             Ordine("R", 8, 2)
             Ordine("R", 9)
@@ -218,9 +218,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J50: the commitments of the focused production-order row replace the grid.
+    ' The commitments of the focused production-order row replace the grid.
     <Fact>
-    Public Sub J50_ImpegniCollegati()
+    Public Sub ImpegniCollegati()
         Using frm As FRMDKKONS = Nuova()
             Ordine("H", 5)
             Impegni(6, 2)
@@ -231,9 +231,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J51: the processing phases of the focused production-order row.
+    ' The processing phases of the focused production-order row.
     <Fact>
-    Public Sub J51_LavorazioniCollegate()
+    Public Sub LavorazioniCollegate()
         Using frm As FRMDKKONS = Nuova()
             Ordine("H", 5)
             Lavorazione(2)
@@ -243,9 +243,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J52: the document flow of the focused order row.
+    ' The document flow of the focused order row.
     <Fact>
-    Public Sub J52_FlussoOrdine()
+    Public Sub FlussoOrdine()
         Using frm As FRMDKKONS = Nuova()
             Ordine("R", 8)
             frm.OrdCaricaGriglia("1 = 1", False)
@@ -255,9 +255,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J50-J52 refused on rows of the wrong type: commitments and processing only for H, the flow not for H.
+    ' Commitments, processing and flow refused on rows of the wrong type: commitments and processing only for H, the flow not for H.
     <Fact>
-    Public Sub J50_J52_TipoNonAmmesso()
+    Public Sub TipoNonAmmesso()
         Using frm As FRMDKKONS = Nuova()
             Ordine("R", 8)
             Ordine("H", 5)
@@ -275,9 +275,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J53: the warehouse rows that fulfilled the focused order row.
+    ' The warehouse rows that fulfilled the focused order row.
     <Fact>
-    Public Sub J53_DettaglioEvasione()
+    Public Sub DettaglioEvasione()
         Using frm As FRMDKKONS = Nuova()
             Ordine("R", 8)
             Documento("B", 3, 2)
@@ -293,9 +293,9 @@ Public Class DocumentiTests
 
     ' ---- Warehouse ----
 
-    ' J54: "Seleziona" opens FRMDKSEDO; its default loads this year's documents except picking notes.
+    ' "Seleziona" opens FRMDKSEDO; its default loads this year's documents except picking notes.
     <Fact>
-    Public Sub J54_SelezioneDocumenti()
+    Public Sub SelezioneDocumenti()
         Using frm As FRMDKKONS = Nuova()
             Documento("B", 3, 2)
             Documento("W", 4)
@@ -306,9 +306,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J55: "Apri documento" hands the grid's documents (U as T) and the focused one; "Nuovo documento" nothing.
+    ' "Apri documento" hands the grid's documents (U as T) and the focused one; "Nuovo documento" nothing.
     <Fact>
-    Public Sub J55_ApriNuovoDocumento()
+    Public Sub ApriNuovoDocumento()
         Using frm As FRMDKKONS = Nuova()
             Documento("B", 4)
             Documento("T", 3)
@@ -328,9 +328,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J56: "Nuova fattura differita" opens the interactive deferred invoicing.
+    ' "Nuova fattura differita" opens the interactive deferred invoicing.
     <Fact>
-    Public Sub J56_NuovaFatturaDifferita()
+    Public Sub NuovaFatturaDifferita()
         Using frm As FRMDKKONS = Nuova()
             Clic(AddressOf frm.tlbMagNuovaFattDiff_ItemClick)
             Assert.Equal("BSVEFDIN/CLSVEFDIN||" & CStr(Not frm.tlbNoModal.Checked), Programma(frm))
@@ -338,9 +338,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J59: ticks every row of the focused document only.
+    ' Ticks every row of the focused document only.
     <Fact>
-    Public Sub J59_TuttoIlDocumento()
+    Public Sub TuttoIlDocumento()
         Using frm As FRMDKKONS = Nuova()
             Documento("B", 3, 2)
             Documento("B", 4)
@@ -350,9 +350,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J61: the document flow of the focused warehouse row.
+    ' The document flow of the focused warehouse row.
     <Fact>
-    Public Sub J61_FlussoDocumento()
+    Public Sub FlussoDocumento()
         Using frm As FRMDKKONS = Nuova()
             Documento("B", 3)
             frm.MagCaricaGriglia("1 = 1", False)
@@ -364,9 +364,9 @@ Public Class DocumentiTests
 
     ' ---- Proposals ----
 
-    ' J62: "Seleziona" opens FRMDKSEOR in proposal mode; its default loads the proposals not yet ordered.
+    ' "Seleziona" opens FRMDKSEOR in proposal mode; its default loads the proposals not yet ordered.
     <Fact>
-    Public Sub J62_SelezioneProposte()
+    Public Sub SelezioneProposte()
         Using frm As FRMDKKONS = Nuova()
             Proposta("O", 5)
             Proposta("H", 6, " ")
@@ -379,9 +379,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J63: "Apri proposta" by type and progressive (Y by its production proposal as H); "Nuova" with nothing.
+    ' "Apri proposta" by type and progressive (Y by its production proposal as H); "Nuova" with nothing.
     <Fact>
-    Public Sub J63_ApriNuovaProposta()
+    Public Sub ApriNuovaProposta()
         Using frm As FRMDKKONS = Nuova()
             Proposta("O", 5)
             Proposta("Y", 7, "S", 3)
@@ -397,9 +397,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J64: the ticked proposals of one type go to the order generation (shown: licence bit clear), then the grid reloads.
+    ' The ticked proposals of one type go to the order generation (shown: licence bit clear), then the grid reloads.
     <Fact>
-    Public Sub J64_GeneraOrdini()
+    Public Sub GeneraOrdini()
         Using frm As FRMDKKONS = Nuova()
             Proposta("O", 5)
             Proposta("O", 6)
@@ -414,9 +414,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J64 refusals: nothing ticked; types mixed.
+    ' Refusals of the job above: nothing ticked; types mixed.
     <Fact>
-    Public Sub J64_Rifiuti()
+    Public Sub GeneraOrdini_Rifiuti()
         Using frm As FRMDKKONS = Nuova()
             Proposta("O", 5)
             Proposta("H", 8)
@@ -431,9 +431,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J64: from the product cell of one proposal, one click on the tick cell of another focuses that column and ticks it.
+    ' From the product cell of one proposal, one click on the tick cell of another focuses that column and ticks it.
     <Fact>
-    Public Sub J64_SpuntaAlClic()
+    Public Sub SpuntaAlClic()
         Using frm As FRMDKKONS = Nuova()
             Proposta("O", 1)
             Proposta("O", 2)
@@ -454,9 +454,9 @@ Public Class DocumentiTests
 
     ' ---- Deadlines ----
 
-    ' J65: "Seleziona" opens FRMDKSESC; its default loads the unsettled instalments.
+    ' "Seleziona" opens FRMDKSESC; its default loads the unsettled instalments.
     <Fact>
-    Public Sub J65_SelezioneScadenze()
+    Public Sub SelezioneScadenze()
         Using frm As FRMDKKONS = Nuova()
             Scadenza(1, Oggi)
             Scadenza(2, Oggi, "S")
@@ -466,9 +466,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J66: the RB box reloads the current filter adding the issued RB not yet due; with no filter it does nothing.
+    ' The RB box reloads the current filter adding the issued RB not yet due; with no filter it does nothing.
     <Fact>
-    Public Sub J66_RbEmesseNonScadute()
+    Public Sub RbEmesseNonScadute()
         Using frm As FRMDKKONS = Nuova()
             Scadenza(1, Oggi)
             Scadenza(2, Oggi.AddDays(10), "S", 2)
@@ -484,9 +484,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J67: the journal entry of the instalment and of its payment, a new entry; refused without either.
+    ' The journal entry of the instalment and of its payment, a new entry; refused without either.
     <Fact>
-    Public Sub J67_PrimaNota()
+    Public Sub PrimaNota()
         Using frm As FRMDKKONS = Nuova()
             Scadenza(1, Oggi, nNumReg:=42)
             Scadenza(2, Oggi.AddDays(1), "S", nRgSaldato:=7)
@@ -508,9 +508,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J68: the document flow of the focused instalment.
+    ' The document flow of the focused instalment.
     <Fact>
-    Public Sub J68_FlussoScadenza()
+    Public Sub FlussoScadenza()
         Using frm As FRMDKKONS = Nuova()
             Scadenza(3, Oggi)
             frm.ScadCaricaGriglia("1 = 1", False, False)
@@ -522,9 +522,9 @@ Public Class DocumentiTests
 
     ' ---- Processing ----
 
-    ' J69: "Seleziona" opens FRMDKSELA; its default loads the open phases from this year on.
+    ' "Seleziona" opens FRMDKSELA; its default loads the open phases from this year on.
     <Fact>
-    Public Sub J69_SelezioneLavorazioni()
+    Public Sub SelezioneLavorazioni()
         Using frm As FRMDKKONS = Nuova()
             Lavorazione(2)
             Db("UPDATE lavoraz SET at_flevas = 'S' WHERE codditt = @p0 AND at_fase = 2", DITTA)
@@ -534,9 +534,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J70: "Apri documento" opens the production order of the focused phase.
+    ' "Apri documento" opens the production order of the focused phase.
     <Fact>
-    Public Sub J70_ApriOrdineProduzione()
+    Public Sub ApriOrdineProduzione()
         Using frm As FRMDKKONS = Nuova()
             Lavorazione(1)
             frm.LavCaricaGriglia("1 = 1", False)
@@ -545,9 +545,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J71: the commitments of the focused phase's production-order row replace the order grid.
+    ' The commitments of the focused phase's production-order row replace the order grid.
     <Fact>
-    Public Sub J71_ImpegniDaLavorazione()
+    Public Sub ImpegniDaLavorazione()
         Using frm As FRMDKKONS = Nuova()
             Lavorazione(1)
             Ordine("H", 5)
@@ -560,9 +560,9 @@ Public Class DocumentiTests
 
     ' ---- Price lists and discounts ----
 
-    ' J72: "Seleziona" of the price lists opens FRMDKSELI; its default loads the lists valid today.
+    ' "Seleziona" of the price lists opens FRMDKSELI; its default loads the lists valid today.
     <Fact>
-    Public Sub J72_SelezioneListini()
+    Public Sub SelezioneListini()
         Using frm As FRMDKKONS = Nuova()
             Db("INSERT INTO listini (codditt, lc_codart, lc_listino, lc_datagg, lc_datscad) VALUES (@p0, 'ART', 1, @p1, @p2), (@p0, 'ART', 2, @p1, @p1)",
                DITTA, Oggi.AddDays(-5), Oggi.AddDays(5))
@@ -572,10 +572,10 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J72 with F5 on "Da destinazione" (account 1001 in both account fields): the destination picked in the zoom window
+    ' With F5 on "Da destinazione" (account 1001 in both account fields): the destination picked in the zoom window
     ' goes into that field, "A destinazione" keeps its default, and the grid gets the lists from that destination on.
     <Fact>
-    Public Sub J72_ZoomDestinazione()
+    Public Sub ZoomDestinazione()
         Using frm As FRMDKKONS = Nuova()
             Svuota("destdiv")
             Db("INSERT INTO destdiv VALUES (@p0, 1001, 1, 'Nord'), (@p0, 1001, 2, 'Sud'); INSERT INTO listini (codditt, lc_codart, lc_listino," &
@@ -605,9 +605,9 @@ Public Class DocumentiTests
         End Using
     End Sub
 
-    ' J73: "Seleziona" of the discounts opens FRMDKSELI as the discount selection; its default loads those valid today.
+    ' "Seleziona" of the discounts opens FRMDKSELI as the discount selection; its default loads those valid today.
     <Fact>
-    Public Sub J73_SelezioneSconti()
+    Public Sub SelezioneSconti()
         Using frm As FRMDKKONS = Nuova()
             Db("INSERT INTO sconti (codditt, so_codart, so_scont1, so_datagg, so_datscad, so_coddest) VALUES (@p0, 'ART', 5, @p1, @p2, 3), (@p0, 'ART', 9, @p1, @p1, 0)",
                DITTA, Oggi.AddDays(-5), Oggi.AddDays(5))

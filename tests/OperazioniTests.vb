@@ -1,4 +1,4 @@
-' Order and warehouse operations of FRMDKKONS (J47, J49, J57, J58, J60, J83): the console's handlers, its dialogs
+' Order and warehouse operations of FRMDKKONS: the console's handlers, its dialogs
 ' answered as a user would, the database and the grids read back.
 Public Class OperazioniTests
 
@@ -62,9 +62,9 @@ Public Class OperazioniTests
         frm.tlbMagFattura_ItemClick(Nothing, Nothing)
     End Sub
 
-    ' J47: the ticked rows of an order go through ZOOMMOVORD to the document program as EVAD;type;year;series.
+    ' The ticked rows of an order go through ZOOMMOVORD to the document program as EVAD;type;year;series.
     <Fact>
-    Public Sub J47_EvadiOrdini()
+    Public Sub EvadiOrdini()
         Ordine("R", 1, 1, 1001, "ART1", 10) : Ordine("R", 1, 2, 1001, "ART2", 3) : Ordine("R", 2, 1, 1001, "ART1", 4)
         Using frm As FRMDKKONS = ConOrdini("td_tipork='R'")
             Spunta(frm.grvOrd, "xx_osel", "mo_numord = 1")
@@ -78,9 +78,9 @@ Public Class OperazioniTests
         End Using
     End Sub
 
-    ' J47 checks: nothing ticked, a kind of order that can't be fulfilled (entity), zoom cancelled: nothing opened.
+    ' Checks of the job above: nothing ticked, a kind of order that can't be fulfilled (entity), zoom cancelled: nothing opened.
     <Fact>
-    Public Sub J47_Rifiuti()
+    Public Sub EvadiOrdini_Rifiuti()
         Ordine("R", 1, 1, 1001, "ART1", 10) : Ordine("Q", 3, 1, 1001, "ART1", 2)
         Using frm As FRMDKKONS = ConOrdini("td_tipork|='R'|='Q'")
             frm.tlbOrdEvadi_ItemClick(Nothing, Nothing)
@@ -97,10 +97,10 @@ Public Class OperazioniTests
         End Using
     End Sub
 
-    ' J49: a production order whose materials are available is marked feasible (its type cell red), one short of stock is not;
+    ' A production order whose materials are available is marked feasible (its type cell red), one short of stock is not;
     ' without open production orders the console says so.
     <Fact>
-    Public Sub J49_OrdiniFattibili()
+    Public Sub OrdiniFattibili()
         Documento("T", 1, 0, dQta:=10)   ' 10 ART1 in stock
         Ordine("H", 1, 1, 0, "PROD", 2) : Ordine("Y", 1, 1, 0, "ART1", 4, 1)
         Ordine("H", 2, 1, 0, "PROD", 2) : Ordine("Y", 2, 1, 0, "ART2", 4, 2)
@@ -119,10 +119,10 @@ Public Class OperazioniTests
         End Using
     End Sub
 
-    ' J57: the ticked delivery notes become one invoice per account, written with their rows; the notes are marked
+    ' The ticked delivery notes become one invoice per account, written with their rows; the notes are marked
     ' invoiced and the grid reloaded.
     <Fact>
-    Public Sub J57_FatturaDocumenti()
+    Public Sub FatturaDocumenti()
         Documento("B", 1, 1001) : Documento("B", 2, 1001) : Documento("B", 3, 1002)
         Using frm As FRMDKKONS = ConMagazzino("tm_tipork='B'")
             Spunta(frm.grvMag, "xx_sel", "")
@@ -136,11 +136,11 @@ Public Class OperazioniTests
         End Using
     End Sub
 
-    ' J57 checks: nothing ticked, a kind of document that is not invoiced here, the dialog (production loads: type K
+    ' Checks of the job above: nothing ticked, a kind of document that is not invoiced here, the dialog (production loads: type K
     ' offered) refusing a date out of the invoice year and then cancelled, a document invoiced meanwhile (entity):
     ' nothing written.
     <Fact>
-    Public Sub J57_Rifiuti()
+    Public Sub FatturaDocumenti_Rifiuti()
         Documento("M", 1, 1001) : Documento("A", 2, 1001)
         Using frm As FRMDKKONS = ConMagazzino("tm_tipork|='A'|='M'")
             frm.tlbMagFattura_ItemClick(Nothing, Nothing)
@@ -168,10 +168,10 @@ Public Class OperazioniTests
         End Using
     End Sub
 
-    ' J83: invoicing with "print" on sends one report per group (VAT excluded / included) with the invoices'
+    ' Invoicing with "print" on sends one report per group (VAT excluded / included) with the invoices'
     ' selection to the report engine.
     <Fact>
-    Public Sub J83_StampaFatture()
+    Public Sub StampaFatture()
         Documento("B", 1, 1001) : Documento("B", 2, 1002, "tm_scorpo = 'S'")
         Using frm As FRMDKKONS = ConMagazzino("tm_tipork='B'")
             Spunta(frm.grvMag, "xx_sel", "")
@@ -186,9 +186,9 @@ Public Class OperazioniTests
         End Using
     End Sub
 
-    ' J58: the ticked picking notes go, with the document chosen in the dialog, to the document program as EVNO;...
+    ' The ticked picking notes go, with the document chosen in the dialog, to the document program as EVNO;...
     <Fact>
-    Public Sub J58_EvadiNotePrelievo()
+    Public Sub EvadiNotePrelievo()
         Documento("W", 1, 1001) : Documento("W", 2, 1001)
         Using frm As FRMDKKONS = ConMagazzino("tm_tipork='W'")
             Spunta(frm.grvMag, "xx_sel", "")
@@ -209,10 +209,10 @@ Public Class OperazioniTests
         End Using
     End Sub
 
-    ' J58 checks: a note already fulfilled, notes of two accounts (entity), the dialog (type B offered) refusing year 0
+    ' Checks of the job above: a note already fulfilled, notes of two accounts (entity), the dialog (type B offered) refusing year 0
     ' and then cancelled: nothing opened.
     <Fact>
-    Public Sub J58_Rifiuti()
+    Public Sub EvadiNotePrelievo_Rifiuti()
         Documento("W", 1, 1001, "tm_flevas = 'S'") : Documento("W", 2, 1001) : Documento("W", 3, 1002)
         Using frm As FRMDKKONS = ConMagazzino("tm_tipork='W'")
             Spunta(frm.grvMag, "xx_sel", "tm_numdoc = 1")
@@ -236,9 +236,9 @@ Public Class OperazioniTests
         End Using
     End Sub
 
-    ' J60: with "Abilita modifiche" on, a price typed in a row is saved to the document row and its value recomputed.
+    ' With "Abilita modifiche" on, a price typed in a row is saved to the document row and its value recomputed.
     <Fact>
-    Public Sub J60_ModificaRiga()
+    Public Sub ModificaRiga()
         Documento("B", 1, 1001)
         Using frm As FRMDKKONS = ConMagazzino("tm_tipork='B'")
             frm.tlbMagAbilitaModificheDoc.PerformClick()
@@ -251,10 +251,10 @@ Public Class OperazioniTests
         End Using
     End Sub
 
-    ' J60 checks: editing off; price of a VAT-inclusive document and a row of an invoiced document (entity):
+    ' Checks of the job above: editing off; price of a VAT-inclusive document and a row of an invoiced document (entity):
     ' change rejected; a deferred invoice's row: refused, not saved.
     <Fact>
-    Public Sub J60_Rifiuti()
+    Public Sub ModificaRiga_Rifiuti()
         Documento("B", 1, 1001) : Documento("B", 2, 1001, "tm_scorpo = 'S'") : Documento("B", 3, 1001, "tm_flfatt = 'S'") : Documento("D", 4, 1001)
         Using frm As FRMDKKONS = ConMagazzino("tm_tipork|='B'|='D'")
             Dim g As NTSGridView = frm.grvMag
