@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' Jobs of the second console FRMDKKONS_F (shared/gaps/jobs.md, part a), through the form the start makes when
+' Jobs of the second console FRMDKKONS_F, through the form the start makes when
 ' "FRMDKKONS_F" is on the command line: its own loaders, its seven-tab strip, its reload buttons, its APRI;... calls.
 Public Class ConsoleFTests
 

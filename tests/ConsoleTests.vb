@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports System.Drawing
 
-' Jobs of the console FRMDKKONS (shared/gaps/jobs.md), through the form as the start makes it.
+' Jobs of the console FRMDKKONS, through the form as the start makes it.
 Public Class ConsoleTests
 
     ' The console opens from the start with its entity, on an empty company and on one with rows: every tab of

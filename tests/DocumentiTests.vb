@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 
 ' Jobs of the console FRMDKKONS on offers, orders, warehouse documents, proposals, deadlines, processing, price lists
-' and discounts (shared/gaps/jobs.md §4-§10), through the console made by the start, with rows the tests insert.
+' and discounts, through the console made by the start, with rows the tests insert.
 Public Class DocumentiTests
 
     Private Shared ReadOnly Oggi As Date = Date.Today
