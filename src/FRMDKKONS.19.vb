@@ -66,8 +66,8 @@ Partial Public Class FRMDKKONS
                 ' Column editing is set to the opposite of the toggle, while the grid itself
                 ' follows the toggle.
                 cGrdCol.Enabled = Not CType(Me.tlbMagAbilitaModificheDoc, BarCheckItem).Checked
-                ' While editing is on, price and discount columns are switched off through
-                ' GctlSetVisEnab, so they cannot be edited.
+                ' While editing is on, GctlSetVisEnab switches the price and discount columns back
+                ' on, so only they can be edited.
                 If CType(Me.tlbMagAbilitaModificheDoc, BarCheckItem).Checked = True Then
                     Select Case cGrdCol.Name
                         Case "mm_prezzo", "mm_scont1", "mm_scont2", "mm_scont3"
