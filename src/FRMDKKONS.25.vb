@@ -494,7 +494,7 @@ Partial Public Class FRMDKKONS
                         ceControl.NTSSetMax(NTSCDec(.Item("dd_massimo")))
                         ' A dd_reverse value of "S" passes True for the third range argument. Any
                         ' other value passes False.
-                        ceControl.NTSSetRange(NTSCDec(.Item("dd_range1fin")), NTSCDec(.Item("dd_range2fin")), CBool(IIf(.Item("dd_reverse").ToString = "S", True, False)))
+                        ceControl.NTSSetRange(NTSCDec(.Item("dd_range1fin")), NTSCDec(.Item("dd_range2fin")), .Item("dd_reverse").ToString = "S")
                         ceControl.NTSSetValue(nVal)
                         ceControl.NTSSetLabel("", NTSCStr(.Item("dd_descr")), ceControl.NTSRitornaFontBackground(NTSCStr(.Item("dd_layout"))))
                         lbLabel.Text = NTSCStr(.Item("dd_descr2"))
