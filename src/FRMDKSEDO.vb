@@ -269,7 +269,7 @@ Public Class FRMDKSEDO
             End If
 
             ' Drop the trailing "§" of the last clause. The extra filters below are then joined
-            ' with a leading "§". For example "tm_conto >= 5§mm_magaz <= 3§" becomes "tm_conto >=
+            ' with a "§" to what precedes them. For example "tm_conto >= 5§mm_magaz <= 3§" becomes "tm_conto >=
             ' 5§mm_magaz <= 3".
             If oPar.strParam.Length <> 0 Then oPar.strParam = oPar.strParam.Substring(0, oPar.strParam.Length - 1)
 

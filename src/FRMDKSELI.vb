@@ -296,7 +296,7 @@ Partial Public Class FRMDKSELI
             End If
 
             ' Each condition above ends with "§". This drops the last one, so that the item and
-            ' customer filters can be added with a leading "§".
+            ' customer filters can be added with a "§" after what precedes them.
             If oPar.strParam.Length <> 0 Then
                 oPar.strParam = oPar.strParam.Substring(0, oPar.strParam.Length - 1)
             End If

@@ -231,7 +231,7 @@ Public Class FRMDKSESC
             If Me.oPar.strParam.Length <> 0 Then
                 ' Drops the trailing "§" from the last condition, so "sc_tippaga = 2§sc_conto >=
                 ' 5§" becomes "sc_tippaga = 2§sc_conto >= 5". This must run before the
-                ' customer/supplier filter is appended, which brings its own leading separator.
+                ' customer/supplier filter is appended, with a separator when a condition precedes it.
                 Me.oPar.strParam = Me.oPar.strParam.Substring(0, Me.oPar.strParam.Length - 1)
             End If
 
