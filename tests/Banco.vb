@@ -127,7 +127,7 @@ Public Module Banco
 
     ' What the grid shows in its column of that name on the row (Nothing where the column is bound to no field).
     Public Function Cella(ByVal grv As NTSGridView, ByVal strColonna As String, ByVal nRiga As Integer) As Object
-        Return grv.GridControl.Controls.OfType(Of DataGridView).First.Rows(nRiga).Cells(strColonna).Value
+        Return Interna(grv).Rows(nRiga).Cells(strColonna).Value
     End Function
 
     ' Sorts the grid's rows by the field, ascending, as a click on the column's header does.
@@ -138,7 +138,12 @@ Public Module Banco
 
     ' The column of the field in the grid stand-in's inner DataGridView.
     Private Function Colonna(ByVal grv As NTSGridView, ByVal strCampo As String) As DataGridViewColumn
-        Return grv.GridControl.Controls.OfType(Of DataGridView).First.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = strCampo)
+        Return Interna(grv).Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = strCampo)
+    End Function
+
+    ' The DataGridView inside the grid stand-in.
+    Private Function Interna(ByVal grv As NTSGridView) As DataGridView
+        Return grv.GridControl.Controls.OfType(Of DataGridView).First
     End Function
 
     ' Clicks the cell of the field in the grid's row of the console as the mouse does, once the console shows the grid's tab.
