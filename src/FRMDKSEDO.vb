@@ -269,8 +269,8 @@ Public Class FRMDKSEDO
             End If
 
             ' Drop the trailing "§" of the last clause. The extra filters below are then joined
-            ' with a "§" to what precedes them. For example "tm_conto >= 5§mm_magaz <= 3§" becomes "tm_conto >=
-            ' 5§mm_magaz <= 3".
+            ' with a "§" to what precedes them. For example "tm_conto >= 5§mm_magaz <= 3§"
+            ' becomes "tm_conto >= 5§mm_magaz <= 3".
             If oPar.strParam.Length <> 0 Then oPar.strParam = oPar.strParam.Substring(0, oPar.strParam.Length - 1)
 
             If strWhereFxar.Trim <> "" Then
